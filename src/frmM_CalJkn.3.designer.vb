@@ -1,0 +1,4 @@
+Partial Class frmM_CalJkn
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmM_GnkJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0921 As System.Windows.Forms.TextBox
+    Friend WithEvents Label587 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0912 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0915 As System.Windows.Forms.TextBox
+    Friend WithEvents Label586 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0914 As System.Windows.Forms.TextBox
+    Friend WithEvents Label568 As System.Windows.Forms.Label
+    Friend WithEvents Label569 As System.Windows.Forms.Label
+    Friend WithEvents Label570 As System.Windows.Forms.Label
+    Friend WithEvents Label573 As System.Windows.Forms.Label
+    Friend WithEvents Label574 As System.Windows.Forms.Label
+    Friend WithEvents Label575 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0920 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0916 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0917 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0918 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0919 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0950 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0951 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel48 As System.Windows.Forms.Panel
+    Friend WithEvents Opt_gm0910 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0911 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox60 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents Label311 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm1101 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm1100 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gpb_gm0964 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0929 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0928 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0952 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0906 As System.Windows.Forms.TextBox
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0953 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0907 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0954 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label648 As System.Windows.Forms.Label
+    Friend WithEvents Label649 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0903 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0901 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0902 As System.Windows.Forms.TextBox
+    Friend WithEvents Label646 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0900 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmM_GnkJkn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label562 As System.Windows.Forms.Label
+    Friend WithEvents Label563 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0930 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0924 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0926 As System.Windows.Forms.TextBox
+    Friend WithEvents Label821 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0928 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0925 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0931 As System.Windows.Forms.TextBox
+    Friend WithEvents Label823 As System.Windows.Forms.Label
+    Friend WithEvents Label679 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0929 As System.Windows.Forms.TextBox
+    Friend WithEvents Label651 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0963 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label670 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0935 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0937 As System.Windows.Forms.TextBox
+    Friend WithEvents Label589 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0936 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0934 As System.Windows.Forms.TextBox
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0933 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0932 As System.Windows.Forms.TextBox
+    Friend WithEvents Label564 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0927 As System.Windows.Forms.TextBox
+    Friend WithEvents Label565 As System.Windows.Forms.Label
+    Friend WithEvents Label579 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0941 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0940 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0939 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0938 As System.Windows.Forms.TextBox
+    Friend WithEvents Label346 As System.Windows.Forms.Label
+    Friend WithEvents Label367 As System.Windows.Forms.Label
+    Friend WithEvents Label369 As System.Windows.Forms.Label
+    Friend WithEvents Label336 As System.Windows.Forms.Label
+    Friend WithEvents Label344 As System.Windows.Forms.Label
+    Friend WithEvents Label345 As System.Windows.Forms.Label
+    Friend WithEvents Tab_P113 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help113 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0970 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0973 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0974 As System.Windows.Forms.GroupBox
+End Class

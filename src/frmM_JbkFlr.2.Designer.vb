@@ -1,0 +1,53 @@
+Partial Class frmM_JbkFlr
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C002 As TabControl
+    Friend WithEvents Tab_P020 As TabPage
+    Friend WithEvents Bt_Help020 As Button
+    Friend WithEvents Gpb_gm0221 As GroupBox
+    Friend WithEvents Opt_gm0228 As RadioButton
+    Friend WithEvents Opt_gm0227 As RadioButton
+    Friend WithEvents Opt_gm0226 As RadioButton
+    Friend WithEvents Opt_gm0225 As RadioButton
+    Friend WithEvents Gpb_gm0202 As GroupBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Txt_gm0200 As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Label60 As Label
+    Friend WithEvents Txt_gm0202 As TextBox
+    Friend WithEvents Label62 As Label
+    Friend WithEvents Label61 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label59 As Label
+    Friend WithEvents Txt_gm0201 As TextBox
+    Friend WithEvents Gpb_gm0201 As GroupBox
+    Friend WithEvents Gpb_gm0209 As GroupBox
+    Friend WithEvents Gpb_gm0216 As GroupBox
+    Friend WithEvents Opt_gm0211 As RadioButton
+    Friend WithEvents Opt_gm0210 As RadioButton
+    Friend WithEvents Opt_gm0209 As RadioButton
+    Friend WithEvents Gpb_gm0215 As GroupBox
+    Friend WithEvents Opt_gm0208 As RadioButton
+    Friend WithEvents Opt_gm0207 As RadioButton
+    Friend WithEvents Opt_gm0206 As RadioButton
+    Friend WithEvents GridofJBKSun3 As AEC_GRID
+    Friend WithEvents GridofJBKSun2 As AEC_GRID
+    Friend WithEvents Gpb_gm0203 As GroupBox
+    Friend WithEvents Label697 As Label
+    Friend WithEvents Gpb_gm0205 As GroupBox
+    Friend WithEvents Txt_gm0207 As TextBox
+    Friend WithEvents Label603 As Label
+    Friend WithEvents Label604 As Label
+    Friend WithEvents Txt_gm0206 As TextBox
+    Friend WithEvents Label601 As Label
+    Friend WithEvents Label602 As Label
+    Friend WithEvents Txt_gm0205 As TextBox
+    Friend WithEvents Label599 As Label
+    Friend WithEvents Label600 As Label
+    Friend WithEvents Txt_gm0204 As TextBox
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Gpb_gm0204 As GroupBox
+    Friend WithEvents Txt_gm0203 As TextBox
+    Friend WithEvents Label51 As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmM_JbkFlr
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cmb_gm0201 As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_gm0210 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0211 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0212 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0213 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0202 As System.Windows.Forms.PictureBox
+    Friend WithEvents Bt_Help021 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0211 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0213 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0212 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0212 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofGKbJoken As BRIRITRO.GARDENIA_GRID
+    Friend WithEvents GridofSHrJoken As BRIRITRO.GARDENIA_GRID
+    Friend WithEvents Tab_P022 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox58 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0204 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0205 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0208 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0206 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0207 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help022 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0201 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0210 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel406 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0200 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0218 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0215 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0214 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0217 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0213 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0214 As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0201 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel407 As System.Windows.Forms.Panel
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_TK0201 As BRIRITRO.GARDENIA_ComboBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmM_JbkHriB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_C004 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P041 As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_gm0318 As System.Windows.Forms.Button
+    Friend WithEvents Lbl_gm0310 As System.Windows.Forms.Label
+    Friend WithEvents Bt_Help031 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0312 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label698 As System.Windows.Forms.Label
+    Friend WithEvents Label595 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0314 As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_gm0317 As System.Windows.Forms.Button
+    Friend WithEvents GridofRCJBK_Jju00 As BRIRITRO.AEC_GRID
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0311 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0310 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0310 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0311 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents GridofRCJBK_Sun00 As BRIRITRO.AEC_GRID
+    Friend WithEvents Gpb_gm0310 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox51 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0314 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0315 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0316 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0311 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0312 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0310 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0317 As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_gm0301 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0316 As System.Windows.Forms.TextBox
+    Friend WithEvents Label818 As System.Windows.Forms.Label
+    Friend WithEvents Panel412 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0315 As System.Windows.Forms.TextBox
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Label637 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_TK0312 As BRIRITRO.AEC_ComboBox
+    Friend WithEvents Cmb_TK0311 As BRIRITRO.AEC_ComboBox
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+End Class

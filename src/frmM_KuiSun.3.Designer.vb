@@ -1,0 +1,5 @@
+Partial Class frmM_KuiSun
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmM_KuiSun
+    Inherits System.Windows.Forms.Form
+
+End Class

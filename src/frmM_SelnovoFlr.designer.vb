@@ -1,0 +1,51 @@
+Partial Class frmM_SelnovoFlr
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Gpb_gm0206 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0212 As System.Windows.Forms.TextBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0211 As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0210 As System.Windows.Forms.TextBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0209 As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0208 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0200 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofSELNOVOSun1 As GARDENIA_GRID
+    Friend WithEvents GridofSELNOVOSun0 As GARDENIA_GRID
+    Friend WithEvents Gpb_gm0208 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0214 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0205 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0204 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0203 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0213 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0202 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0201 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pic_gm0200 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_P021 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox61 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0217 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0216 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox57 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_gm0220 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0224 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0221 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0223 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0222 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0219 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0220 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0224 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0223 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0222 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0221 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0220 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel408 As System.Windows.Forms.Panel
+End Class

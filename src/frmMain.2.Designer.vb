@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents F_ToolStripMenuItem00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_New As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Save As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_SaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Import As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_Print As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RecentFile00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents F_ToolStripMenuItem03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tab_C000 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P000 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P001 As System.Windows.Forms.TabPage
+    Friend WithEvents MenuItem_CalRun As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RstDisp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpM As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_HelpN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_HelpV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem_RevRec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Update As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_NewVer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt00 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt02 As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0002 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0009 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0008 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0007 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0006 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0000 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_gm0000 As System.Windows.Forms.PictureBox
+    Friend WithEvents Bt_Help000 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help001 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0001 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0005 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0011 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0010 As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridofPile0 As AEC_GRID
+    Friend WithEvents GridofPile1 As AEC_GRID
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0012 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0006 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0013 As System.Windows.Forms.TextBox
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0007 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0009 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0008 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0011 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0010 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0008 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0011 As System.Windows.Forms.GroupBox
+End Class

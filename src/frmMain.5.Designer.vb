@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0014 As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0015 As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0009 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0001 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0002 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pic_gm0002 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0010 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0012 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0017 As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0016 As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0019 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0018 As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Bt_Help070 As System.Windows.Forms.Button
+    Friend WithEvents MenuItem_ImportRecentFile00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_RecentFile04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_ImportRecentFile04 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bt_Help002 As System.Windows.Forms.Button
+    Friend WithEvents MenuItem_Dsp_KuiPos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_02 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmRTList
+    Inherits System.Windows.Forms.Form
+
+End Class
