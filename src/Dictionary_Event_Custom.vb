@@ -1,0 +1,4 @@
+Public Class Dictionary_Event_Custom
+End Class
+Public Class Dictionary_Event_CGrid
+End Class
