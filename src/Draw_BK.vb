@@ -1420,32 +1420,32 @@ Module Draw_BK
                 ' The interior is drawn by filling the whole deck and then blacking out the four
                 ' edge strips of cases 1 to 4.
                 Pic_bm.FillRectangle(Brushes.Cyan, px, pY, Math.Abs(px - p3), Math.Abs(pY - q3))
-                Pic_bm.FillRectangle(Brushes.Black, px, pY, Math.Abs(Y_Pos(1) - Y_Pos(0)) * Scl, Math.Abs(pY - q3))
-                Pic_bm.FillRectangle(Brushes.Black, px + Y_Pos(Kui_P(1)) * Scl, pY, Math.Abs(Y_Pos(Kui_P(1) + 1) - Y_Pos(Kui_P(1))) * Scl, Math.Abs(pY - q3))
-                Pic_bm.FillRectangle(Brushes.Black, px + Y_Pos(1) * Scl, pY, Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl), Math.Abs((T_Pos(0) - T_Pos(1)) * Scl))
-                Pic_bm.FillRectangle(Brushes.Black, px + Y_Pos(1) * Scl, pY + T_Pos(Kui_P(0)) * Scl, Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl), Math.Abs((T_Pos(Kui_P(0) + 1) - T_Pos(Kui_P(0))) * Scl))
+                Pic_bm.FillRectangle(Brushes.Black, px, pY, CSng(Math.Abs(Y_Pos(1) - Y_Pos(0)) * Scl), Math.Abs(pY - q3))
+                Pic_bm.FillRectangle(Brushes.Black, CSng(px + Y_Pos(Kui_P(1)) * Scl), pY, CSng(Math.Abs(Y_Pos(Kui_P(1) + 1) - Y_Pos(Kui_P(1))) * Scl), Math.Abs(pY - q3))
+                Pic_bm.FillRectangle(Brushes.Black, CSng(px + Y_Pos(1) * Scl), pY, CSng(Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl)), CSng(Math.Abs((T_Pos(0) - T_Pos(1)) * Scl)))
+                Pic_bm.FillRectangle(Brushes.Black, CSng(px + Y_Pos(1) * Scl), CSng(pY + T_Pos(Kui_P(0)) * Scl), CSng(Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl)), CSng(Math.Abs((T_Pos(Kui_P(0) + 1) - T_Pos(Kui_P(0))) * Scl)))
                 Moji = "床版厚　内部"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 27)
             Case 1
-                Pic_bm.FillRectangle(Brushes.Cyan, px, pY, Math.Abs(Y_Pos(1) - Y_Pos(0)) * Scl, Math.Abs(pY - q3))
+                Pic_bm.FillRectangle(Brushes.Cyan, px, pY, CSng(Math.Abs(Y_Pos(1) - Y_Pos(0)) * Scl), Math.Abs(pY - q3))
                 Moji = "床版厚　端部"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 27)
                 Moji = "法線直角方向　海側"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 20 + 12)
             Case 2
-                Pic_bm.FillRectangle(Brushes.Cyan, px + Y_Pos(Kui_P(1)) * Scl, pY, Math.Abs(Y_Pos(Kui_P(1) + 1) - Y_Pos(Kui_P(1))) * Scl, Math.Abs(pY - q3))
+                Pic_bm.FillRectangle(Brushes.Cyan, CSng(px + Y_Pos(Kui_P(1)) * Scl), pY, CSng(Math.Abs(Y_Pos(Kui_P(1) + 1) - Y_Pos(Kui_P(1))) * Scl), Math.Abs(pY - q3))
                 Moji = "床版厚　端部"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 27)
                 Moji = "法線直角方向　陸側"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 20 + 12)
             Case 3
-                Pic_bm.FillRectangle(Brushes.Cyan, px + Y_Pos(1) * Scl, pY, Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl), Math.Abs((T_Pos(0) - T_Pos(1)) * Scl))
+                Pic_bm.FillRectangle(Brushes.Cyan, CSng(px + Y_Pos(1) * Scl), pY, CSng(Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl)), CSng(Math.Abs((T_Pos(0) - T_Pos(1)) * Scl)))
                 Moji = "床版厚　端部"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 27)
                 Moji = "法線平行方向　左側"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 20 + 12)
             Case 4
-                Pic_bm.FillRectangle(Brushes.Cyan, px + Y_Pos(1) * Scl, pY + T_Pos(Kui_P(0)) * Scl, Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl), Math.Abs((T_Pos(Kui_P(0) + 1) - T_Pos(Kui_P(0))) * Scl))
+                Pic_bm.FillRectangle(Brushes.Cyan, CSng(px + Y_Pos(1) * Scl), CSng(pY + T_Pos(Kui_P(0)) * Scl), CSng(Math.Abs((Y_Pos(Kui_P(1)) - Y_Pos(1)) * Scl)), CSng(Math.Abs((T_Pos(Kui_P(0) + 1) - T_Pos(Kui_P(0))) * Scl)))
                 Moji = "床版厚　端部"
                 Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, cx + 77, cy - 27)
                 Moji = "法線平行方向　右側"
@@ -1454,10 +1454,10 @@ Module Draw_BK
         Pic_bm.DrawRectangle(Pens.White, px, pY, Math.Abs(px - p3), Math.Abs(pY - q3))
         ' 杭位置の決定
         For i = 1 To Kui_P(0)
-            Pic_bm.DrawLine(Pens.White, px, pY + T_Pos(i) * Scl, p3, pY + T_Pos(i) * Scl)
+            Pic_bm.DrawLine(Pens.White, px, CSng(pY + T_Pos(i) * Scl), p3, CSng(pY + T_Pos(i) * Scl))
         Next
         For i = 1 To Kui_P(1)
-            Pic_bm.DrawLine(Pens.White, px + Y_Pos(i) * Scl, pY, px + Y_Pos(i) * Scl, q3)
+            Pic_bm.DrawLine(Pens.White, CSng(px + Y_Pos(i) * Scl), pY, CSng(px + Y_Pos(i) * Scl), q3)
         Next
         Fnt14.Dispose() : Fnt12.Dispose() : Fnt11.Dispose() : Fnt10.Dispose()
         Pic_gm.Invalidate()

@@ -34,7 +34,7 @@ Module Draw_Ion_Cl
         pzy_max = Pic_gm.ClientRectangle.Height
 
         px_min = 0.0
-        px_max = Taiyo_Nensu
+        px_max = Khn.Taiyo_Nensu
         py_min = 0.0
         py_max = maxY
 
@@ -105,15 +105,15 @@ Module Draw_Ion_Cl
         Pic_bm.Clear(Color.Black)
 
         If sw = 0 Then
-            Crry_sw(0) = sw_HkyCl_FB(0)
-            Crry_sw(1) = sw_HkyCl_FB(1)
+            Crry_sw(0) = Khn.sw_HkyCl_FB(0)
+            Crry_sw(1) = Khn.sw_HkyCl_FB(1)
         Else
-            Crry_sw(0) = sw_HkyCl_HR(0)
-            Crry_sw(1) = sw_HkyCl_HR(1)
+            Crry_sw(0) = Khn.sw_HkyCl_HR(0)
+            Crry_sw(1) = Khn.sw_HkyCl_HR(1)
         End If
 
 
-        pz_X_max = Taiyo_Nensu
+        pz_X_max = Khn.Taiyo_Nensu
 
         '縦線（10年単位）
         pz1 = 10.0
@@ -173,7 +173,7 @@ Module Draw_Ion_Cl
             ' below are zero and the cyan curve would coincide with this one.
             px1 = 0.0
             py1 = 0.0
-            pz2 = Taiyo_Nensu
+            pz2 = Khn.Taiyo_Nensu
             ' Sampling starts at 0.1 year, not 0, because t sits under a square root in a divisor.
             ' The first segment is drawn from the origin.
             pz1 = 0.1
@@ -181,10 +181,10 @@ Module Draw_Ion_Cl
                 px2 = pz1
 
                 ' Ci(sw) is added only when S_Sekkei > 1.
-                If S_Sekkei > 1 Then
-                    Cl_pa = Gcl * C0(sw) * (1.0 - erf(0.1 / (2 * Math.Sqrt(px2)) * (Cj / Math.Sqrt(Dd)))) + Ci(sw)
+                If Khn.S_Sekkei > 1 Then
+                    Cl_pa = Khn.Gcl * Khn.C0(sw) * (1.0 - erf(0.1 / (2 * Math.Sqrt(px2)) * (Cj / Math.Sqrt(Dd)))) + Khn.Ci(sw)
                 Else
-                    Cl_pa = Gcl * C0(sw) * (1.0 - erf(0.1 / (2 * Math.Sqrt(px2)) * (Cj / Math.Sqrt(Dd))))
+                    Cl_pa = Khn.Gcl * Khn.C0(sw) * (1.0 - erf(0.1 / (2 * Math.Sqrt(px2)) * (Cj / Math.Sqrt(Dd))))
                 End If
 
                 pz1 = pz1 + 0.1
@@ -205,7 +205,7 @@ Module Draw_Ion_Cl
         '発錆点までの塩化物イオン量
         px1 = 0.0
         py1 = 0.0
-        pz2 = Taiyo_Nensu
+        pz2 = Khn.Taiyo_Nensu
         pz1 = 0.1
         Disp_sw = 0
         Do While pz1 <= pz2
@@ -213,29 +213,29 @@ Module Draw_Ion_Cl
 
             ' Each extra term is used only when its divisor is positive; otherwise the term is 0
             ' and no square root of it is taken.
-            If Depd(sw) > 0.0 Then
-                Cl_pa1 = C_ep(sw) / Math.Sqrt(Depd(sw)) * Crry_sw(0)
+            If Khn.Depd(sw) > 0.0 Then
+                Cl_pa1 = Khn.C_ep(sw) / Math.Sqrt(Khn.Depd(sw)) * Crry_sw(0)
             Else
                 Cl_pa1 = 0.0
             End If
 
-            If D_Fd(sw) > 0.0 Then
-                Cl_pa2 = C__F(sw) / Math.Sqrt(D_Fd(sw)) * Crry_sw(1)
+            If Khn.D_Fd(sw) > 0.0 Then
+                Cl_pa2 = Khn.C__F(sw) / Math.Sqrt(Khn.D_Fd(sw)) * Crry_sw(1)
             Else
                 Cl_pa2 = 0.0
             End If
 
             Error_f = erf(0.1 / (2 * Math.Sqrt(px2)) * (Cj / Math.Sqrt(Dd) + Cl_pa1 + Cl_pa2))
 
-            If S_Sekkei > 1 Then
-                Cl_Pa = Gcl * C0(sw) * (1.0 - Error_f) + Ci(sw)
+            If Khn.S_Sekkei > 1 Then
+                Cl_Pa = Khn.Gcl * Khn.C0(sw) * (1.0 - Error_f) + Khn.Ci(sw)
             Else
-                Cl_Pa = Gcl * C0(sw) * (1.0 - Error_f)
+                Cl_Pa = Khn.Gcl * Khn.C0(sw) * (1.0 - Error_f)
             End If
 
             ' Disp_sw latches, so only the first step at or above Clim is kept. pz1 still equals
             ' px2 at this point, so the year recorded is the sample's own year.
-            If Disp_sw = 0 And Cl_Pa >= Clim(sw) Then
+            If Disp_sw = 0 And Cl_Pa >= Khn.Clim(sw) Then
                 Disp_sw = 1
                 gwk_t28 = pz1
                 gwk_t28p = Cl_Pa
@@ -269,9 +269,9 @@ Module Draw_Ion_Cl
 
         'Clim ライン表示
         px1 = 0.0
-        py1 = Clim(sw)
-        px2 = Taiyo_Nensu
-        py2 = Clim(sw)
+        py1 = Khn.Clim(sw)
+        px2 = Khn.Taiyo_Nensu
+        py2 = Khn.Clim(sw)
 
         pzd_x1 = Int((px1 - px_min) * px_scl)
         pzd_y1 = Int((py_max - py1) * py_scl)
@@ -340,13 +340,13 @@ Module Draw_Ion_Cl
         ' Two quadratic fits in W_C, chosen by sw_Ckvl. The result is used as a power of ten
         ' below. Example, first fit with W_C = 0.55: 1.36125 + 0.077 - 8.47 = -7.03175 before the
         ' Log10 term.
-        If sw_Ckvl(sw) = 0 Then
+        If Khn.sw_Ckvl(sw) = 0 Then
             nu_t20 = 4.5 * W_C ^ 2 + 0.14 * W_C - 8.47 + Marume.Log10(31500000.0)
         Else
             nu_t20 = 19.5 * W_C ^ 2 - 13.8 * W_C - 5.74 + Marume.Log10(31500000.0)
         End If
 
-        pz_X_max = Taiyo_Nensu
+        pz_X_max = Khn.Taiyo_Nensu
 
         '縦線（10年単位）
         pz1 = 10.0
@@ -396,7 +396,7 @@ Module Draw_Ion_Cl
         ' Case 0 builds Cj from the given inputs, so wlim must be nonzero. Other cases use 10 ^
         ' nu_t20.
         If sw = 0 Then
-            Cj = Marume.rnd455(Gm(0, 1) * Dk(sw) + dwwl * (wlsg / wlim) ^ 2 * D0(sw), 6)
+            Cj = Marume.rnd455(Khn.Gm(0, 1) * Khn.Dk(sw) + dwwl * (wlsg / wlim) ^ 2 * Khn.D0(sw), 6)
         Else
             Cj = Marume.rnd455(10 ^ nu_t20, 6)
         End If
@@ -405,20 +405,20 @@ Module Draw_Ion_Cl
 
         px1 = 0.0
         py1 = 0.0
-        pz2 = Taiyo_Nensu
+        pz2 = Khn.Taiyo_Nensu
         pz1 = 0.1
         Do While pz1 <= pz2
             px2 = pz1
             u = erf(0.1 * wwl / (2 * Math.Sqrt(Cj * px2)))
 
-            If Depd(sw) > 0.0 Then
-                Cl_pa1 = C_ep(sw) / Math.Sqrt(Depd(sw)) * np
+            If Khn.Depd(sw) > 0.0 Then
+                Cl_pa1 = Khn.C_ep(sw) / Math.Sqrt(Khn.Depd(sw)) * np
             Else
                 Cl_pa1 = 0.0
             End If
 
-            If D_Fd(sw) > 0.0 Then
-                Cl_pa2 = C__F(sw) / Math.Sqrt(D_Fd(sw)) * nq
+            If Khn.D_Fd(sw) > 0.0 Then
+                Cl_pa2 = Khn.C__F(sw) / Math.Sqrt(Khn.D_Fd(sw)) * nq
             Else
                 Cl_pa2 = 0.0
             End If
@@ -426,10 +426,10 @@ Module Draw_Ion_Cl
             ' Cj must be positive here, since its square root divides wwl.
             u = erf(0.1 / (2 * Math.Sqrt(px2)) * (wwl / Math.Sqrt(Cj) + Cl_pa1 + Cl_pa2))
 
-            Cl_Pa = Gcl * C0(sw) * (1.0 - u) + Ci(sw)
+            Cl_Pa = Khn.Gcl * Khn.C0(sw) * (1.0 - u) + Khn.Ci(sw)
 
 
-            If Disp_sw = 0 And Cl_Pa >= Clim(sw) Then
+            If Disp_sw = 0 And Cl_Pa >= Khn.Clim(sw) Then
                 Disp_sw = 1
                 gwk_t28 = pz1
                 gwk_t28p = Cl_Pa
@@ -464,9 +464,9 @@ Module Draw_Ion_Cl
 
         'Clim ライン表示
         px1 = 0.0
-        py1 = Clim(sw)
-        px2 = Taiyo_Nensu
-        py2 = Clim(sw)
+        py1 = Khn.Clim(sw)
+        px2 = Khn.Taiyo_Nensu
+        py2 = Khn.Clim(sw)
 
         pzd_x1 = Int((px1 - px_min) * px_scl)
         pzd_y1 = Int((py_max - py1) * py_scl)

@@ -11,12 +11,6 @@ Module Include
     Public Const PROCESS_QUERY_INFORMATION As Integer = &H400
     Public Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByVal lpExitCode As Long) As Long
     Public Declare Function OpenProcess Lib "kernel32" (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, ByVal dwProcessId As Long) As Long
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
-    ''' <summary>
-    ''' This is the ANSI entry point, so string arguments are converted to the system code page and
-    ''' characters outside it do not reach the shell. A result greater than 32 means success.
-    ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public g_VerCheckFlag As Boolean
     '2015.05.18 UP↓
     '２バイト対応の為

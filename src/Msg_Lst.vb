@@ -6,8 +6,6 @@ Module Msg_Lst
     Public HlpEXE As String
     Public sw_Gnk As Integer
 
-    'ファイルに関連付けられたアプリケーションを取得する
-    Private Declare Function FindExecutable Lib "shell32.dll" (ByVal lpFile As String, ByVal lpDirectory As String, ByVal lpResult As StringBuilder) As Integer
 
     ''' <summary>
     ''' ファイルに関連付けされているアプリケーションを取得する

@@ -1,6 +1,5 @@
 Module OS_Check
     Public SW_OS As Integer
-    Declare Function RtlGetVersion Lib "ntdll.dll" (ByRef lpVersionInformation As OSVERSIONINFOEX) As Integer
 
     Structure OSVERSIONINFOEX
         Dim dwOSVersionInfoSize As Integer

@@ -377,9 +377,9 @@ Partial Public Class frmM_JbkHriB
         Index = P_Index
 
         If Not Chk.Checked Then
-            Blgdata.JBK.RC.Item(Index).sw_TKK = 0
+            Blgdata.JBK.RC(Index).sw_TKK = 0
         Else
-            Blgdata.JBK.RC.Item(Index).sw_TKK = 1
+            Blgdata.JBK.RC(Index).sw_TKK = 1
         End If
 
         ' Each grid is read back and then redisplayed, so column 1 switches between the fixed

@@ -66,12 +66,12 @@ Partial Public Class frmM_JbkHriB
     Dim Lbl_gm030 As System.Windows.Forms.Label
     Dim Tab_Pg030 As System.Windows.Forms.TabPage
     Dim Chk_TKK40 As System.Windows.Forms.CheckBox
-    Dim Cmb_TKK40() As BRIRITRO.GARDENIA_ComboBox
+    Dim Cmb_TKK40() As BRIRITRO.AEC_ComboBox
     Dim Cmb_HTK40 As BRIRITRO.GARDENIA_ComboBox
     Dim Opt_gmJ40() As System.Windows.Forms.RadioButton
     Dim Opt_gm03 As System.Windows.Forms.RadioButton
     Dim Pnl_gm03 As System.Windows.Forms.Panel
-    Dim GridofTKNm_Hr() As BRIRITRO.GARDENIA_GRID
+    Dim GridofTKNm_Hr() As BRIRITRO.AEC_GRID
     Dim Gridof_Hr_Sgn As BRIRITRO.GARDENIA_GRID
     Dim GridofRCJ_Sun As BRIRITRO.GARDENIA_GRID
     Dim GridofRCJ_Jju As BRIRITRO.GARDENIA_GRID

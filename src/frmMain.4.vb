@@ -652,7 +652,7 @@ EXES:
             ChDrive(RCJ_PATH)
             ChDir(RCJ_PATH)
         End If
-        FileOpen(1, "AutoVerUp.inf", OpenMode.Input)
+        Microsoft.VisualBasic.FileSystem.FileOpen(1, "AutoVerUp.inf", OpenMode.Input)
 
         ' The first six lines are skipped, and the seventh holds the PDF path.
         LineInput(1)                                                                               '標題

@@ -9,7 +9,7 @@ Partial Public Class frmRTList
     ''' Fills the deck slab grid with one row per slab (BnNum rows), marks each check item, then
     ''' sizes the grid to its content.
     ''' </summary>
-    Private Sub Set_Grid_Rslt_FB_Gk_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Rslt_FB_Gk_Data(ByVal Grid As AEC_GRID)
 
         Grid.RowCount = BnNum
         Dim sp, i, j, k, m, n As Integer
@@ -125,7 +125,7 @@ Partial Public Class frmRTList
     ''' Fills the two-column result grid for girder n. Column 0 sums two checks per row; column 1
     ''' adds the rib position check as well.
     ''' </summary>
-    Private Sub Set_Grid_Rslt_HR_Ky_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)
+    Private Sub Set_Grid_Rslt_HR_Ky_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)
 
         Grid.RowCount = Hek(n).jbNum(2)
         Dim i, j, k As Integer
@@ -229,7 +229,7 @@ Partial Public Class frmRTList
     ''' Fills the check item grid for girder n, using the same column mapping as the deck slab grid
     ''' but reading Gkh(n) flags and summing two results per cell.
     ''' </summary>
-    Private Sub Set_Grid_Rslt_HR_Gk_Data(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)
+    Private Sub Set_Grid_Rslt_HR_Gk_Data(ByVal Grid As AEC_GRID, ByVal n As Integer)
 
         Grid.RowCount = Hek(n).jbNum(2)
         Dim j, k, m As Integer

@@ -1,7 +1,7 @@
 Partial Public Class frmR_Hr_Page
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmR_Hr_Page_Load(sender As Object, e As EventArgs)
+    Private Sub FrmR_Hr_Page_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -175,7 +175,7 @@ Partial Public Class frmR_Hr_Page
 
     End Sub
 
-    Private Sub Set_Grid_TK_Hr(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TK_Hr(ByVal Grid As AEC_GRID)
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -222,7 +222,7 @@ Partial Public Class frmR_Hr_Page
 
     End Sub
 
-    Private Sub Set_Grid_TK_Data_Hr(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)
+    Private Sub Set_Grid_TK_Data_Hr(ByVal Grid As AEC_GRID, ByVal n As Integer)
         Dim i As Integer
         Dim j As Integer
 
@@ -283,7 +283,7 @@ Partial Public Class frmR_Hr_Page
 
     End Sub
 
-    Private Sub Set_Grid_TK_Hr_Hky(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TK_Hr_Hky(ByVal Grid As AEC_GRID)
 
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -332,7 +332,7 @@ Partial Public Class frmR_Hr_Page
         End Try
 
     End Sub
-    Private Sub Set_Grid_TK_Data_Hr_Hky(ByVal Grid As GARDENIA_GRID, ByVal n As Integer)
+    Private Sub Set_Grid_TK_Data_Hr_Hky(ByVal Grid As AEC_GRID, ByVal n As Integer)
 
         Grid.Rows(0).Cells(0).Value = Format(Hek(n).jb(iCmb_HR).HTK.Kei, "#0")
 
@@ -361,7 +361,7 @@ Partial Public Class frmR_Hr_Page
 
     End Sub
 
-    Private Sub Set_Grid_Gk_Hr(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+    Private Sub Set_Grid_Gk_Hr(ByVal Grid As AEC_GRID, ByVal Index As Integer)
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -511,7 +511,7 @@ Partial Public Class frmR_Hr_Page
 
     End Sub
 
-    Private Sub Set_Grid_Gk_Hr_Data(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer, ByVal n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal n As Integer)
         Dim i As Integer, j As Integer
 
         ' A flag of 0 means this check was not calculated. Every cell then shows a dash line on

@@ -8,7 +8,7 @@ Partial Public Class frmR_Hr_Page
     ''' Fills member n for load case iCmb_HR. Columns 0 and 1 are the upper and lower sides, and
     ''' rows 0 to 4 must exist.
     ''' </summary>
-    Private Sub Set_Grid_Gk_Hr_Data_Eg_m(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Eg_m(Grid As AEC_GRID, Index As Integer, n As Integer)
         '-------------------------
         '曲げひび割れは無視するが
         '応力度だけは表示する
@@ -39,7 +39,7 @@ Partial Public Class frmR_Hr_Page
             End If
         Next
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Eg_s1(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Eg_s1(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         '-------------------------
         '曲げひび割れは無視するが
@@ -62,7 +62,7 @@ Partial Public Class frmR_Hr_Page
         Next
 
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Eg_s2(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Eg_s2(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         '-------------------------
         '曲げひび割れは無視するが
@@ -81,7 +81,7 @@ Partial Public Class frmR_Hr_Page
         Next
 
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Sg_o(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Sg_o(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         For i As Integer = 0 To 2 - 1
             Grid.Rows(0).Cells(i).Value = Format(Hek(n).jb(iCmb_HR).SGsc(i), "##0.000")
@@ -97,7 +97,7 @@ Partial Public Class frmR_Hr_Page
             End If
         Next
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Sg_m(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Sg_m(Grid As AEC_GRID, Index As Integer, n As Integer)
         '----------------------------------------------------------
         'ひび割れ向け押抜きせん断の場合と異なりたわみだけになっている
         '----------------------------------------------------------
@@ -113,7 +113,7 @@ Partial Public Class frmR_Hr_Page
             End If
         Next
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Sg_s(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Sg_s(Grid As AEC_GRID, Index As Integer, n As Integer)
         For j As Integer = 0 To 2 - 1
             ' Passes only when 70% of Vcdsg strictly exceeds Sdsg. For example, Vcdsg 100 against
             ' Sdsg 60 passes (70 > 60), but Sdsg 70 fails. On a pass, rows 1 and 2 are marked not
@@ -159,7 +159,7 @@ Partial Public Class frmR_Hr_Page
         Next
 
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Sg_n(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Sg_n(Grid As AEC_GRID, Index As Integer, n As Integer)
         ' Ylim is indexed one above n, so Ylim must hold an entry at n + 1.
         Dim mn As Integer = n + 1
         Grid.Rows(0).Cells(0).Value = Format(Khn.mdYd, "##0.000")
@@ -167,7 +167,7 @@ Partial Public Class frmR_Hr_Page
         ' Shown as a ratio only, with no pass or fail colour.
         Grid.Rows(2).Cells(0).Value = Format(Khn.mdYd / Khn.Ylim(mn), "##0.000")
     End Sub
-    Private Sub Set_Grid_Gk_Hr_Data_Sg_c(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Sg_c(Grid As AEC_GRID, Index As Integer, n As Integer)
         '-------------------------
         'Cd
         '-------------------------
@@ -216,7 +216,7 @@ Partial Public Class frmR_Hr_Page
     End Sub
 
     '----画面起動時呼び出し　曲げひび割れはいらないが他のグリッドに関数があるためここにも必要
-    Private Sub Set_Grid_Gk_Hr_Data_Hg_m(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Hg_m(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         For i As Integer = 0 To 2 - 1
             Grid.Rows(0).Cells(i).Value = Format(Hek(n).jb(iCmb_HR).Fsrd(i), "##0.000")
@@ -242,7 +242,7 @@ Partial Public Class frmR_Hr_Page
     End Sub
 
     '----画面起動時呼び出し　曲げひび割れはいらないが他のグリッドに関数があるためここにも必要
-    Private Sub Set_Grid_Gk_Hr_Data_Hg_s(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Gk_Hr_Data_Hg_s(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         For i As Integer = 0 To 2 - 1
             ' Kei selects which pair of rows is live: rows 2 and 3 when Kei is positive, otherwise
@@ -281,7 +281,7 @@ Partial Public Class frmR_Hr_Page
             End If
         Next
     End Sub
-    Private Sub Set_Grid_Ky_Hr(Grid As GARDENIA_GRID, Index As Integer)
+    Private Sub Set_Grid_Ky_Hr(Grid As AEC_GRID, Index As Integer)
 
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
@@ -376,7 +376,7 @@ Partial Public Class frmR_Hr_Page
     ''' Only Index 0 and 1 fill any values. ReadOnly is reapplied after filling so the cells stay
     ''' non-editable.
     ''' </summary>
-    Private Sub Set_Grid_Ky_Hr_Data(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Ky_Hr_Data(Grid As AEC_GRID, Index As Integer, n As Integer)
         Select Case Index
             Case 0
                 Set_Grid_Ky_Hr_Data_m(Grid, Index, n)
@@ -391,7 +391,7 @@ Partial Public Class frmR_Hr_Page
         Next
     End Sub
 
-    Private Sub Set_Grid_Ky_Hr_Data_m(Grid As GARDENIA_GRID, Index As Integer, n As Integer)
+    Private Sub Set_Grid_Ky_Hr_Data_m(Grid As AEC_GRID, Index As Integer, n As Integer)
 
         Dim mn As Double
         For i As Integer = 0 To 2 - 1

@@ -385,7 +385,7 @@ Partial Public Class frmRslt
     ''' 配筋状態の照査(断面2次モーメントの算定)用Gridの設定
     ''' </summary>
     ''' <param name="Grid">配筋状態の照査(断面2次モーメントの算定)用Grid</param>
-    Private Sub Set_Grid_TK_FB(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TK_FB(ByVal Grid As AEC_GRID)
         Dim row As Integer
 
         Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
@@ -440,7 +440,7 @@ Partial Public Class frmRslt
     ''' </summary>
     ''' <param name="Grid">断面性状の検討用Grid</param>
     ''' <remarks></remarks>
-    Private Sub Set_Grid_TK_Data_FB(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_TK_Data_FB(ByVal Grid As AEC_GRID)
         Dim half As Integer
         Dim row As Integer
         Dim col As Integer

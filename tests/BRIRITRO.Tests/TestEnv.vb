@@ -1,0 +1,18 @@
+''' <summary>
+''' Starts the program for the tests as My.MyApplication does: the start-up globals, then the main
+''' form (the program's default instance), shown so that its Load opens the blank new project.
+''' xunit.runner.json keeps every test on one thread, because the default form instances are
+''' per thread.
+''' </summary>
+Friend Module TestEnv
+
+    Function Start() As frmMain
+        If RCJ_PATH = "" Then BRIRITRO.My.MyApplication.Set_Start_Path(Path.GetDirectoryName(GetType(frmMain).Assembly.Location))
+        Dim Main As frmMain = BRIRITRO.My.MyProject.Forms.frmMain
+        If Not Main.Visible Then
+            Main.Show()
+            Application.DoEvents()
+        End If
+        Return Main
+    End Function
+End Module
