@@ -298,7 +298,7 @@ Public Class AEC_GRID
     '*******************************************************************************
     'n 列のテキスト列を作成する
     Public Sub Set_GridofRowCount_TxtAll(ByVal n As Integer)
-        Columns.Clear()
+        Columns.Clear() : ImgCols.Clear()
         For i As Integer = 0 To n - 1
             Dim col As New DataGridViewTextBoxColumn
             col.SortMode = DataGridViewColumnSortMode.NotSortable
@@ -308,7 +308,7 @@ Public Class AEC_GRID
 
     'n 列のイメージ（チェック）列を作成する
     Public Sub Set_GridofRowCount_ImgAll(ByVal n As Integer, ByVal img As Image)
-        Columns.Clear()
+        Columns.Clear() : ImgCols.Clear()
         For i As Integer = 0 To n - 1
             Columns.Add(New_ImgCol(img))
         Next
@@ -375,27 +375,14 @@ Public Class AEC_GRID
         Columns.Insert(c, col)
     End Sub
 
-    '既定値：今ある行と、後から追加される行の空のセルに入れる
+    '既定の選択：今ある行の空のセルに入れる
     Private Sub Set_Col_Default(ByVal c As Integer, ByVal v As Object)
-        ColDefault(Columns(c)) = v
         For Each row As DataGridViewRow In Rows
             If Not row.IsNewRow AndAlso row.Cells(c).Value Is Nothing Then row.Cells(c).Value = v
         Next
     End Sub
 
-    Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
-        For Each kv As KeyValuePair(Of DataGridViewColumn, Object) In ColDefault
-            If kv.Key.DataGridView Is Me Then
-                For r As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
-                    If Not Rows(r).IsNewRow AndAlso Rows(r).Cells(kv.Key.Index).Value Is Nothing Then Rows(r).Cells(kv.Key.Index).Value = kv.Value
-                Next
-            End If
-        Next
-        MyBase.OnRowsAdded(e)
-    End Sub
-
     Private ImgCols As New List(Of DataGridViewColumn)
-    Private ColDefault As New Dictionary(Of DataGridViewColumn, Object)
 
     '*******************************************************************************
     '   イメージ（チェック）セル
@@ -589,8 +576,16 @@ Public Class AEC_GRID
             End If
         End If
         EditData(cell) = cell.Value
-        '入力行までをデータ行とする
-        If cell.Value IsNot Nothing AndAlso CStr(cell.Value) <> "" AndAlso e.RowIndex >= AEC_RowCount AndAlso AEC_LineNoFlag Then AEC_RowCount = e.RowIndex + 1
+        '値のある最後の行までをデータ行とする（行番号表示）
+        If AEC_LineNoFlag AndAlso e.RowIndex >= AEC_RowCount AndAlso s <> "" Then
+            Dim n As Integer = 0
+            For r As Integer = 0 To Rows.Count - 1
+                For Each c As DataGridViewCell In Rows(r).Cells
+                    If c.Value IsNot Nothing AndAlso CStr(c.Value) <> "" Then n = r + 1
+                Next
+            Next
+            If n > AEC_RowCount Then AEC_RowCount = n
+        End If
         MyBase.OnCellEndEdit(e)
         Err_Flg = False
     End Sub

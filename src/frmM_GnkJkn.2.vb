@@ -1,7 +1,7 @@
 Partial Public Class frmM_GnkJkn
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmM_GnkJkn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmM_GnkJkn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -81,10 +81,27 @@ Partial Public Class frmM_GnkJkn
             For j = 0 To .Columns.Count - 1
                 ' Anything that CBool reads as False stores 0, and any other value stores 1. A
                 ' cell value that CBool cannot convert throws here.
-                If CBool(.Item(j, 0)) = False Then
+                If CBool(.Item(j, 0).Value) = False Then
                     Blgdata.Gnk.Cal_Eg(0, j) = 0
                 Else
                     Blgdata.Gnk.Cal_Eg(0, j) = 1
+                End If
+            Next j
+        End With
+    End Sub
+    ''' <summary>
+    ''' Get_Grid_Gnk_Eg_Fb_Data の逆: Cal_Eg の 0 行目 (床版) を床版グリッドのチェックに写します。0 は
+    ''' チェックなし、それ以外はチェックありです。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Eg_Fb_Data(ByVal Grid As AEC_GRID)
+        With Grid
+            Dim j As Integer
+
+            For j = 0 To .Columns.Count - 1
+                If Blgdata.Gnk.Cal_Eg(0, j) = 0 Then
+                    .Item(j, 0).Value = False
+                Else
+                    .Item(j, 0).Value = True
                 End If
             Next j
         End With
@@ -167,10 +184,29 @@ Partial Public Class frmM_GnkJkn
 
             For i = 0 To .Rows.Count - 1
                 For j = 0 To .Columns.Count - 1
-                    If CBool(.Item(j, i)) = False Then
+                    If CBool(.Item(j, i).Value) = False Then
                         Blgdata.Gnk.Cal_Eg(i + 1, j) = 0
                     Else
                         Blgdata.Gnk.Cal_Eg(i + 1, j) = 1
+                    End If
+                Next j
+            Next i
+        End With
+    End Sub
+    ''' <summary>
+    ''' Get_Grid_Gnk_EG_Hr_Data の逆: 梁の行は Cal_Eg の 1 行下 (i + 1) から読みます。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Eg_Hr_Data(ByVal Grid As AEC_GRID)
+        With Grid
+            Dim i As Integer
+            Dim j As Integer
+
+            For i = 0 To .Rows.Count - 1
+                For j = 0 To .Columns.Count - 1
+                    If Blgdata.Gnk.Cal_Eg(i + 1, j) = 0 Then
+                        .Item(j, i).Value = False
+                    Else
+                        .Item(j, i).Value = True
                     End If
                 Next j
             Next i
@@ -256,10 +292,29 @@ Partial Public Class frmM_GnkJkn
 
             For i = 0 To .Rows.Count - 1
                 For j = 0 To .Columns.Count - 1
-                    If CBool(.Item(j, i)) = False Then
+                    If CBool(.Item(j, i).Value) = False Then
                         Blgdata.Gnk.Cal_Sg(i, j) = 0
                     Else
                         Blgdata.Gnk.Cal_Sg(i, j) = 1
+                    End If
+                Next j
+            Next i
+        End With
+    End Sub
+    ''' <summary>
+    ''' Get_Grid_Gnk_Sg_Data の逆: Cal_Sg の同じ行・列をチェックに写します。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Sg_Data(ByVal Grid As AEC_GRID)
+        With Grid
+            Dim i As Integer
+            Dim j As Integer
+
+            For i = 0 To .Rows.Count - 1
+                For j = 0 To .Columns.Count - 1
+                    If Blgdata.Gnk.Cal_Sg(i, j) = 0 Then
+                        .Item(j, i).Value = False
+                    Else
+                        .Item(j, i).Value = True
                     End If
                 Next j
             Next i
@@ -341,10 +396,29 @@ Partial Public Class frmM_GnkJkn
 
             For i = 0 To .Rows.Count - 1
                 For j = 0 To .Columns.Count - 1
-                    If CBool(.Item(j, i)) = False Then
+                    If CBool(.Item(j, i).Value) = False Then
                         Blgdata.Gnk.Cal_Tg(i, j) = 0
                     Else
                         Blgdata.Gnk.Cal_Tg(i, j) = 1
+                    End If
+                Next j
+            Next i
+        End With
+    End Sub
+    ''' <summary>
+    ''' Get_Grid_Gnk_Tg_Data の逆です。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Tg_Data(ByVal Grid As AEC_GRID)
+        With Grid
+            Dim i As Integer
+            Dim j As Integer
+
+            For i = 0 To .Rows.Count - 1
+                For j = 0 To .Columns.Count - 1
+                    If Blgdata.Gnk.Cal_Tg(i, j) = 0 Then
+                        .Item(j, i).Value = False
+                    Else
+                        .Item(j, i).Value = True
                     End If
                 Next j
             Next i
@@ -426,10 +500,30 @@ Partial Public Class frmM_GnkJkn
 
             For i = 0 To .Rows.Count - 1
                 For j = 0 To .Columns.Count - 1
-                    If CBool(.Item(j, i)) = False Then
+                    If CBool(.Item(j, i).Value) = False Then
                         Blgdata.Gnk.Cal_Hg(i, j) = 0
                     Else
                         Blgdata.Gnk.Cal_Hg(i, j) = 1
+                    End If
+                Next j
+            Next i
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Get_Grid_Gnk_HG_Data の逆です。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Hg_Data(ByVal Grid As AEC_GRID)
+        With Grid
+            Dim i As Integer
+            Dim j As Integer
+
+            For i = 0 To .Rows.Count - 1
+                For j = 0 To .Columns.Count - 1
+                    If Blgdata.Gnk.Cal_Hg(i, j) = 0 Then
+                        .Item(j, i).Value = False
+                    Else
+                        .Item(j, i).Value = True
                     End If
                 Next j
             Next i

@@ -481,14 +481,14 @@ Partial Public Class frmM_GnkJkn
             If i = 0 Then
                 If Blgdata.Kihon.KPtn(0) <> 0 Then
                     For j = 0 To GridofGnkSg.ColumnCount - 1
-                        If GridofGnkSg.Item(i, j).Value = True Then Sgsum += 1
+                        If GridofGnkSg.Item(j, i).Value = True Then Sgsum += 1
                     Next
                 End If
             Else
                 If Blgdata.Kihon.KPtn(1) <> 0 Then
                     If Blgdata.Kihon.sw_Hr_Cal(i - 1) <> 0 Then
                         For j = 0 To GridofGnkSg.ColumnCount - 1
-                            If GridofGnkSg.Item(i, j).Value = True Then Sgsum += 1
+                            If GridofGnkSg.Item(j, i).Value = True Then Sgsum += 1
                         Next
                     End If
                 End If
@@ -499,14 +499,14 @@ Partial Public Class frmM_GnkJkn
         For i = 0 To GridofGnkTg.RowCount - 1
             If i = 0 Then
                 If Blgdata.Kihon.KPtn(0) <> 0 Then
-                    If GridofGnkTg.Item(i, 0).Value = True Then Tgsum(0) += 1
-                    If GridofGnkTg.Item(i, 1).Value = True Then Tgsum(1) += 1
+                    If GridofGnkTg.Item(0, i).Value = True Then Tgsum(0) += 1
+                    If GridofGnkTg.Item(1, i).Value = True Then Tgsum(1) += 1
                 End If
             Else
                 If Blgdata.Kihon.KPtn(1) <> 0 Then
                     If Blgdata.Kihon.sw_Hr_Cal(i - 1) <> 0 Then
-                        If GridofGnkTg.Item(i, 0).Value = True Then Tgsum(0) += 1
-                        If GridofGnkTg.Item(i, 1).Value = True Then Tgsum(1) += 1
+                        If GridofGnkTg.Item(0, i).Value = True Then Tgsum(0) += 1
+                        If GridofGnkTg.Item(1, i).Value = True Then Tgsum(1) += 1
                     End If
                 End If
             End If
@@ -549,14 +549,14 @@ Partial Public Class frmM_GnkJkn
             If i = 0 Then
                 If Blgdata.Kihon.KPtn(0) <> 0 Then
                     For j = 0 To GridofGnkHg.ColumnCount - 1
-                        If GridofGnkHg.Item(i, j).Value = True Then Hgsum += 1
+                        If GridofGnkHg.Item(j, i).Value = True Then Hgsum += 1
                     Next
                 End If
             Else
                 If Blgdata.Kihon.KPtn(1) <> 0 Then
                     If Blgdata.Kihon.sw_Hr_Cal(i - 1) <> 0 Then
                         For j = 0 To GridofGnkHg.ColumnCount - 1
-                            If GridofGnkHg.Item(i, j).Value = True Then Hgsum += 1
+                            If GridofGnkHg.Item(j, i).Value = True Then Hgsum += 1
                         Next
                     End If
                 End If

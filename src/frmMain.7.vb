@@ -12,11 +12,11 @@ Partial Public Class frmMain
         Call GetRecentFile()
         Call GetRecentFile_Imp()
 
-        '実行ファイルの有無
-        Call File_Exist_Chk()
-
         '新規書類(タイトルも設定される)
         Call MenuItem_New_Click(Me, EventArgs.Empty)
+
+        '実行ファイルの有無(新規書類がエラーウィンドウを閉じるので、その後)
+        Call File_Exist_Chk()
 
         '表示ウィンドウ
         Call frmDsp_Show()

@@ -1,18 +1,22 @@
 ' 代替：メーカー製文字列ライブラリ ykLib（モジュール StrTool）。
 ' Stands in for the maker's string library ykLib. ValToStr writes the fixed-width fields of the
 ' project, CAL and load files, which are read back by column with Mid(s, 1 + 11k, 11) and Val
-' (File_IO.2.vb), so it always returns exactly width characters: the formatted number is
-' right-aligned with leading blanks, and a number longer than the field keeps its leftmost width
-' characters (trailing decimals are dropped first), so the following columns never shift.
+' (File_IO.2.vb), so it returns exactly width characters: the formatted number right-aligned
+' with leading blanks; a number longer than the field loses its last decimals, so the following
+' columns never shift. Only a number whose integer part alone is wider than the field is returned
+' whole, since cutting it would change its value: row headers such as "D" & ValToStr(TKK(i), "##", 1)
+' (frmM_CalJkn.2.vb:78, bar diameters 6 to 51) and ValToStr(row, "#0", 1) rely on that.
 Namespace ykLib
 
     Public Module StrTool
 
-        ''' <summary>value を書式 format で書き、幅 width の右詰め文字列にする（はみ出す分は右側を切る）。</summary>
+        ''' <summary>value を書式 format で書き、幅 width の右詰め文字列にする（はみ出す小数部は切る）。</summary>
         Public Function ValToStr(ByVal value As Double, ByVal format As String, ByVal width As Integer) As String
             Dim s As String = Microsoft.VisualBasic.Format(value, format)
-            If s.Length > width Then Return s.Substring(0, width)
-            Return s.PadLeft(width)
+            If s.Length <= width Then Return s.PadLeft(width)
+            Dim p As Integer = s.IndexOf("."c)
+            If p >= 0 AndAlso p <= width Then Return s.Substring(0, width)
+            Return s
         End Function
 
         ''' <summary>

@@ -1,0 +1,145 @@
+Imports System.Reflection
+
+''' <summary>
+''' メーカー製ライブラリの代替（StrTool、CalTool）とライセンスチェックを、プログラム自身の処理を通して確かめる。
+''' AS_MSG は BRIRITRO_MSGBOX_ANSWER が設定されていると表示せずにその答えを返す。
+''' </summary>
+Public Class LibraryTests
+
+    ''' <summary>フォームの Private なイベントハンドラーを呼ぶ（メニュー・ボタンのクリック）。</summary>
+    Private Shared Sub Click(target As Object, handler As String)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
+    ' 設計データを書いて読み戻す：StrTool.ValToStr の 11 桁固定の欄が Mid(s, 1 + 11k, 11) で読み戻せる。
+    <Fact>
+    Public Sub ProjectFile_WrittenAndReadBack_KeepsFieldValues()
+        TestEnv.Start()
+        Dim dat As String = Path.Combine(Path.GetTempPath(), "hlib_RC3_Data.txt")
+        Include.Blgdata.Kihon.S_Sekkei = 1
+        Include.Blgdata.Cal.sw_Ne = 1
+        Include.Blgdata.Cal.sw_TK_KBR = 2
+        Include.Blgdata.Cal.sw_KBR_mx = 1
+        Include.Blgdata.Kihon.Fck = 30.5
+        Include.Blgdata.Kihon.F_Suishin = -12.345
+        Include.Blgdata.Kihon.KobaiPos(1) = 123.456
+        Include.Blgdata.Gnk.GanmaM(1, 0) = 1.05
+        Include.Blgdata.Gnk.GanmaM(1, 1) = 1.1
+        Include.Blgdata.Gnk.GanmaM(1, 2) = 1.15
+        File_IO.SaveFileAs(dat, 0)
+
+        Include.Blgdata.Kihon.S_Sekkei = 0
+        Include.Blgdata.Cal.sw_TK_KBR = 0
+        Include.Blgdata.Kihon.F_Suishin = 0
+        Include.Blgdata.Gnk.GanmaM(1, 2) = 0
+        Assert.Equal(1, CInt(File_IO.OpenFileAs(dat)))
+
+        Assert.Equal(1, Include.Blgdata.Kihon.S_Sekkei)
+        Assert.Equal(1, Include.Blgdata.Cal.sw_Ne)
+        Assert.Equal(2, Include.Blgdata.Cal.sw_TK_KBR)
+        Assert.Equal(1, Include.Blgdata.Cal.sw_KBR_mx)
+        Assert.Equal(30.5, Include.Blgdata.Kihon.Fck)
+        Assert.Equal(-12.345, Include.Blgdata.Kihon.F_Suishin)
+        Assert.Equal(123.456, Include.Blgdata.Kihon.KobaiPos(1))
+        Assert.Equal(1.05, Include.Blgdata.Gnk.GanmaM(1, 0))
+        Assert.Equal(1.1, Include.Blgdata.Gnk.GanmaM(1, 1))
+        Assert.Equal(1.15, Include.Blgdata.Gnk.GanmaM(1, 2))
+        IO.File.Delete(dat)
+    End Sub
+
+    ' タブ5 地表面計算：傾斜杭の軸と法面の交点（CalTool.CalNode）が第1層の上端になる。
+    <Fact>
+    Public Sub GroundSurface_TiltedPile_MeetsSlope()
+        Dim f As frmMain = TestEnv.Start()
+        f.MenuItem_Dsp_Moshiki.Checked = False
+        ' 前面 -10、背面 -5、法勾配 0～20：法面は y = -10 + x/8（0 ≤ x ≤ 20）。
+        Include.Blgdata.Kihon.Suishin_HK = 0
+        Include.Blgdata.Kihon.Jobu_Up = 3.0
+        Include.Blgdata.Kihon.Jobu_Dw = 2.0
+        Include.Blgdata.Kihon.F_Suishin = -10.0
+        Include.Blgdata.Kihon.B_Suishin = -5.0
+        Include.Blgdata.Kihon.KobaiPos(0) = 0.0
+        Include.Blgdata.Kihon.KobaiPos(1) = 20.0
+        ' 杭頭 (8, 2.5)、傾斜 10°：軸は x = 8 + (y - 2.5)·tan(-10°)。
+        For m As Integer = 1 To Include.Blgdata.Kihon.KuiCount(0)
+            For n As Integer = 1 To Include.Blgdata.Kihon.KuiCount(1)
+                Include.Y_Pos(n) = 8.0
+                Include_Pile.Pile(m).KRow(n).Kui.Keisya = 10.0
+            Next
+        Next
+
+        Click(Global.BRIRITRO.My.MyProject.Forms.frmM_KuiDos, "Btn_gm0520_Click")
+
+        ' 交点 x = 9.98403…, y = -8.75199…（鉛直杭なら -9.0）
+        Assert.Equal(9.984030514368342, Include_Pile.Pile(1).KRow(1).Fsk(0).X(8), 9)
+        Assert.Equal(-8.751996185703957, Include_Pile.Pile(1).KRow(1).Doso.Hyoko(1), 9)
+    End Sub
+
+    ' 床版の塩化物イオンに対する鉄筋腐食の照査：Cd = γcl·C0·(1 - erf(0.1·c / (2√(D·t))))。
+    <Fact>
+    Public Sub ChlorideCheck_Slab_UsesErrorFunction()
+        TestEnv.Start()
+        Dim sKhn = Cal_Common_RT.Khn, sBn = FILE_IO_FB.Bn, sGkf = FILE_IO_FB.Gkf
+        Try
+            Cal_Common_RT.Khn.Init()
+            FILE_IO_FB.Gkf.Init()
+            ReDim FILE_IO_FB.Bn(0)
+            FILE_IO_FB.Bn(0).Init()
+            FILE_IO_FB.Gkf.Cal_FB_Tg(1) = 1
+            FILE_IO_FB.Bn(0).Wlim(0, 0) = 1.0
+            ' かぶり c = 70（SW_Wlim = 0）、D = γc·Dk = 1、t = 49 年：erf の引数は 0.1/(2·7)·70 = 0.5。
+            Cal_Common_RT.Khn.S_Sekkei = 1
+            Cal_Common_RT.Khn.Ess = 200000.0
+            Cal_Common_RT.Khn.Gm(0, 1) = 1.0
+            Cal_Common_RT.Khn.Dk(0) = 1.0
+            Cal_Common_RT.Khn.Taiyo_Nensu = 49.0
+            Cal_Common_RT.Khn.Gcl = 1.0
+            Cal_Common_RT.Khn.C0(0) = 2.0
+            Cal_Common_RT.Khn.Gi(4) = 1.0
+            Cal_Common_RT.Khn.Clim(0) = 1.0
+
+            ' 2·(1 - erf(0.5)) = 0.959000244373907 ≤ Clim 1.0：合格
+            Assert.Equal(0, Cal_FB.Cal_Genk_FB_sg_NaCl(0, 0, 0, 1))
+            Assert.Equal(0.959000244373907, FILE_IO_FB.Bn(0).dCdd(0, 0), 12)
+            ' Clim 0.9 では 1.066 > 1：不合格
+            Cal_Common_RT.Khn.Clim(0) = 0.9
+            Assert.Equal(1, Cal_FB.Cal_Genk_FB_sg_NaCl(0, 0, 0, 1))
+        Finally
+            Cal_Common_RT.Khn = sKhn
+            FILE_IO_FB.Bn = sBn
+            FILE_IO_FB.Gkf = sGkf
+        End Try
+    End Sub
+
+    ' 計算：ライセンスが無い（キーなし・Web 認証拒否）ので SP_MODE が負になり、CAL ファイルを書かずに止まる。
+    <Fact>
+    Public Sub Calculation_StopsAtLicenceCheck()
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+        Dim f As frmMain = TestEnv.Start()
+        Dim cal As String = Path.Combine(Include.RCJ_PATH, "RCJ_WIN.CAL")
+        If IO.File.Exists(cal) Then IO.File.Delete(cal)
+        basProtectValues.SP_MODE = 0
+
+        Click(f, "MenuItem_CalRun_Click")
+
+        Assert.True(basProtectValues.SP_MODE < 0)
+        Assert.False(IO.File.Exists(cal))
+    End Sub
+
+    ' 印刷：ライセンスが無いので、最初に消す RCJ_WIN_SI.CAL にも触れずに止まる。
+    <Fact>
+    Public Sub Printing_StopsAtLicenceCheck()
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+        Dim f As frmMain = TestEnv.Start()
+        Dim si As String = Path.Combine(Include.RCJ_PATH, "RCJ_WIN_SI.CAL")
+        IO.File.WriteAllText(si, "")
+        basProtectValues.SP_MODE = 0
+
+        Click(f, "MenuItem_Print_Click")
+
+        Assert.True(basProtectValues.SP_MODE < 0)
+        Assert.True(IO.File.Exists(si))
+        IO.File.Delete(si)
+    End Sub
+
+End Class
