@@ -1,5 +1,6 @@
 Imports AS_MSGBOX.MsgBox_AS
 Module XML_PIR_RCJ_IO
+    Public RCJXML As New AS_Root()     ' 保存時に書き出すXMLの作業領域（Set_Write_XMLがInitしてから埋める）
     Public Sub Set_Write_XML(ByVal SaveFileName As String, ByRef RCJ As AS_Root, ByVal Blg As Include.Sanbashi_Data)
         ' A kind of 0 writes nothing and leaves any existing file as it is.
         If Blg.Kihon.S_Syurui = 0 Then Exit Sub

@@ -4,7 +4,7 @@ Imports BRIRITRO.Include_Pile
 Partial Public Class frmM_CalJkn
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmM_CalJkn_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmM_CalJkn_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

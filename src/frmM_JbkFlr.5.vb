@@ -631,7 +631,7 @@ ByVal e As System.EventArgs) Handles Btn_gm0224.Click
         End Select
     End Sub
 
-    Private Sub FrmM_JbkFlr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmM_JbkFlr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -130,6 +130,52 @@ Public Class frmM_JbkHri
 
     End Sub
 
+    ''' <summary>
+    ''' 梁の検討位置（杭の列）を設定する。HoTP は法線平行方向の梁を置ける杭の列（Y_Pos、コンボ 0,1）、
+    ''' HoHP は法線直角方向の梁を置ける杭の列（T_Pos、コンボ 2,3）。同じ位置の杭の列はひとつにまとめ、
+    ''' Num にその最初の杭番号、Jufuku に重複の有無を入れる（要素 1 から、コンボの Index + 1）。
+    ''' </summary>
+    Public Sub Set_Knt_Pos()
+        Dim xi, k, n, sel As Integer
+        Dim Pos() As Double
+        Dim KPs() As KentoPos
+
+        For xi = 0 To 1
+            If xi = 0 Then Pos = Y_Pos Else Pos = T_Pos
+            ReDim KPs(Kui_P(1 - xi))
+            n = 0
+            For k = 1 To Kui_P(1 - xi)
+                If k > 1 AndAlso Pos(k) = Pos(k - 1) Then
+                    KPs(n).Jufuku = 1       '前の列と同じ位置
+                Else
+                    n = n + 1
+                    KPs(n).Num = k
+                    KPs(n).Jufuku = 0
+                End If
+            Next
+            ReDim Preserve KPs(n)
+            If xi = 0 Then HoTP = KPs Else HoHP = KPs
+
+            ' コンボ 0,1: 法線平行方向の梁（法線直角方向 n 列目の杭の上）
+            ' コンボ 2,3: 法線直角方向の梁（法線平行方向 n 列目の杭の上）
+            For i As Integer = xi * 2 To xi * 2 + 1
+                sel = Cmb_gm030(i).SelectedIndex
+                Cmb_gm030(i).Items.Clear()
+                For k = 1 To n
+                    If xi = 0 Then
+                        Cmb_gm030(i).Items.Add("法線直角方向" & StrTool.ValToStr(KPs(k).Num, "#0", 2) & "列目")
+                    Else
+                        Cmb_gm030(i).Items.Add("法線平行方向" & StrTool.ValToStr(KPs(k).Num, "#0", 2) & "列目")
+                    End If
+                Next
+                If n > 0 Then Cmb_gm030(i).SelectedIndex = If(sel >= 0 And sel < n, sel, 0)
+            Next
+        Next
+
+        '杭の検討位置あり
+        If Kui_P(0) > 0 And Kui_P(1) > 0 Then sw_KntPos = 1 Else sw_KntPos = 0
+    End Sub
+
     Public Sub GetTabData_Hri()
 
         Dim xi As Integer

@@ -2,7 +2,7 @@ Imports BRIRITRO.Include
 Partial Public Class frmM_KMSkju
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmM_KMSkju_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmM_KMSkju_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     ''' <summary>
@@ -162,13 +162,13 @@ Partial Public Class frmM_KMSkju
                 If Grid.Columns(j).Visible Then
                     If p = 0 Then '  ACT
                         ' Only a value equal to False stores 0. Any other value is stored as 1.
-                        If Grid.Item(i, j).Value = False Then
+                        If Grid.Item(j, i).Value = False Then
                             Blgdata.CbFB.Kke(i, j) = 0
                         Else
                             Blgdata.CbFB.Kke(i, j) = 1
                         End If
                     Else         '   積雪
-                        If Grid.Item(i, j).Value = False Then
+                        If Grid.Item(j, i).Value = False Then
                             Blgdata.CbFB.Kss(i, j) = 0
                         Else
                             Blgdata.CbFB.Kss(i, j) = 1
@@ -181,6 +181,21 @@ Partial Public Class frmM_KMSkju
                     Else         '   積雪
                         Blgdata.CbFB.Kss(i, j) = 0
                     End If
+                End If
+            Next j
+        Next i
+    End Sub
+    ''' <summary>
+    ''' Get_Grid_Combi_Fb_Data の逆: p = 0 は CbFB.Kke、それ以外は CbFB.Kss を、行 i・列 j のチェックとして表示する。
+    ''' </summary>
+    Private Sub Set_Grid_Combi_Fb_Data(Grid As AEC_GRID, p As Integer)
+
+        For i As Integer = 0 To Grid.Rows.Count - 1
+            For j As Integer = 0 To Grid.Columns.Count - 1
+                If p = 0 Then '  ACT
+                    Grid.Item(j, i).Value = (Blgdata.CbFB.Kke(i, j) <> 0)
+                Else         '   積雪
+                    Grid.Item(j, i).Value = (Blgdata.CbFB.Kss(i, j) <> 0)
                 End If
             Next j
         Next i

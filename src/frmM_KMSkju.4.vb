@@ -104,13 +104,13 @@ Partial Public Class frmM_KMSkju
                 If Grid.Columns(j).Visible = True Then
                     '地震短期を追加
                     If p = 0 Then
-                        If Grid(i, j) = False Then
+                        If Grid(j, i).Value = False Then
                             Include.Blgdata.CbHr(Index).Kke(i, j) = 0
                         Else
                             Include.Blgdata.CbHr(Index).Kke(i, j) = 1
                         End If
                     Else
-                        If Grid(i, j) = False Then
+                        If Grid(j, i).Value = False Then
                             Include.Blgdata.CbHr(Index).Kss(i, j) = 0
                         Else
                             Include.Blgdata.CbHr(Index).Kss(i, j) = 1
@@ -127,6 +127,54 @@ Partial Public Class frmM_KMSkju
         Next
 
 
+    End Sub
+    '*******************************************************************************
+    '　　梁・柱　コンボボックスグリッド表示（Get_Grid_Combi_Hr_Data の逆）
+    '　　引数        Grid            : コンボボックスグリッド名
+    '*******************************************************************************
+    Private Sub Set_Grid_Combi_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)
+        Dim i, j As Integer
+
+        For i = 0 To Grid.Rows.Count - 1
+            For j = 0 To Grid.Columns.Count - 1
+                If p = 0 Then
+                    Grid(j, i).Value = (Include.Blgdata.CbHr(Index).Kke(i, j) <> 0)
+                Else
+                    Grid(j, i).Value = (Include.Blgdata.CbHr(Index).Kss(i, j) <> 0)
+                End If
+            Next
+        Next
+
+    End Sub
+    '*******************************************************************************
+    '　　削除▼ボタン：横にある組合せの行（Case）のチェックをすべて外す
+    '　　Btn_gmF0pr : 床版グリッド GridofCombi_FB(p) の r 行目
+    '　　Btn_gmHipr : 梁グリッド GridofCombi_Hr(i, p) の r 行目
+    '*******************************************************************************
+    Private Sub Btn_gm_Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            Btn_gmF000.Click, Btn_gmF001.Click, Btn_gmF002.Click, Btn_gmF003.Click, Btn_gmF010.Click, Btn_gmF011.Click, _
+            Btn_gmF012.Click, Btn_gmH000.Click, Btn_gmH001.Click, Btn_gmH002.Click, Btn_gmH003.Click, Btn_gmH004.Click, _
+            Btn_gmH005.Click, Btn_gmH006.Click, Btn_gmH010.Click, Btn_gmH011.Click, Btn_gmH012.Click, Btn_gmH013.Click, _
+            Btn_gmH014.Click, Btn_gmH015.Click, Btn_gmH100.Click, Btn_gmH101.Click, Btn_gmH102.Click, Btn_gmH103.Click, _
+            Btn_gmH104.Click, Btn_gmH105.Click, Btn_gmH106.Click, Btn_gmH110.Click, Btn_gmH111.Click, Btn_gmH112.Click, _
+            Btn_gmH113.Click, Btn_gmH114.Click, Btn_gmH115.Click, Btn_gmH200.Click, Btn_gmH201.Click, Btn_gmH202.Click, _
+            Btn_gmH203.Click, Btn_gmH204.Click, Btn_gmH205.Click, Btn_gmH206.Click, Btn_gmH210.Click, Btn_gmH211.Click, _
+            Btn_gmH212.Click, Btn_gmH213.Click, Btn_gmH214.Click, Btn_gmH215.Click, Btn_gmH300.Click, Btn_gmH301.Click, _
+            Btn_gmH302.Click, Btn_gmH303.Click, Btn_gmH304.Click, Btn_gmH305.Click, Btn_gmH306.Click, Btn_gmH310.Click, _
+            Btn_gmH311.Click, Btn_gmH312.Click, Btn_gmH313.Click, Btn_gmH314.Click, Btn_gmH315.Click
+        Dim Btn As Button = CType(sender, Button)
+        Dim Grid As AEC_GRID
+        Dim r As Integer = Val(Mid(Btn.Name, 10, 1))
+
+        If Mid(Btn.Name, 7, 1) = "F" Then
+            Grid = GridofCombi_FB(Val(Mid(Btn.Name, 9, 1)))
+        Else
+            Grid = GridofCombi_Hr(Val(Mid(Btn.Name, 8, 1)), Val(Mid(Btn.Name, 9, 1)))
+        End If
+
+        For j As Integer = 0 To Grid.Columns.Count - 1
+            Grid(j, r).Value = False
+        Next
     End Sub
     Public Sub GetTabData_KMS()
         Dim i As Integer

@@ -227,6 +227,30 @@ Public Class frmM_OthGyk
 
     End Sub
 
+    ''' <summary>
+    ''' Get_Grid_TKList_Data の逆: 行 r に TK(r + 1) の名称と、床版(列1)・梁4方向(列2～5)に作用させるかを表示する。
+    ''' TKNum を超える行は空にする（名称が空の行は移動荷重なし）。
+    ''' </summary>
+    Public Sub Set_Grid_TKList_Data(ByVal Grid As AEC_GRID)
+        Dim Row, j As Integer
+
+        For Row = 0 To Grid.Rows.Count - 1
+            If Row + 1 <= Blgdata.TKNum Then
+                Grid.Rows(Row).Cells(0).Value = Blgdata.TK(Row + 1).Name
+                Grid.Rows(Row).Cells(1).Value = (Blgdata.TK(Row + 1).sw_s <> 0)
+                For j = 0 To 3
+                    Grid.Rows(Row).Cells(j + 2).Value = (Blgdata.TK(Row + 1).sw_h(j) <> 0)
+                Next
+            Else
+                Grid.Rows(Row).Cells(0).Value = ""
+                For j = 1 To 5
+                    Grid.Rows(Row).Cells(j).Value = False
+                Next
+            End If
+        Next
+
+    End Sub
+
     Private Sub Set_Grid_DMN(ByVal Grid As AEC_GRID)
         Dim Row, Col As Integer
         Dim width1 As Single
@@ -1368,6 +1392,18 @@ Public Class frmM_OthGyk
 
         Leave_Txt_gm06(j)
 
+    End Sub
+
+    ''' <summary>
+    ''' 入力窓の表示: Txt_gm0604（γw）は小数1桁、ほかは小数3桁（SetTabData_Gyk と同じ書式）。
+    ''' </summary>
+    Private Sub Leave_Txt_gm06(ByVal j As Integer)
+        Select Case j
+            Case 4
+                Txt_gm06(j).Text = Format(Val(Txt_gm06(j).Text), "##0.0")
+            Case Else
+                Txt_gm06(j).Text = Format(Val(Txt_gm06(j).Text), "##0.000")
+        End Select
     End Sub
 
     Private Sub Btn_gm0600_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_gm0600.Click

@@ -177,7 +177,7 @@ Partial Public Class frmM_OthGykB
         Next
     End Sub
 
-    Private Sub frmM_OthGykB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmM_OthGykB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     '================================================================================

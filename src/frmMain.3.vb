@@ -177,6 +177,111 @@ Partial Public Class frmMain
 
     End Sub
     '-------------------------------------------------------------------------------
+    '   データタブの取込み（SetTabData_Khn の逆）
+    '-------------------------------------------------------------------------------
+    Private Sub GetTabData_Khn()
+        Dim i As Integer
+
+        Blgdata.Kihon.G_Name = Txt_gm00(0).Text
+        Blgdata.Kihon.B_Length = Val(Txt_gm00(1).Text)
+        Blgdata.Kihon.B_Width = Val(Txt_gm00(2).Text)
+        Blgdata.Kihon.Jobu_Up = Val(Txt_gm00(3).Text)
+        Blgdata.Kihon.Jobu_Dw = Val(Txt_gm00(4).Text)
+        Blgdata.Kihon.W_Width = Val(Txt_gm00(5).Text)
+        Blgdata.Kihon.F_Suishin = Val(Txt_gm00(6).Text)
+        Blgdata.Kihon.B_Suishin = Val(Txt_gm00(7).Text)
+        Blgdata.Kihon.KobaiPos(0) = Val(Txt_gm00(8).Text)
+        Blgdata.Kihon.KobaiPos(1) = Val(Txt_gm00(9).Text)
+
+        If Opt_gm0024.Checked = True Then Blgdata.Kihon.Suishin_HK = 0 Else Blgdata.Kihon.Suishin_HK = 1
+        If Chk_gm0000.Checked = True Then Blgdata.Kihon.KPtn(0) = 1 Else Blgdata.Kihon.KPtn(0) = 0
+        If Chk_gm0001.Checked = True Then Blgdata.Kihon.KPtn(1) = 1 Else Blgdata.Kihon.KPtn(1) = 0
+
+        If Opt_gm0000.Checked = True Then
+            Blgdata.Kihon.S_Sekkei = 0
+        ElseIf Opt_gm0001.Checked = True Then
+            Blgdata.Kihon.S_Sekkei = 1
+        Else
+            Blgdata.Kihon.S_Sekkei = 2
+        End If
+
+        '杭の座標（杭本数は Set_KuiCount_Data が KuiCount に入れている。最後の要素は梁の端）
+        ReDim Blgdata.Kihon.T_Kui(Blgdata.Kihon.KuiCount(0) + 1)
+        ReDim Blgdata.Kihon.Y_Kui(Blgdata.Kihon.KuiCount(1) + 1)
+        For i = 1 To Blgdata.Kihon.KuiCount(0) + 1
+            Blgdata.Kihon.T_Kui(i) = T_Pos(i)
+        Next
+        For i = 1 To Blgdata.Kihon.KuiCount(1) + 1
+            Blgdata.Kihon.Y_Kui(i) = Y_Pos(i)
+        Next
+
+        Blgdata.Kihon.S_Choi = Val(Txt_gm00(13).Text)
+        Blgdata.Kihon.Fck = Val(Txt_gm00(14).Text)
+        Blgdata.Kihon.Eck = Val(Txt_gm00(15).Text)
+        Blgdata.Kihon.Ess = Val(Txt_gm00(16).Text)
+        Blgdata.Kihon.Fyk = Val(Txt_gm00(17).Text)
+        Blgdata.Kihon.Fuk = Val(Txt_gm00(18).Text)
+        Blgdata.Kihon.SGm = Val(Txt_gm00(19).Text)
+
+        For i = 0 To Cmb_gm00.Length - 1
+            Blgdata.Kihon.W_JA(i) = Cmb_gm00(i).SelectedIndex
+        Next i
+
+        If Opt_gm0009.Checked = True Then Blgdata.Kihon.W_Cnd = 0 Else Blgdata.Kihon.W_Cnd = 1
+        If Opt_gm0011.Checked = True Then Blgdata.Kihon.W_WKj = 0 Else Blgdata.Kihon.W_WKj = 1
+    End Sub
+    '-------------------------------------------------------------------------------
+    '   データのチェック（保存は行わない）：Chk_Blg と違えば -1、同じなら 0
+    '-------------------------------------------------------------------------------
+    Private Function ChkTabData_Khn() As Integer
+        Dim i As Integer
+
+        ChkTabData_Khn = 0
+        With Blgdata.Kihon
+            If .G_Name <> Chk_Blg.Kihon.G_Name Then ChkTabData_Khn = -1
+            If .B_Length <> Chk_Blg.Kihon.B_Length Then ChkTabData_Khn = -1
+            If .B_Width <> Chk_Blg.Kihon.B_Width Then ChkTabData_Khn = -1
+            If .Jobu_Up <> Chk_Blg.Kihon.Jobu_Up Then ChkTabData_Khn = -1
+            If .Jobu_Dw <> Chk_Blg.Kihon.Jobu_Dw Then ChkTabData_Khn = -1
+            If .W_Width <> Chk_Blg.Kihon.W_Width Then ChkTabData_Khn = -1
+            If .F_Suishin <> Chk_Blg.Kihon.F_Suishin Then ChkTabData_Khn = -1
+            If .B_Suishin <> Chk_Blg.Kihon.B_Suishin Then ChkTabData_Khn = -1
+            If .Suishin_HK <> Chk_Blg.Kihon.Suishin_HK Then ChkTabData_Khn = -1
+            If .S_Sekkei <> Chk_Blg.Kihon.S_Sekkei Then ChkTabData_Khn = -1
+            If .S_Choi <> Chk_Blg.Kihon.S_Choi Then ChkTabData_Khn = -1
+            If .Fck <> Chk_Blg.Kihon.Fck Then ChkTabData_Khn = -1
+            If .Eck <> Chk_Blg.Kihon.Eck Then ChkTabData_Khn = -1
+            If .Ess <> Chk_Blg.Kihon.Ess Then ChkTabData_Khn = -1
+            If .Fyk <> Chk_Blg.Kihon.Fyk Then ChkTabData_Khn = -1
+            If .Fuk <> Chk_Blg.Kihon.Fuk Then ChkTabData_Khn = -1
+            If .SGm <> Chk_Blg.Kihon.SGm Then ChkTabData_Khn = -1
+            If .W_Cnd <> Chk_Blg.Kihon.W_Cnd Then ChkTabData_Khn = -1
+            If .W_WKj <> Chk_Blg.Kihon.W_WKj Then ChkTabData_Khn = -1
+
+            For i = 0 To 1
+                If .KobaiPos(i) <> Chk_Blg.Kihon.KobaiPos(i) Then ChkTabData_Khn = -1
+                If .KPtn(i) <> Chk_Blg.Kihon.KPtn(i) Then ChkTabData_Khn = -1
+                If .W_JA(i) <> Chk_Blg.Kihon.W_JA(i) Then ChkTabData_Khn = -1
+            Next
+
+            '杭の座標は本数が同じときだけ比べる（本数の違いで既に -1）
+            If .KuiCount(0) <> Chk_Blg.Kihon.KuiCount(0) Then
+                ChkTabData_Khn = -1
+            Else
+                For i = 1 To .KuiCount(0)
+                    If .T_Kui(i) <> Chk_Blg.Kihon.T_Kui(i) Then ChkTabData_Khn = -1
+                Next
+            End If
+            If .KuiCount(1) <> Chk_Blg.Kihon.KuiCount(1) Then
+                ChkTabData_Khn = -1
+            Else
+                For i = 1 To .KuiCount(1)
+                    If .Y_Kui(i) <> Chk_Blg.Kihon.Y_Kui(i) Then ChkTabData_Khn = -1
+                Next
+            End If
+        End With
+    End Function
+    '-------------------------------------------------------------------------------
     '   上部工配置データのタブを表示
     '-------------------------------------------------------------------------------
     Private Sub SetTabData_Msk()
@@ -737,6 +842,107 @@ Partial Public Class frmMain
         Call Chk_Sanbashi_Tab_Data()
 
 ExitSub:
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '   ツールボタン＞対象のタブを表示し、そのデータを画面へ書き込む
+    '-------------------------------------------------------------------------------
+    Private Sub Set_Tool_Bt_Click(ByVal Index As Integer)
+        Dim ii As Integer
+
+        ' ToolBL は表示中のタブの印。CheckOnClick で Checked は既に変わっている。新しくチェックされた
+        ' ボタンならタブを切り替え、表示中のボタンを外されたらチェックを戻す（常にひとつのタブを表示）。
+        If ToolBt(Index).Checked And ToolBt(Index).Checked = Not ToolBL(Index) Then
+
+            ' 他のボタンを外す間（CheckedChanged → ChkRCJData）はどのタブも表示中にしない。
+            ' ToolBL(Index) は画面へ書き込んだ後に立てる。
+            For ii = 0 To Tab_gm.Length - 1
+                Tab_gm(ii).Enabled = False
+                Tab_gm(ii).Visible = False
+                If Index <> ii Then ToolBL(ii) = False
+                If Index <> ii Then ToolBt(ii).Checked = False
+            Next
+
+            Tab_gm(Index).Enabled = True                ' 該当するタブコントロールを可視化
+            Tab_gm(Index).Visible = True
+            Tab_gm(Index).Focus()
+
+            Select Case Index
+                Case 0 : Call SetTabData_Khn()
+                Case 1 : Call frmM_KuiSun.SetTabData_Kui()
+                Case 2 : Call frmM_JbkFlr.SetTabData_Jbk()
+                Case 3 : Call frmM_KuiPST.SetTabData_PST()
+                Case 4 : Call frmM_JbkHri.SetTabData_Hri()
+                Case 5 : Call frmM_KuiDos.SetTabData_Dos()
+                Case 6 : Call frmM_OthGyk.SetTabData_Gyk()
+                Case 7 : Call SetTabData_Msk()
+                Case 8 : Call frmM_CalJkn.SetTabData_Cal()
+                Case 9 : Call frmM_KMSkju.SetTabData_KMS()
+                Case 10 : Call frmM_EksJkn.SetTabData_Ekn()
+                Case 11 : Call frmM_GnkJkn.SetTabData_Gnk()
+            End Select
+
+            ToolBL(Index) = True
+        ElseIf Not ToolBt(Index).Checked And ToolBL(Index) Then
+            ToolBt(Index).Checked = True
+        End If
+
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '   RCJのデータがあるかどうか確認
+    '   表示中のタブ（ToolBL）の入力を Blgdata へ取り込み、読込・保存時の内容と違えば更新ありにする
+    '-------------------------------------------------------------------------------
+    Public Sub ChkRCJData()
+        Dim ret As Integer = 0
+
+        For j As Integer = 0 To ToolBL.Length - 1
+            If ToolBL(j) = True Then
+                Select Case j
+                    Case 0 : Call GetTabData_Khn() : ret = ChkTabData_Khn()
+                    Case 1 : Call frmM_KuiSun.GetTabData_Kui() : ret = frmM_KuiSun.ChkTabData_Kui()
+                    Case 2 : Call frmM_JbkFlr.GetTabData_Jbk() : ret = frmM_JbkFlr.ChkTabData_Jbk()
+                    Case 3 : Call frmM_KuiPST.GetTabData_PST() : ret = frmM_KuiPST.ChkTabData_PST()
+                    Case 4 : Call frmM_JbkHri.GetTabData_Hri() : ret = frmM_JbkHri.ChkTabData_Hri()
+                    Case 5 : Call frmM_KuiDos.GetTabData_Dos() : ret = frmM_KuiDos.ChkTabData_Dos()
+                    Case 6 : Call frmM_OthGyk.GetTabData_Gyk() : ret = frmM_OthGyk.ChkTabData_Gyk()
+                    Case 8 : Call frmM_CalJkn.GetTabData_Cal() : ret = frmM_CalJkn.ChkTabData_Cal()
+                    Case 9 : Call frmM_KMSkju.GetTabData_KMS() : ret = frmM_KMSkju.ChkTabData_KMS()
+                    Case 10 : Call frmM_EksJkn.GetTabData_Ekn() : ret = frmM_EksJkn.ChkTabData_Ekn()
+                    Case 11 : Call frmM_GnkJkn.GetTabData_Gnk() : ret = frmM_GnkJkn.ChkTabData_Gnk()
+                End Select
+            End If
+        Next
+
+        'データ更新あり（保存確認・再計算の対象）
+        If ret <> 0 Then
+            FState.Dirty = -1
+            FState.CAL = -1
+        End If
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '   杭間隔グリッドの設定　Index = 0:法線平行方向 1:法線直角方向
+    '   行（杭の列）は Set_KuiCount_Data が杭本数に合わせて作る
+    '-------------------------------------------------------------------------------
+    Private Sub Set_Grid_Pile(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer)
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.SelectionMode = DataGridViewSelectionMode.CellSelect
+        Grid.StandardTab = True
+        Grid.RowHeadersWidth = 80
+        Grid.Columns(0).Width = 80
+        Grid.Columns(0).HeaderText = "杭間隔(m)"
+        Grid.Set_KetaMoji(0, "#0.000", True)
+        Grid.RowCount = 0
+        Grid.Width = Grid.RowHeadersWidth + Grid.Columns(0).Width
+
+        If Index = 0 Then
+            Grid.AEC_HelpMsgTxt(0, 0) = "法線平行方向の杭の間隔を入力します"
+        Else
+            Grid.AEC_HelpMsgTxt(0, 0) = "法線直角方向の杭の間隔を入力します"
+        End If
+        Grid.AEC_HelpMsgCtl = ToolStripStatusLabel1
+        Grid.AEC_HelpMsgFlag = True
     End Sub
     ''' <summary>
     ''' The current drive and directory are set to RCJ_PATH before the file dialog opens.

@@ -267,13 +267,13 @@ Partial Public Class frmMain
         If System.IO.File.Exists(RecentImpFile(buf).Text) = False Then
             Call AS_MSG(RecentImpFile(buf).Text & "を開けません。移動または削除されている可能性があります", MsgBoxStyle.Critical, "読み込みエラー", Nothing)
 
-            Call DeleteSetting("RCJ_SI3X", "Recent Files", "RecentImpFile" & buf)
+            Call DeleteSetting("RCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & buf)
 
             For i = buf + 1 To 4
-                s = GetSetting("RCJ_SI3X", "Recent Files", "RecentImpFile" & i)
+                s = GetSetting("RCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & i)
                 If s <> "" Then
-                    Call SaveSetting("RCJ_SI3X", "Recent Files", "RecentImpFile" & i - 1, s)
-                    Call DeleteSetting("RCJ_SI3X", "Recent Files", "RecentImpFile" & i)
+                    Call SaveSetting("RCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & i - 1, s)
+                    Call DeleteSetting("RCJ_SI3X", "Recent ImpFiles", "RecentImpFile" & i)
                 End If
             Next
             Call GetRecentFile_Imp()

@@ -106,6 +106,27 @@ Public Class frmSbnExt
 
 	End Sub
 
+	''' <summary>
+	''' Get_Grid_Sbn_Data の逆: スパン 0～Num の左右の床版の有無を表示する（SBsw が 0 ならチェック）。
+	''' Num を超える行は入力できない。
+	''' </summary>
+	Private Sub Set_Grid_Sbn_Data(ByVal Grid As AEC_GRID)
+
+		Dim Ri As Integer
+
+		For Ri = 0 To Grid.RowCount - 1
+			If Ri <= Blgdata.Num(TKJ_Index) Then
+				Grid.Rows(Ri).Cells(0).Value = (Blgdata.JBK.RC(TKJ_Index).SBswL(Ri) = 0)
+				Grid.Rows(Ri).Cells(1).Value = (Blgdata.JBK.RC(TKJ_Index).SBswR(Ri) = 0)
+			Else
+				Grid.Rows(Ri).Cells(0).Value = False
+				Grid.Rows(Ri).Cells(1).Value = False
+			End If
+			Grid.Rows(Ri).ReadOnly = (Ri > Blgdata.Num(TKJ_Index))
+		Next
+
+	End Sub
+
 	Private Sub frmSbnExt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		' Any other index leaves the label text as designed.

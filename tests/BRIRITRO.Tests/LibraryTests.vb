@@ -16,63 +16,109 @@ Public Class LibraryTests
     Public Sub ProjectFile_WrittenAndReadBack_KeepsFieldValues()
         TestEnv.Start()
         Dim dat As String = Path.Combine(Path.GetTempPath(), "hlib_RC3_Data.txt")
-        Include.Blgdata.Kihon.S_Sekkei = 1
-        Include.Blgdata.Cal.sw_Ne = 1
-        Include.Blgdata.Cal.sw_TK_KBR = 2
-        Include.Blgdata.Cal.sw_KBR_mx = 1
-        Include.Blgdata.Kihon.Fck = 30.5
-        Include.Blgdata.Kihon.F_Suishin = -12.345
-        Include.Blgdata.Kihon.KobaiPos(1) = 123.456
-        Include.Blgdata.Gnk.GanmaM(1, 0) = 1.05
-        Include.Blgdata.Gnk.GanmaM(1, 1) = 1.1
-        Include.Blgdata.Gnk.GanmaM(1, 2) = 1.15
-        File_IO.SaveFileAs(dat, 0)
+        Dim Old_Kihon = Blgdata.Kihon, Old_Cal = Blgdata.Cal
+        Dim Old_Kobai As Double = Blgdata.Kihon.KobaiPos(1)
+        Dim Old_GanmaM(,) As Double = CType(Blgdata.Gnk.GanmaM.Clone(), Double(,))
+        Try
+            Blgdata.Kihon.S_Sekkei = 1
+            Blgdata.Cal.sw_Ne = 1
+            Blgdata.Cal.sw_TK_KBR = 2
+            Blgdata.Cal.sw_KBR_mx = 1
+            Blgdata.Kihon.Fck = 30.5
+            Blgdata.Kihon.F_Suishin = -12.345
+            Blgdata.Kihon.KobaiPos(1) = 123.456
+            Blgdata.Gnk.GanmaM(1, 0) = 1.05
+            Blgdata.Gnk.GanmaM(1, 1) = 1.1
+            Blgdata.Gnk.GanmaM(1, 2) = 1.15
+            File_IO.SaveFileAs(dat, 0)
 
-        Include.Blgdata.Kihon.S_Sekkei = 0
-        Include.Blgdata.Cal.sw_TK_KBR = 0
-        Include.Blgdata.Kihon.F_Suishin = 0
-        Include.Blgdata.Gnk.GanmaM(1, 2) = 0
-        Assert.Equal(1, CInt(File_IO.OpenFileAs(dat)))
+            Blgdata.Kihon.S_Sekkei = 0
+            Blgdata.Cal.sw_TK_KBR = 0
+            Blgdata.Kihon.F_Suishin = 0
+            Blgdata.Gnk.GanmaM(1, 2) = 0
+            Assert.Equal(1, CInt(File_IO.OpenFileAs(dat)))
 
-        Assert.Equal(1, Include.Blgdata.Kihon.S_Sekkei)
-        Assert.Equal(1, Include.Blgdata.Cal.sw_Ne)
-        Assert.Equal(2, Include.Blgdata.Cal.sw_TK_KBR)
-        Assert.Equal(1, Include.Blgdata.Cal.sw_KBR_mx)
-        Assert.Equal(30.5, Include.Blgdata.Kihon.Fck)
-        Assert.Equal(-12.345, Include.Blgdata.Kihon.F_Suishin)
-        Assert.Equal(123.456, Include.Blgdata.Kihon.KobaiPos(1))
-        Assert.Equal(1.05, Include.Blgdata.Gnk.GanmaM(1, 0))
-        Assert.Equal(1.1, Include.Blgdata.Gnk.GanmaM(1, 1))
-        Assert.Equal(1.15, Include.Blgdata.Gnk.GanmaM(1, 2))
-        IO.File.Delete(dat)
+            Assert.Equal(1, Blgdata.Kihon.S_Sekkei)
+            Assert.Equal(1, Blgdata.Cal.sw_Ne)
+            Assert.Equal(2, Blgdata.Cal.sw_TK_KBR)
+            Assert.Equal(1, Blgdata.Cal.sw_KBR_mx)
+            Assert.Equal(30.5, Blgdata.Kihon.Fck)
+            Assert.Equal(-12.345, Blgdata.Kihon.F_Suishin)
+            Assert.Equal(123.456, Blgdata.Kihon.KobaiPos(1))
+            Assert.Equal(1.05, Blgdata.Gnk.GanmaM(1, 0))
+            Assert.Equal(1.1, Blgdata.Gnk.GanmaM(1, 1))
+            Assert.Equal(1.15, Blgdata.Gnk.GanmaM(1, 2))
+        Finally
+            ' 読み込みで置き換わった配列を含め、変えた値を戻す
+            Blgdata.Kihon.S_Sekkei = Old_Kihon.S_Sekkei
+            Blgdata.Kihon.Fck = Old_Kihon.Fck
+            Blgdata.Kihon.F_Suishin = Old_Kihon.F_Suishin
+            Blgdata.Kihon.KobaiPos(1) = Old_Kobai
+            Blgdata.Cal.sw_Ne = Old_Cal.sw_Ne
+            Blgdata.Cal.sw_TK_KBR = Old_Cal.sw_TK_KBR
+            Blgdata.Cal.sw_KBR_mx = Old_Cal.sw_KBR_mx
+            Blgdata.Gnk.GanmaM = Old_GanmaM
+            IO.File.Delete(dat)
+        End Try
     End Sub
 
     ' タブ5 地表面計算：傾斜杭の軸と法面の交点（CalTool.CalNode）が第1層の上端になる。
     <Fact>
     Public Sub GroundSurface_TiltedPile_MeetsSlope()
         Dim f As frmMain = TestEnv.Start()
-        f.MenuItem_Dsp_Moshiki.Checked = False
-        ' 前面 -10、背面 -5、法勾配 0～20：法面は y = -10 + x/8（0 ≤ x ≤ 20）。
-        Include.Blgdata.Kihon.Suishin_HK = 0
-        Include.Blgdata.Kihon.Jobu_Up = 3.0
-        Include.Blgdata.Kihon.Jobu_Dw = 2.0
-        Include.Blgdata.Kihon.F_Suishin = -10.0
-        Include.Blgdata.Kihon.B_Suishin = -5.0
-        Include.Blgdata.Kihon.KobaiPos(0) = 0.0
-        Include.Blgdata.Kihon.KobaiPos(1) = 20.0
-        ' 杭頭 (8, 2.5)、傾斜 10°：軸は x = 8 + (y - 2.5)·tan(-10°)。
-        For m As Integer = 1 To Include.Blgdata.Kihon.KuiCount(0)
-            For n As Integer = 1 To Include.Blgdata.Kihon.KuiCount(1)
-                Include.Y_Pos(n) = 8.0
-                Include_Pile.Pile(m).KRow(n).Kui.Keisya = 10.0
+        Dim Old_Dsp As Boolean = f.MenuItem_Dsp_Moshiki.Checked
+        Dim Old_Kihon = Blgdata.Kihon
+        Dim Old_Kobai() As Double = CType(Blgdata.Kihon.KobaiPos.Clone(), Double())
+        Dim Old_YPos() As Double = CType(Y_Pos.Clone(), Double())
+        Dim M1 As Integer = Blgdata.Kihon.KuiCount(0), N1 As Integer = Blgdata.Kihon.KuiCount(1)
+        Dim Old_Kui(M1, N1) As Double, Old_Hyoko(M1, N1) As Double, Old_Np(M1, N1) As Integer
+        For m As Integer = 1 To M1
+            For n As Integer = 1 To N1
+                Old_Kui(m, n) = Include_Pile.Pile(m).KRow(n).Kui.Keisya
+                Old_Hyoko(m, n) = Include_Pile.Pile(m).KRow(n).Doso.Hyoko(1)
+                Old_Np(m, n) = Include_Pile.Pile(m).KRow(n).Doso.Np
             Next
         Next
+        Try
+            f.MenuItem_Dsp_Moshiki.Checked = False
+            ' 前面 -10、背面 -5、法勾配 0～20：法面は y = -10 + x/8（0 ≤ x ≤ 20）。
+            Blgdata.Kihon.Suishin_HK = 0
+            Blgdata.Kihon.Jobu_Up = 3.0
+            Blgdata.Kihon.Jobu_Dw = 2.0
+            Blgdata.Kihon.F_Suishin = -10.0
+            Blgdata.Kihon.B_Suishin = -5.0
+            Blgdata.Kihon.KobaiPos(0) = 0.0
+            Blgdata.Kihon.KobaiPos(1) = 20.0
+            ' 杭頭 (8, 2.5)、傾斜 10°：軸は x = 8 + (y - 2.5)·tan(-10°)。
+            For m As Integer = 1 To M1
+                For n As Integer = 1 To N1
+                    Y_Pos(n) = 8.0
+                    Include_Pile.Pile(m).KRow(n).Kui.Keisya = 10.0
+                Next
+            Next
 
-        Click(Global.BRIRITRO.My.MyProject.Forms.frmM_KuiDos, "Btn_gm0520_Click")
+            Click(BRIRITRO.My.MyProject.Forms.frmM_KuiDos, "Btn_gm0520_Click")
 
-        ' 交点 x = 9.98403…, y = -8.75199…（鉛直杭なら -9.0）
-        Assert.Equal(9.984030514368342, Include_Pile.Pile(1).KRow(1).Fsk(0).X(8), 9)
-        Assert.Equal(-8.751996185703957, Include_Pile.Pile(1).KRow(1).Doso.Hyoko(1), 9)
+            ' 交点 x = 9.98403…, y = -8.75199…（鉛直杭なら -9.0）
+            Assert.Equal(9.984030514368342, Include_Pile.Pile(1).KRow(1).Fsk(0).X(8), 9)
+            Assert.Equal(-8.751996185703957, Include_Pile.Pile(1).KRow(1).Doso.Hyoko(1), 9)
+        Finally
+            f.MenuItem_Dsp_Moshiki.Checked = Old_Dsp
+            Blgdata.Kihon.Suishin_HK = Old_Kihon.Suishin_HK
+            Blgdata.Kihon.Jobu_Up = Old_Kihon.Jobu_Up
+            Blgdata.Kihon.Jobu_Dw = Old_Kihon.Jobu_Dw
+            Blgdata.Kihon.F_Suishin = Old_Kihon.F_Suishin
+            Blgdata.Kihon.B_Suishin = Old_Kihon.B_Suishin
+            Blgdata.Kihon.KobaiPos = Old_Kobai
+            Y_Pos = Old_YPos
+            For m As Integer = 1 To M1
+                For n As Integer = 1 To N1
+                    Include_Pile.Pile(m).KRow(n).Kui.Keisya = Old_Kui(m, n)
+                    Include_Pile.Pile(m).KRow(n).Doso.Hyoko(1) = Old_Hyoko(m, n)
+                    Include_Pile.Pile(m).KRow(n).Doso.Np = Old_Np(m, n)
+                Next
+            Next
+        End Try
     End Sub
 
     ' 床版の塩化物イオンに対する鉄筋腐食の照査：Cd = γcl·C0·(1 - erf(0.1·c / (2√(D·t))))。
@@ -114,32 +160,42 @@ Public Class LibraryTests
     ' 計算：ライセンスが無い（キーなし・Web 認証拒否）ので SP_MODE が負になり、CAL ファイルを書かずに止まる。
     <Fact>
     Public Sub Calculation_StopsAtLicenceCheck()
-        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
         Dim f As frmMain = TestEnv.Start()
-        Dim cal As String = Path.Combine(Include.RCJ_PATH, "RCJ_WIN.CAL")
+        Dim cal As String = Path.Combine(RCJ_PATH, "RCJ_WIN.CAL")
         If IO.File.Exists(cal) Then IO.File.Delete(cal)
-        basProtectValues.SP_MODE = 0
+        Dim Old_Ans As String = Environment.GetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER")
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+        SP_MODE = 0
+        Try
+            Click(f, "MenuItem_CalRun_Click")
 
-        Click(f, "MenuItem_CalRun_Click")
-
-        Assert.True(basProtectValues.SP_MODE < 0)
-        Assert.False(IO.File.Exists(cal))
+            Assert.True(SP_MODE < 0)
+            Assert.False(IO.File.Exists(cal))
+        Finally
+            SP_MODE = 0
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Old_Ans)
+        End Try
     End Sub
 
     ' 印刷：ライセンスが無いので、最初に消す RCJ_WIN_SI.CAL にも触れずに止まる。
     <Fact>
     Public Sub Printing_StopsAtLicenceCheck()
-        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
         Dim f As frmMain = TestEnv.Start()
-        Dim si As String = Path.Combine(Include.RCJ_PATH, "RCJ_WIN_SI.CAL")
+        Dim si As String = Path.Combine(RCJ_PATH, "RCJ_WIN_SI.CAL")
         IO.File.WriteAllText(si, "")
-        basProtectValues.SP_MODE = 0
+        Dim Old_Ans As String = Environment.GetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER")
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+        SP_MODE = 0
+        Try
+            Click(f, "MenuItem_Print_Click")
 
-        Click(f, "MenuItem_Print_Click")
-
-        Assert.True(basProtectValues.SP_MODE < 0)
-        Assert.True(IO.File.Exists(si))
-        IO.File.Delete(si)
+            Assert.True(SP_MODE < 0)
+            Assert.True(IO.File.Exists(si))
+        Finally
+            SP_MODE = 0
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Old_Ans)
+            IO.File.Delete(si)
+        End Try
     End Sub
 
 End Class
