@@ -306,6 +306,12 @@ Public Class AEC_GRID
         Next
     End Sub
 
+    '行ができたら、表示前でも左上のセルをカレントセルにする（呼び出し側は CurrentCell があるものとして使う）
+    Protected Overrides Sub OnRowsAdded(ByVal e As DataGridViewRowsAddedEventArgs)
+        MyBase.OnRowsAdded(e)
+        If CurrentCell Is Nothing AndAlso ColumnCount > 0 Then CurrentCell = Rows(0).Cells(0)
+    End Sub
+
     'n 列のイメージ（チェック）列を作成する
     Public Sub Set_GridofRowCount_ImgAll(ByVal n As Integer, ByVal img As Image)
         Columns.Clear() : ImgCols.Clear()

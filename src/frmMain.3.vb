@@ -208,12 +208,14 @@ Partial Public Class frmMain
         '杭の座標（杭本数は Set_KuiCount_Data が KuiCount に入れている。最後の要素は梁の端）
         ReDim Blgdata.Kihon.T_Kui(Blgdata.Kihon.KuiCount(0) + 1)
         ReDim Blgdata.Kihon.Y_Kui(Blgdata.Kihon.KuiCount(1) + 1)
-        For i = 1 To Blgdata.Kihon.KuiCount(0) + 1
+        For i = 1 To Blgdata.Kihon.KuiCount(0)
             Blgdata.Kihon.T_Kui(i) = T_Pos(i)
         Next
-        For i = 1 To Blgdata.Kihon.KuiCount(1) + 1
+        For i = 1 To Blgdata.Kihon.KuiCount(1)
             Blgdata.Kihon.Y_Kui(i) = Y_Pos(i)
         Next
+        Blgdata.Kihon.T_Kui(Blgdata.Kihon.KuiCount(0) + 1) = Blgdata.Kihon.B_Length
+        Blgdata.Kihon.Y_Kui(Blgdata.Kihon.KuiCount(1) + 1) = Blgdata.Kihon.B_Width
 
         Blgdata.Kihon.S_Choi = Val(Txt_gm00(13).Text)
         Blgdata.Kihon.Fck = Val(Txt_gm00(14).Text)
