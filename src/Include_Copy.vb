@@ -52,22 +52,22 @@ Module Include_Copy
             ' KP(0) holds two entries per count and KP(1) holds one fewer than the count. For
             ' example, Num = 5 copies j = 0..9 here and j = 0..3 below. A count of 0 skips both
             ' loops.
-            For j = 0 To sBlg.Num(Ap * 2 + 0) * 2 - 1
+            For j = 0 To sBlg.Num(Ap + 0) * 2 - 1
                 ' Clone copies the Double elements, so editing one working set's sections never
                 ' changes the other.
                 sBlg.DHH(Ap).KP(0).Dmn(j).M = CType(mBlg.DHH(Ap).KP(0).Dmn(j).M.Clone(), Double(,))
                 sBlg.DHH(Ap).KP(0).Dmn(j).S = CType(mBlg.DHH(Ap).KP(0).Dmn(j).S.Clone(), Double(,))
             Next
-            For j = 0 To sBlg.Num(Ap * 2 + 0) - 2
+            For j = 0 To sBlg.Num(Ap + 0) - 2
                 sBlg.DHH(Ap).KP(1).Dmn(j).M = CType(mBlg.DHH(Ap).KP(1).Dmn(j).M.Clone(), Double(,))
                 sBlg.DHH(Ap).KP(1).Dmn(j).S = CType(mBlg.DHH(Ap).KP(1).Dmn(j).S.Clone(), Double(,))
             Next
 
-            For j = 0 To sBlg.Num(Ap * 2 + 2) * 2 - 1
+            For j = 0 To sBlg.Num(Ap + 2) * 2 - 1
                 sBlg.DHT(Ap).KP(0).Dmn(j).M = CType(mBlg.DHT(Ap).KP(0).Dmn(j).M.Clone(), Double(,))
                 sBlg.DHT(Ap).KP(0).Dmn(j).S = CType(mBlg.DHT(Ap).KP(0).Dmn(j).S.Clone(), Double(,))
             Next
-            For j = 0 To sBlg.Num(Ap * 2 + 2) - 2
+            For j = 0 To sBlg.Num(Ap + 2) - 2
                 sBlg.DHT(Ap).KP(1).Dmn(j).M = CType(mBlg.DHT(Ap).KP(1).Dmn(j).M.Clone(), Double(,))
                 sBlg.DHT(Ap).KP(1).Dmn(j).S = CType(mBlg.DHT(Ap).KP(1).Dmn(j).S.Clone(), Double(,))
             Next

@@ -7,7 +7,13 @@
 Friend Module TestEnv
 
     Function Start() As frmMain
-        If RCJ_PATH = "" Then BRIRITRO.My.MyApplication.Set_Start_Path(Path.GetDirectoryName(GetType(frmMain).Assembly.Location))
+        If RCJ_PATH = "" Then
+            ' A fresh install: no work files left by an earlier run.
+            Dim Dir As String = Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
+            If Directory.Exists(Path.Combine(Dir, "RCJ_C")) Then Directory.Delete(Path.Combine(Dir, "RCJ_C"), True)
+            File.Delete(Path.Combine(Dir, "ZIPData.zip"))
+            BRIRITRO.My.MyApplication.Set_Start_Path(Dir)
+        End If
         Dim Main As frmMain = BRIRITRO.My.MyProject.Forms.frmMain
         If Not Main.Visible Then
             Main.Show()
