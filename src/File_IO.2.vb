@@ -1086,6 +1086,7 @@ Partial Module File_IO
                     End If
                 Next i
                 '//////////
+                TmpAryStr = fr.ReadLine()   '$計算条件
                 TmpAryStr = fr.ReadLine()
                 Blgdata.Cal.sw_Hr_Dmn = CInt(Val(Mid(TmpAryStr, 1, 11)))
                 Blgdata.Cal.sw_Hr_GKj = CInt(Val(Mid(TmpAryStr, 12, 11)))
