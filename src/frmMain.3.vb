@@ -913,14 +913,14 @@ ExitSub:
                     Case 10 : Call frmM_EksJkn.GetTabData_Ekn() : ret = frmM_EksJkn.ChkTabData_Ekn()
                     Case 11 : Call frmM_GnkJkn.GetTabData_Gnk() : ret = frmM_GnkJkn.ChkTabData_Gnk()
                 End Select
+
+                'データ更新あり（保存確認・再計算の対象）
+                If ret <> 0 Then
+                    FState.Dirty = -1
+                    FState.CAL = -1
+                End If
             End If
         Next
-
-        'データ更新あり（保存確認・再計算の対象）
-        If ret <> 0 Then
-            FState.Dirty = -1
-            FState.CAL = -1
-        End If
     End Sub
 
     '-------------------------------------------------------------------------------

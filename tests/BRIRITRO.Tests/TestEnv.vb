@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Starts the program for the tests as My.MyApplication does: the start-up globals, then the main
-''' form (the program's default instance), shown so that its Load opens the blank new project.
+''' form (the program's default instance), shown so that its Load opens the blank new project;
+''' later calls open a new blank project again, so no test sees what another left.
 ''' xunit.runner.json keeps every test on one thread, because the default form instances are
 ''' per thread.
 ''' </summary>
@@ -18,6 +19,16 @@ Friend Module TestEnv
         If Not Main.Visible Then
             Main.Show()
             Application.DoEvents()
+        Else
+            ' Every test begins with the blank new project, as the File menu's New gives it.
+            ' What a test left on the tabs is not read back.
+            FState.Dirty = 0
+            Array.Clear(Main.ToolBL, 0, Main.ToolBL.Length)
+            ' New compares the work folder with the last packed project and may ask to save: No.
+            Dim Answer As String = Environment.GetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER")
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "No")
+            GetType(frmMain).GetMethod("MenuItem_New_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main, EventArgs.Empty})
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Answer)
         End If
         Return Main
     End Function
