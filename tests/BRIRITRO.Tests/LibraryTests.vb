@@ -66,6 +66,7 @@ Public Class LibraryTests
     <Fact>
     Public Sub GroundSurface_TiltedPile_MeetsSlope()
         Dim f As frmMain = TestEnv.Start()
+        TestEnv.Set_Piles(f, 1, 1)
         Dim Old_Dsp As Boolean = f.MenuItem_Dsp_Moshiki.Checked
         Dim Old_Kihon = Blgdata.Kihon
         Dim Old_Kobai() As Double = CType(Blgdata.Kihon.KobaiPos.Clone(), Double())

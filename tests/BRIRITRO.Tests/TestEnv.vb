@@ -32,4 +32,11 @@ Friend Module TestEnv
         End If
         Return Main
     End Function
+
+    ''' <summary>A 20 m x 10 m deck with n0 x n1 piles, typed on tab 0 as the user does.</summary>
+    Sub Set_Piles(ByVal Main As frmMain, ByVal n0 As Integer, ByVal n1 As Integer)
+        Main.Txt_gm00(1).Text = "20" : Main.Txt_gm00(2).Text = "10"
+        Main.Txt_Pil(0).Text = n0.ToString : Main.Set_KuiCount_Data(0)
+        Main.Txt_Pil(1).Text = n1.ToString : Main.Set_KuiCount_Data(1)
+    End Sub
 End Module

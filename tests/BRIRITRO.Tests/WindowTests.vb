@@ -9,8 +9,7 @@ Public Class WindowTests
     Public Sub FailingDataCheckIsListedAndJumpSelectsItsTab()
         Dim Main As frmMain = TestEnv.Start()
         ' Basic data present, so the other tabs can be opened.
-        Main.Txt_gm00(1).Text = "20" : Main.Txt_gm00(2).Text = "10"
-        Main.Txt_Pil(0).Text = "2" : Main.Txt_Pil(1).Text = "2"
+        TestEnv.Set_Piles(Main, 2, 2)
         Blgdata.Kihon.KPtn(0) = 1
         Blgdata.Kihon.B_Length = 20 : Blgdata.Kihon.B_Width = 10
         Blgdata.Kihon.Jobu_Up = 3 : Blgdata.Kihon.Jobu_Dw = 1
