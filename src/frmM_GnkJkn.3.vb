@@ -94,17 +94,7 @@ Partial Public Class frmM_GnkJkn
     ''' チェックなし、それ以外はチェックありです。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Eg_Fb_Data(ByVal Grid As AEC_GRID)
-        With Grid
-            Dim j As Integer
-
-            For j = 0 To .Columns.Count - 1
-                If Blgdata.Gnk.Cal_Eg(0, j) = 0 Then
-                    .Item(j, 0).Value = False
-                Else
-                    .Item(j, 0).Value = True
-                End If
-            Next j
-        End With
+        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Eg, 0)
     End Sub
     Private Sub Set_Grid_Gnk_Eg_Hr(ByVal Grid As AEC_GRID)
         With Grid
@@ -197,20 +187,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_EG_Hr_Data の逆: 梁の行は Cal_Eg の 1 行下 (i + 1) から読みます。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Eg_Hr_Data(ByVal Grid As AEC_GRID)
-        With Grid
-            Dim i As Integer
-            Dim j As Integer
-
-            For i = 0 To .Rows.Count - 1
-                For j = 0 To .Columns.Count - 1
-                    If Blgdata.Gnk.Cal_Eg(i + 1, j) = 0 Then
-                        .Item(j, i).Value = False
-                    Else
-                        .Item(j, i).Value = True
-                    End If
-                Next j
-            Next i
-        End With
+        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Eg, 1)
     End Sub
     Private Sub Set_Grid_Gnk_Sg(ByVal Grid As AEC_GRID)
         With Grid
@@ -305,20 +282,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_Sg_Data の逆: Cal_Sg の同じ行・列をチェックに写します。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Sg_Data(ByVal Grid As AEC_GRID)
-        With Grid
-            Dim i As Integer
-            Dim j As Integer
-
-            For i = 0 To .Rows.Count - 1
-                For j = 0 To .Columns.Count - 1
-                    If Blgdata.Gnk.Cal_Sg(i, j) = 0 Then
-                        .Item(j, i).Value = False
-                    Else
-                        .Item(j, i).Value = True
-                    End If
-                Next j
-            Next i
-        End With
+        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Sg, 0)
     End Sub
     Private Sub Set_Grid_Gnk_Tg(ByVal Grid As AEC_GRID)
         With Grid
@@ -409,20 +373,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_Tg_Data の逆です。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Tg_Data(ByVal Grid As AEC_GRID)
-        With Grid
-            Dim i As Integer
-            Dim j As Integer
-
-            For i = 0 To .Rows.Count - 1
-                For j = 0 To .Columns.Count - 1
-                    If Blgdata.Gnk.Cal_Tg(i, j) = 0 Then
-                        .Item(j, i).Value = False
-                    Else
-                        .Item(j, i).Value = True
-                    End If
-                Next j
-            Next i
-        End With
+        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Tg, 0)
     End Sub
 
     Private Sub Set_Grid_Gnk_Hg(ByVal Grid As AEC_GRID)
@@ -514,20 +465,22 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_HG_Data の逆です。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Hg_Data(ByVal Grid As AEC_GRID)
-        With Grid
-            Dim i As Integer
-            Dim j As Integer
+        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Hg, 0)
+    End Sub
 
-            For i = 0 To .Rows.Count - 1
-                For j = 0 To .Columns.Count - 1
-                    If Blgdata.Gnk.Cal_Hg(i, j) = 0 Then
-                        .Item(j, i).Value = False
-                    Else
-                        .Item(j, i).Value = True
-                    End If
-                Next j
-            Next i
-        End With
+    ''' <summary>
+    ''' Set_Grid_Gnk_*_Data の共通処理: Cal の (Row0 + 行, 列) が 0 ならチェックなし、それ以外はチェックありを
+    ''' グリッドの各セルに写します。
+    ''' </summary>
+    Private Sub Set_Grid_Gnk_Check(ByVal Grid As AEC_GRID, ByVal Cal(,) As Integer, ByVal Row0 As Integer)
+        Dim i As Integer
+        Dim j As Integer
+
+        For i = 0 To Grid.Rows.Count - 1
+            For j = 0 To Grid.Columns.Count - 1
+                Grid.Item(j, i).Value = (Cal(Row0 + i, j) <> 0)
+            Next j
+        Next i
     End Sub
 
 
