@@ -36,16 +36,16 @@ Module Msg_Lst
         ' here.
         ReDim HlpNm(12, 4)
         If (PST_FLG = 0) Then
-            HlpPathM = "file:\\\" & Rcj_Path & "\操作説明.pdf"
+            HlpPathM = New Uri(Path.Combine(Rcj_Path, "操作説明.pdf")).AbsoluteUri
         Else
-            HlpPathM = "file:\\\" & Rcj_Path & "\操作説明.pdf"
+            HlpPathM = New Uri(Path.Combine(Rcj_Path, "操作説明.pdf")).AbsoluteUri
         End If
-        HlpPathN = "file:\\\" & Rcj_Path & "\商品概説.pdf"
-        HlpPathE = "file:\\\" & Rcj_Path & "\エラーメッセージ_説明.pdf"
-        ' Spaces are escaped after each base URL is built but before any "#page=" fragment is
-        ' added, so every HlpNm entry below inherits the escaped form. For example, a Rcj_Path of
-        ' "C:\Program Files\X" gives "file:\\\C:\Program%20Files\X\操作説明.pdf". If these three lines
-        ' moved below the HlpNm assignments, the links would keep their raw spaces.
+        HlpPathN = New Uri(Path.Combine(Rcj_Path, "商品概説.pdf")).AbsoluteUri
+        HlpPathE = New Uri(Path.Combine(Rcj_Path, "エラーメッセージ_説明.pdf")).AbsoluteUri
+        ' Each base is the file URL of the combined path, and every HlpNm entry below adds its
+        ' "#page=" fragment to it. Uri already writes spaces (and the Japanese names) in %-form, so
+        ' a Rcj_Path of "C:\Program Files\X" gives "file:///C:/Program%20Files/X/%E6%93%8D...pdf"
+        ' and the three Replace lines find no raw space left.
         HlpPathM = HlpPathM.Replace(" ", "%20")
         HlpPathN = HlpPathN.Replace(" ", "%20")
         HlpPathE = HlpPathE.Replace(" ", "%20")
