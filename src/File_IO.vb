@@ -45,11 +45,11 @@ Partial Module File_IO
         End If
 
         Dim k As Integer
-        ' Scans from the end for the last backslash. With none, k ends at 0, so FPath becomes ""
-        ' and FName the whole string. "C:\DATA\a.rcz" gives FPath "C:\DATA\" (trailing backslash
-        ' kept) and FName "a.rcz".
+        ' Scans from the end for the last "\" or "/". With none, k ends at 0, so FPath becomes ""
+        ' and FName the whole string. "C:\DATA\a.rcz" gives FPath "C:\DATA\" (trailing separator
+        ' kept) and FName "a.rcz"; "/data/a.rcz" gives "/data/" and "a.rcz".
         For k = Len(Moji) To 1 Step -1
-            If (Mid(Moji, k, 1) = "\") Then
+            If (Mid(Moji, k, 1) = "\" Or Mid(Moji, k, 1) = "/") Then
                 Exit For
             End If
         Next k
