@@ -454,18 +454,18 @@ Write1: ' ********** 入力ファイル  出力 **********
     End Sub
 
     Public Sub GetRecentFile()
-        Dim i As Integer, Setting As Object
+        Dim i As Integer
         ' All four items are hidden first, so a shorter stored list leaves no old entries showing.
         For i = 0 To 3
             RecentFile(i + 1).Text = ""
             RecentFile(i + 1).Visible = False
         Next
         If GetSetting(ThisApp, ThisKey, "RecentFile1") <> Nothing Then
-            Setting = GetAllSettings(ThisApp, ThisKey)
-            For i = 0 To UBound(Setting, 1) '0 to 3
-                ' GetAllSettings returns rows of key and value. Column 1 is the stored path.
-                RecentFile(i + 1).Text = Setting(i, 1)
-                RecentFile(i + 1).Visible = True
+            For i = 0 To 3
+                ' Item n shows the value RecentFile<n>, read by its name: the order GetAllSettings
+                ' returns is not the stored order, and the click handler takes n as the slot.
+                RecentFile(i + 1).Text = GetSetting(ThisApp, ThisKey, "RecentFile" & i + 1)
+                RecentFile(i + 1).Visible = (RecentFile(i + 1).Text <> "")
             Next i
         End If
     End Sub
@@ -518,18 +518,17 @@ Write1: ' ********** 入力ファイル  出力 **********
     End Sub
 
     Public Sub GetRecentFile_Imp()
-        Dim i As Integer, Setting As Object
-        ' Unlike GetRecentFile, the items are reset only when a first entry exists. Otherwise they
-        ' stay as they are.
+        Dim i As Integer
+        ' As in GetRecentFile: all four items are reset first (so the last entry, once removed,
+        ' leaves the menu), then item n shows the value RecentImpFile<n>.
+        For i = 0 To 3
+            RecentImpFile(i + 1).Text = ""
+            RecentImpFile(i + 1).Visible = False
+        Next
         If GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile1") <> Nothing Then
-            Setting = GetAllSettings(ThisApp, ThisKey_Imp)
             For i = 0 To 3
-                RecentImpFile(i + 1).Text = ""
-                RecentImpFile(i + 1).Visible = False
-            Next
-            For i = 0 To UBound(Setting, 1) '0 to 3
-                RecentImpFile(i + 1).Text = Setting(i, 1)
-                RecentImpFile(i + 1).Visible = True
+                RecentImpFile(i + 1).Text = GetSetting(ThisApp, ThisKey_Imp, "RecentImpFile" & i + 1)
+                RecentImpFile(i + 1).Visible = (RecentImpFile(i + 1).Text <> "")
             Next i
         End If
     End Sub
