@@ -171,7 +171,7 @@ Partial Public Class frmMain
         d.Dispose()
 
         '２００７で開く
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("VIEWAEC2007.EXE", "/NotEdit /PDTOPEN")
+        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start("VIEWAEC2007.exe", "/NotEdit /PDTOPEN")
         ' This handler does not return until the viewer has exited.
         Do While Not p.HasExited
             Thread.Sleep(10)
