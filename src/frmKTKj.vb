@@ -177,14 +177,13 @@ Public Class frmKTKj
     End Sub
 
     Private Sub Bt_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_OK.Click
-        ' Blgdata is written only here, so Cancel discards every edit. The values must be read
-        ' before Dispose.
+        ' Blgdata is written only here, so Cancel discards every edit.
         Call Get_Data()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Bt_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Txt_gm00_Leave(sender As Object, e As EventArgs) Handles Txt_gm01.Leave, Txt_gm00.Leave

@@ -123,13 +123,13 @@ Public Class frmKuiNum
     Private Sub Bt_OK_Click(sender As Object, e As EventArgs) Handles Bt_OK.Click
         '念のため
         Call Get_Grid_KuiNum_Data(GridofKuiNum)
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     ''' <summary>
     ''' Closes without writing back, so Blgdata keeps its earlier values.
     ''' </summary>
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -611,8 +611,7 @@ Public Class frmKuiSun
                     End If
                 End If
         End Select
-        ' Data is written before disposal because the form is gone after this line.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     'キャンセル処理
@@ -632,7 +631,7 @@ Public Class frmKuiSun
                 Next ix
                 frmM_KuiSun.Set_Grid_KuiHky_Data(frmM_KuiSun.GridofKuiHky)
         End Select
-        Me.Dispose()
+        Me.Close()
     End Sub
     '杭寸法、補強　杭力学的特性(剛性計算)「カタログ値を使用する」Checkイベント　連動⇒ Chk_gm0400_Checked
     Private Sub Chk_gm0400_CheckedChanged(sender As Object, e As EventArgs) Handles Chk_gm0400.CheckedChanged

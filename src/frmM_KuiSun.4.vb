@@ -564,6 +564,7 @@ Partial Public Class frmM_KuiSun
             ' Pil_Ret is the 1-based grid column. Header cells report -1 and are ignored.
             Pil_Ret = e.ColumnIndex + 1
             frmKuiSun.ShowDialog()
+            frmKuiSun.Dispose()     'Load が新しいフォームで走るように
 
         End If
     End Sub
@@ -574,6 +575,7 @@ Partial Public Class frmM_KuiSun
             Pil_Tab = 1
             Pil_Ret = e.ColumnIndex + 1
             frmKuiSun.ShowDialog()
+            frmKuiSun.Dispose()     'Load が新しいフォームで走るように
 
         End If
     End Sub

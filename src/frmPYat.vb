@@ -157,13 +157,12 @@ Public Class frmPYat
             Get_Grid_PYat_Data(GridofPYat(i), i)
         Next
 
-        ' The grids are read before Dispose, because Dispose closes the form and frees its grids.
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
     ' キャンセルボタン
     Private Sub Bt_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

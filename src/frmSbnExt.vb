@@ -150,13 +150,13 @@ Public Class frmSbnExt
 		Call Get_Grid_Sbn_Data(GridofSbn)
 
 		' Only OK writes back. Cancel closes with Blgdata unchanged.
-		Me.Dispose()
+		Me.Close()
 
 	End Sub
 
 	Private Sub Bt_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Cancel.Click
 
-		Me.Dispose()
+		Me.Close()
 
 	End Sub
 End Class
