@@ -212,16 +212,8 @@ Partial Public Class frmMain
         Index = Val(Mid(GridofPile0.Name, 11))
 
         If Index = 0 Then '座標
-            If GridofPile(Index).Err_Flg = True Then
-                ' Runs before the current point moves, so it restores the last rejected row from
-                ' the stored positions, e.g. T_Pos(2)=3.2, T_Pos(1)=2.0 gives "1.200".
-                GridofPile(Index).Rows(T_RealP - 1).Cells(0).Value = Format(T_Pos(T_RealP) - T_Pos(T_RealP - 1), "#0.000")
-            End If
             T_RealP = GridofPile(Index).CurrentCell.RowIndex + 1
         Else '基礎梁方向
-            If GridofPile(Index).Err_Flg = True Then
-                GridofPile(Index).Rows(Y_RealP - 1).Cells(0).Value = Format(Y_Pos(Y_RealP) - Y_Pos(Y_RealP - 1), "#0.000")
-            End If
             Y_RealP = GridofPile(Index).CurrentCell.RowIndex + 1
 
         End If
@@ -304,8 +296,9 @@ Partial Public Class frmMain
                 ' Moji is reused for the message; the lower bound always prints as 0, e.g. "0～3".
                 Moji = CStr(T_Pos(T_RealP - 1) - T_Pos(T_RealP - 1)) + "～" + CStr(T_Pos(T_RealP + 1) - T_Pos(T_RealP - 1)) + "の範囲で入力して下さい"
                 AS_MSG_BOX.AS_MSG(Moji, MsgBoxStyle.OkOnly, "メッセージ", Nothing)
-                ' Err_Flg makes the following CellEndEdit put back the stored distance.
-                GridofPile(Index).Err_Flg = True
+                ' CellEndEdit has already run (Mono), so the stored distance is put back here,
+                ' e.g. T_Pos(2)=3.2, T_Pos(1)=2.0 gives "1.200".
+                GridofPile(Index).Rows(T_RealP - 1).Cells(0).Value = Format(T_Pos(T_RealP) - T_Pos(T_RealP - 1), "#0.000")
                 GridofPile(Index).Focus()
                 Exit Sub
             End If
@@ -329,7 +322,7 @@ Partial Public Class frmMain
             If Jufuku(0) = 1 Then  '新しい値と重複した時
                 Moji = "同じ位置に配置することはできません"
                 AS_MSG_BOX.AS_MSG(Moji, MsgBoxStyle.OkOnly, "メッセージ", Nothing)
-                GridofPile(Index).Err_Flg = True
+                GridofPile(Index).Rows(T_RealP - 1).Cells(0).Value = Format(T_Pos(T_RealP) - T_Pos(T_RealP - 1), "#0.000")
                 GridofPile(Index).Focus()
                 ' The flag is cleared before leaving, so the next edit starts the check afresh.
                 Jufuku(0) = 0
@@ -351,7 +344,7 @@ Partial Public Class frmMain
                 Y_Pos(Y_RealP + 1) < Y_Pos(Y_RealP - 1) + Val(Moji) And Math.Abs(Y_Pos(Y_RealP + 1) - Y_Pos(Y_RealP - 1) - Val(Moji)) >= 0.001 Then
                 Moji = CStr(Y_Pos(Y_RealP - 1) - Y_Pos(Y_RealP - 1)) + "～" + CStr(Y_Pos(Y_RealP + 1) - Y_Pos(Y_RealP - 1)) + "の範囲で入力して下さい"
                 AS_MSG_BOX.AS_MSG(Moji, MsgBoxStyle.OkOnly, "メッセージ", Nothing)
-                GridofPile(Index).Err_Flg = True
+                GridofPile(Index).Rows(Y_RealP - 1).Cells(0).Value = Format(Y_Pos(Y_RealP) - Y_Pos(Y_RealP - 1), "#0.000")
                 Exit Sub
             End If
 
