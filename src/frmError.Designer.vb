@@ -36,7 +36,7 @@ Partial Class frmError
         '
         Me.Lbl_gm00.AutoSize = True
         Me.Lbl_gm00.ForeColor = System.Drawing.Color.Red
-        Me.Lbl_gm00.Location = New System.Drawing.Point(8, 8)
+        Me.Lbl_gm00.Location = New System.Drawing.Point(8, 4)
         Me.Lbl_gm00.Name = "Lbl_gm00"
         Me.Lbl_gm00.Size = New System.Drawing.Size(53, 12)
         Me.Lbl_gm00.TabIndex = 0
@@ -45,28 +45,28 @@ Partial Class frmError
         'Lbl_gm01
         '
         Me.Lbl_gm01.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Lbl_gm01.Location = New System.Drawing.Point(8, 26)
+        Me.Lbl_gm01.Location = New System.Drawing.Point(8, 20)
         Me.Lbl_gm01.Name = "Lbl_gm01"
-        Me.Lbl_gm01.Size = New System.Drawing.Size(464, 30)
+        Me.Lbl_gm01.Size = New System.Drawing.Size(470, 26)
         Me.Lbl_gm01.TabIndex = 1
         Me.Lbl_gm01.Text = "メッセージ"
         '
         'Txt_gm00
         '
         Me.Txt_gm00.BackColor = System.Drawing.SystemColors.Window
-        Me.Txt_gm00.Location = New System.Drawing.Point(8, 58)
+        Me.Txt_gm00.Location = New System.Drawing.Point(8, 48)
         Me.Txt_gm00.Multiline = True
         Me.Txt_gm00.Name = "Txt_gm00"
         Me.Txt_gm00.ReadOnly = True
         Me.Txt_gm00.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.Txt_gm00.Size = New System.Drawing.Size(464, 64)
+        Me.Txt_gm00.Size = New System.Drawing.Size(470, 48)
         Me.Txt_gm00.TabIndex = 2
         Me.Txt_gm00.TabStop = False
         '
         'Lbl_gm02
         '
         Me.Lbl_gm02.AutoSize = True
-        Me.Lbl_gm02.Location = New System.Drawing.Point(8, 130)
+        Me.Lbl_gm02.Location = New System.Drawing.Point(488, 4)
         Me.Lbl_gm02.Name = "Lbl_gm02"
         Me.Lbl_gm02.Size = New System.Drawing.Size(89, 12)
         Me.Lbl_gm02.TabIndex = 3
@@ -75,35 +75,35 @@ Partial Class frmError
         'Lst_Er
         '
         Me.Lst_Er.FormattingEnabled = True
-        Me.Lst_Er.ItemHeight = 12
-        Me.Lst_Er.Location = New System.Drawing.Point(8, 146)
+        Me.Lst_Er.ItemHeight = 14
+        Me.Lst_Er.Location = New System.Drawing.Point(488, 20)
         Me.Lst_Er.Name = "Lst_Er"
-        Me.Lst_Er.Size = New System.Drawing.Size(464, 64)
+        Me.Lst_Er.Size = New System.Drawing.Size(320, 46)
         Me.Lst_Er.TabIndex = 4
         '
         'Btn_Jump
         '
-        Me.Btn_Jump.Location = New System.Drawing.Point(8, 220)
+        Me.Btn_Jump.Location = New System.Drawing.Point(488, 68)
         Me.Btn_Jump.Name = "Btn_Jump"
-        Me.Btn_Jump.Size = New System.Drawing.Size(120, 26)
+        Me.Btn_Jump.Size = New System.Drawing.Size(104, 26)
         Me.Btn_Jump.TabIndex = 5
         Me.Btn_Jump.Text = "入力箇所へ移動"
         Me.Btn_Jump.UseVisualStyleBackColor = True
         '
         'Btn_Help
         '
-        Me.Btn_Help.Location = New System.Drawing.Point(136, 220)
+        Me.Btn_Help.Location = New System.Drawing.Point(596, 68)
         Me.Btn_Help.Name = "Btn_Help"
-        Me.Btn_Help.Size = New System.Drawing.Size(120, 26)
+        Me.Btn_Help.Size = New System.Drawing.Size(104, 26)
         Me.Btn_Help.TabIndex = 6
         Me.Btn_Help.Text = "エラーの説明"
         Me.Btn_Help.UseVisualStyleBackColor = True
         '
         'Btn_Close
         '
-        Me.Btn_Close.Location = New System.Drawing.Point(372, 220)
+        Me.Btn_Close.Location = New System.Drawing.Point(704, 68)
         Me.Btn_Close.Name = "Btn_Close"
-        Me.Btn_Close.Size = New System.Drawing.Size(100, 26)
+        Me.Btn_Close.Size = New System.Drawing.Size(104, 26)
         Me.Btn_Close.TabIndex = 7
         Me.Btn_Close.Text = "閉じる"
         Me.Btn_Close.UseVisualStyleBackColor = True
@@ -112,7 +112,7 @@ Partial Class frmError
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(480, 254)
+        Me.ClientSize = New System.Drawing.Size(816, 100)
         Me.Controls.Add(Me.Btn_Close)
         Me.Controls.Add(Me.Btn_Help)
         Me.Controls.Add(Me.Btn_Jump)

@@ -39,7 +39,8 @@ Partial Public Class frmMain
         Pnt = New System.Drawing.Point(1, ToolStrip2.Bottom)
         Size = Szt
         ' Centres the 960×720 window on its screen. On a 1920×1080 screen, Left = 960 - 480 = 480
-        ' and Top = 540 - 360 = 180.
+        ' and Top = 540 - 360 = 180. Manual: otherwise Mono shows it at its default place.
+        StartPosition = FormStartPosition.Manual
         Left = Screen.GetBounds(Me).Width / 2 - Szt.Width / 2
         Top = Screen.GetBounds(Me).Height / 2 - Szt.Height / 2
         ReDim Blgdata.Kt_Kui(50)
