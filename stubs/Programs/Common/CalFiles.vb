@@ -84,13 +84,44 @@ Friend Module CalFiles
             End Get
         End Property
 
-        ''' <summary>"$" の後の項目名が Label で始まる最初の行の番号(3 行目から探す)。無ければ -1。</summary>
-        Friend Function Find(ByVal Label As String) As Integer
-            For i As Integer = 2 To Lines.Length - 1
+        ''' <summary>
+        ''' "$" の後の項目名が Label で始まる最初の行の番号(From 行目から探す。既定は 3 行目)。無ければ -1。
+        ''' </summary>
+        Friend Function Find(ByVal Label As String, Optional ByVal From As Integer = 2) As Integer
+            For i As Integer = Math.Max(From, 0) To Lines.Length - 1
                 Dim p As Integer = InStr(Lines(i), "$")
                 If p > 0 AndAlso Mid(Lines(i), p + 1).StartsWith(Label, StringComparison.Ordinal) Then Return i
             Next
             Return -1
+        End Function
+
+        ''' <summary>Row 行目(0 から)の文字列。行が無ければ空。</summary>
+        Friend Function Line(ByVal Row As Integer) As String
+            If Row < 0 OrElse Row >= Lines.Length Then Return ""
+            Return Lines(Row)
+        End Function
+
+        ''' <summary>
+        ''' 杭の位置(m)。Dir 0 = 法線平行方向(延長)、1 = 法線直角方向(幅)。項目「…の杭間隔」の後に杭の
+        ''' 列数 + 1 行(File_IO.3.vb: T_Kui(1)～、最後は上部工の端)があり、先頭に上部工の始まり 0 を加える。
+        ''' </summary>
+        Friend Function Pile_Pos(ByVal Dir As Integer) As List(Of Double)
+            Dim Name As String = If(Dir = 0, "法線平行方向", "法線直角方向")
+            Dim r As Integer = Find(Name & "の杭間隔")
+            Dim P As New List(Of Double) From {0}
+            For i As Integer = 1 To CInt(Item(Name & "の杭の列数")) + 1
+                P.Add(Fld(r + i, 0))
+            Next
+            Return P
+        End Function
+
+        ''' <summary>
+        ''' 床版の荷重(kN/m2): 床版(舗装を含む厚さ Atu、m)の舗装を除いた部分の自重と舗装の自重
+        ''' (項目「床版自重」「舗装厚」「舗装自重」)。
+        ''' </summary>
+        Friend Function Slab_Load(ByVal Atu As Double) As Double
+            Dim Hoso As Double = Item("舗装厚")
+            Return (Atu - Hoso) * Item("床版自重") + Hoso * Item("舗装自重")
         End Function
 
         ''' <summary>Row 行目(0 から)の k 番目の値(幅 Width の欄)。行が無ければ 0。</summary>

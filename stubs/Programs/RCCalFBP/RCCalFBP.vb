@@ -1,7 +1,9 @@
 ' RCCalFBP.exe(床版解析の計算エンジン)の代わり。構造解析はしない。
 ' 計算(frmMain.4.vb MenuItem_CalRun_Click)が最初に起動し、CFB_FLG を確かめてから Cal_Shgn.csv
 ' (Cal_Common_RT.Read_CalShgn)、SW_EDT_HR.csv(Read_EDT_HR)、FBp_Data.csv(FILE_IO_FB.Read_FBpData)を
-' 読む。これらをプロジェクトのデータ RCJ_WIN.CAL の値で、解析結果の無い(床版 0 枚の)形で書く。
+' 読む。これらをプロジェクトのデータ RCJ_WIN.CAL の値で書く。床版は検討する床版(床版の一覧の各床版で
+' 計算方法が「検討しない」でないもの)ごとに 1 つ、断面と鉄筋は RCJ_WIN.CAL のその床版の値、断面力は
+' 床版の自重と舗装の自重を 2 方向に分けた帯板の両端固定(片持ち梁は片持ち)の式で求める。
 Module RCCalFBP
 
     Sub Main()
@@ -9,17 +11,21 @@ Module RCCalFBP
         Write_Lines("Cal_Shgn.csv", Cal_Shgn(D))
         ' 鉄筋照査の考え方の 2 つ目の値が sw_EDT_HR
         Write_Lines("SW_EDT_HR.csv", {Csv(D.Item("鉄筋照査の考え方", 1))})
-        ' 版 / f0,g0,f1,g1 / 床版の照査の指定 3 行 / 床版数 0
+        ' 版 / f0,g0,f1,g1 / 床版の照査の指定 3 行 / 床版数 / 床版ごとの値
         Dim FBp As New List(Of String) From {D.Version.ToString, Csv(0, 0, 0, 0)}
         FBp.AddRange(D.Check_Lines(0))
-        FBp.Add("0")
+        Dim Slabs As List(Of Integer) = Slab_Rows(D)
+        FBp.Add(Slabs.Count.ToString)
+        For Each r As Integer In Slabs
+            FBp.AddRange(Slab(D, r))
+        Next
         Write_Lines("FBp_Data.csv", FBp)
         Write_Flag("CFB_FLG")
     End Sub
 
     ''' <summary>
     ''' 計算に必要な定数 Cal_Shgn.csv の新しい書式(1 行目 "版,1001"、対になる値は 2 組)。行の順と
-    ''' 値の位置は Read_CalShgn のもの。プロジェクトに無い計算値(設計強度 Fcd など)は 0。
+    ''' 値の位置は Read_CalShgn のもの。
     ''' </summary>
     Private Function Cal_Shgn(ByVal D As CalData) As List(Of String)
         Dim L As New List(Of String)
@@ -105,13 +111,109 @@ Module RCCalFBP
         r = D.Find("取扱総貨物量")
         k = D.Find("ガントリークレーンの移動方法制限値")
         L.Add(Csv(D.Fld(r, 0, 20), D.Fld(r + 1, 0, 20), D.Fld(k, 0), D.Fld(k, 1), D.Fld(k, 2)))
-        ' Fcd,Fyd,Fud,Fpcd,Fvcd,Fwcd ×3 と Fwyd,Ne は解析の値なので 0
+        ' Fcd,Fyd,Fud,Fpcd,Fvcd,Fwcd を終局・使用・疲労の 3 組: 設計強度は特性値を材料係数(1 行目が
+        ' 終局、2 行目がその他の限界状態。コンクリート、鉄筋の順。0 は 1 とする)で割り、せん断と押抜き
+        ' せん断の設計強度はコンクリート標準示方書の式 0.20·f'cd^(1/3)、0.20·√f'cd、1.25·√f'cd
+        Dim Fck As Double = D.Item("上部工コンクリートの設計基準強度")
+        Dim Fcd(2), Fyd(2) As Double
+        r = D.Find("材料係数")
         For i = 0 To 2
-            L.Add(Csv(0, 0, 0, 0, 0, 0))
+            Dim Gc As Double = D.Fld(r + Math.Min(i, 1), 0), Gs As Double = D.Fld(r + Math.Min(i, 1), 1)
+            If Gc = 0 Then Gc = 1
+            If Gs = 0 Then Gs = 1
+            Fcd(i) = Fck / Gc : Fyd(i) = D.Item("上部工鉄筋の引張降伏強度") / Gs
+            L.Add(Csv(Fcd(i), Fyd(i), D.Item("上部工鉄筋の引張強度") / Gs, 0.2 * Math.Sqrt(Fcd(i)),
+                      0.2 * Fcd(i) ^ (1 / 3), 1.25 * Math.Sqrt(Fcd(i))))
         Next
-        L.Add(Csv(0, 0))
-        ' SGsa,Sgca,Tuca,Tau0,Tau1
-        L.Add(Csv(D.Item("上部工鉄筋の許容応力度"), 0, 0, 0, 0))
+        ' Fwyd(せん断補強鉄筋も主鉄筋と同じ),Ne(ヤング係数比 Es/Ec)
+        Dim Eck As Double = D.Item("上部工コンクリートのヤング係数")
+        L.Add(Csv(Fyd(0), If(Eck = 0, 0, D.Item("上部工鉄筋のヤング係数") / Eck)))
+        ' SGsa,Sgca,Tuca,Tau0,Tau1: コンクリートの許容応力度は設計基準強度 σck から、曲げ圧縮 σck/3、
+        ' せん断(コンクリートのみ)σck/50、せん断補強鉄筋と共に σck/12 とする
+        L.Add(Csv(D.Item("上部工鉄筋の許容応力度"), Fck / 3, Fck / 50, Fck / 50, Fck / 12))
+        Return L
+    End Function
+
+    ''' <summary>
+    ''' 検討する床版の記録(File_IO.5.vb SaveFileAs_ShoBanData の 20 行)の先頭行。RCJ_WIN.CAL の
+    ''' 「床版数（内部）」から内部 HSp(i).FBn(j)、端部 tHH・tHT(各 2 列)、隅角部 FBgk の記録が並び、
+    ''' 次の「床版数」の一覧(床版の種類ごとに、内部/端部/隅角部の別 sww、代表の記録の番号、表示する
+    ''' 床版の座標)の代表の記録のうち、計算方法 Dsw が 0(検討しない)でないもの(Chk_Data と同じ数え方)。
+    ''' </summary>
+    Private Function Slab_Rows(ByVal D As CalData) As List(Of Integer)
+        Const Rec As Integer = 20
+        Dim Rows As New List(Of Integer)
+        Dim r As Integer = D.Find("床版数（内部）")
+        If r < 0 Then Return Rows
+        Dim n1 As Integer = CInt(D.Fld(r, 1))
+        Dim Top(3), Cnt(3) As Integer
+        Top(0) = r + 1 : Cnt(0) = If(D.Fld(r, 0) > 0 And n1 > 0, CInt(D.Fld(r, 0)) * n1, 0)
+        r = Top(0) + Cnt(0) * Rec
+        ' 端部(法平・法直)は 1 行の数 n の後に 2 列 × n の記録、隅角部は数の後にその数の記録
+        For t As Integer = 1 To 3
+            Dim n As Integer = Math.Max(CInt(D.Fld(r, 0)), 0)
+            Top(t) = r + 1 : Cnt(t) = If(t < 3, 2 * n, n)
+            r = Top(t) + Cnt(t) * Rec
+        Next
+        Dim Np As Integer = CInt(D.Fld(r, 0))
+        r += 1
+        For i As Integer = 0 To Np - 1
+            Dim sww As Integer = CInt(D.Fld(r, 0))
+            Dim a As Integer = CInt(D.Fld(r + 1, 0)), b As Integer = CInt(D.Fld(r + 1, 1))
+            Dim k As Integer = -1
+            Select Case sww
+                Case 0 : k = a * n1 + b
+                Case 1, 2 : k = a * (Cnt(sww) \ 2) + b
+                Case 3 : k = a
+            End Select
+            ' sww の行、種類の行(sww が 0-3 のとき)、表示床版数の行とその数の座標の行
+            r += If(k >= 0, 2, 1)
+            r += 1 + CInt(D.Fld(r, 0))
+            If k < 0 OrElse k >= Cnt(sww) Then Continue For
+            Dim s As Integer = Top(sww) + k * Rec
+            If D.Fld(s + 1, 1) <> 0 Then Rows.Add(s)
+        Next
+        Return Rows
+    End Function
+
+    ''' <summary>
+    ''' FBp_Data.csv の床版 1 枚分(Read_FBpData の順)。s は RCJ_WIN.CAL の記録の先頭行: 1 行目 llx,lly(内法の
+    ''' 支間 m)…、2 行目 Atu(厚さ m),Dsw(計算方法)…、3 行目 …,sw_H13,sw_TKE、5 行目から (上下段,X/Y,正負)
+    ''' の 8 組の Pich,YKkb と Sykn,Fkkn。曲げモーメント(kN·m/m)とせん断力(kN/m)は、荷重を 2 方向に
+    ''' lx^4 : ly^4 の逆比で分けた帯板の両端固定の式(支点 wL²/12、支間 wL²/24、せん断 wL/2)、片持ち梁
+    ''' (Dsw = 4)は wL²/2、wL。荷重は永久作用だけなので変動作用の曲げモーメントは 0。
+    ''' </summary>
+    Private Function Slab(ByVal D As CalData, ByVal s As Integer) As List(Of String)
+        Dim L As New List(Of String)
+        Dim Atu As Double = D.Fld(s + 1, 0)
+        Dim Dsw As Integer = CInt(D.Fld(s + 1, 1))
+        ' Dsw,Ssw,sw,sw_h13,sw_TKK,BAtsu
+        L.Add(Csv(Dsw, 0, 0, D.Fld(s + 2, 2), D.Fld(s + 2, 3), Atu))
+        For i As Integer = 0 To 7
+            L.Add(Csv(D.Fld(s + 4 + i * 2, 0), D.Fld(s + 4 + i * 2, 1), D.Fld(s + 5 + i * 2, 0), D.Fld(s + 5 + i * 2, 1)))
+        Next
+        Dim Sp() As Double = {D.Fld(s, 0), D.Fld(s, 1)}
+        Dim w As Double = D.Slab_Load(Atu)
+        Dim M(1, 1), Q(1) As Double            ' M(方向, 0 = 正曲げ 1 = 負曲げ)、Q(方向)
+        For k As Integer = 0 To 1
+            Dim Lk As Double = Sp(k), Lo As Double = Sp(1 - k)
+            Dim wk As Double = If(Lk ^ 4 + Lo ^ 4 = 0, 0, w * Lo ^ 4 / (Lk ^ 4 + Lo ^ 4))
+            If Dsw = 4 Then
+                M(k, 0) = 0 : M(k, 1) = wk * Lk ^ 2 / 2 : Q(k) = wk * Lk
+            Else
+                M(k, 0) = wk * Lk ^ 2 / 24 : M(k, 1) = wk * Lk ^ 2 / 12 : Q(k) = wk * Lk / 2
+            End If
+        Next
+        ' 正負ごとに Mdeg(段,方向,正負) の行と Sdeg(方向,正負) の行
+        For n As Integer = 0 To 1
+            L.Add(Csv(M(0, n), M(1, n), M(0, n), M(1, n)))
+            L.Add(Csv(Q(0), Q(1)))
+        Next
+        ' Mdsg(段,方向)、Sdsg、Mdhg、Mmmd(永久・変動): 段 0 = 上段は負曲げ、1 = 下段は正曲げ
+        Dim Md As String = Csv(M(0, 1), M(1, 1), M(0, 0), M(1, 0))
+        L.AddRange({Md, Csv(Q(0), Q(1), Q(0), Q(1)), Md, Md, Csv(0, 0, 0, 0)})
+        ' sw_Hg_TK = 0: 疲労の荷重の記録なし
+        L.Add("0")
         Return L
     End Function
 
