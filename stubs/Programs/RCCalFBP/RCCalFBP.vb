@@ -179,9 +179,9 @@ Module RCCalFBP
     ''' <summary>
     ''' FBp_Data.csv の床版 1 枚分(Read_FBpData の順)。s は RCJ_WIN.CAL の記録の先頭行: 1 行目 llx,lly(内法の
     ''' 支間 m)…、2 行目 Atu(厚さ m),Dsw(計算方法)…、3 行目 …,sw_H13,sw_TKE、5 行目から (上下段,X/Y,正負)
-    ''' の 8 組の Pich,YKkb と Sykn,Fkkn。曲げモーメント(kN·m/m)とせん断力(kN/m)は、荷重を 2 方向に
-    ''' lx^4 : ly^4 の逆比で分けた帯板の両端固定の式(支点 wL²/12、支間 wL²/24、せん断 wL/2)、片持ち梁
-    ''' (Dsw = 4)は wL²/2、wL。荷重は永久作用だけなので変動作用の曲げモーメントは 0。
+    ''' の 8 組の Pich,YKkb と Sykn,Fkkn。曲げモーメント(kN·m/m)とせん断力(kN/m)は、荷重(永久作用は床版と
+    ''' 舗装の自重、変動作用は上載荷重－床版の 1 つ目)を 2 方向に lx^4 : ly^4 の逆比で分けた帯板の両端固定の
+    ''' 式(支点 wL²/12、支間 wL²/24、せん断 wL/2)、片持ち梁(Dsw = 4)は wL²/2、wL。
     ''' </summary>
     Private Function Slab(ByVal D As CalData, ByVal s As Integer) As List(Of String)
         Dim L As New List(Of String)
@@ -193,25 +193,26 @@ Module RCCalFBP
             L.Add(Csv(D.Fld(s + 4 + i * 2, 0), D.Fld(s + 4 + i * 2, 1), D.Fld(s + 5 + i * 2, 0), D.Fld(s + 5 + i * 2, 1)))
         Next
         Dim Sp() As Double = {D.Fld(s, 0), D.Fld(s, 1)}
-        Dim w As Double = D.Slab_Load(Atu)
-        Dim M(1, 1), Q(1) As Double            ' M(方向, 0 = 正曲げ 1 = 負曲げ)、Q(方向)
+        Dim w() As Double = {D.Slab_Load(Atu), D.Item("上載荷重－床版")}     ' 永久作用、変動作用
+        Dim C(1, 1), Q(1) As Double            ' 単位荷重の C(方向, 0 = 正曲げ 1 = 負曲げ)、Q(方向)
         For k As Integer = 0 To 1
             Dim Lk As Double = Sp(k), Lo As Double = Sp(1 - k)
-            Dim wk As Double = If(Lk ^ 4 + Lo ^ 4 = 0, 0, w * Lo ^ 4 / (Lk ^ 4 + Lo ^ 4))
+            Dim wk As Double = If(Lk ^ 4 + Lo ^ 4 = 0, 0, Lo ^ 4 / (Lk ^ 4 + Lo ^ 4))
             If Dsw = 4 Then
-                M(k, 0) = 0 : M(k, 1) = wk * Lk ^ 2 / 2 : Q(k) = wk * Lk
+                C(k, 0) = 0 : C(k, 1) = wk * Lk ^ 2 / 2 : Q(k) = wk * Lk
             Else
-                M(k, 0) = wk * Lk ^ 2 / 24 : M(k, 1) = wk * Lk ^ 2 / 12 : Q(k) = wk * Lk / 2
+                C(k, 0) = wk * Lk ^ 2 / 24 : C(k, 1) = wk * Lk ^ 2 / 12 : Q(k) = wk * Lk / 2
             End If
         Next
+        Dim Wt As Double = w(0) + w(1)
         ' 正負ごとに Mdeg(段,方向,正負) の行と Sdeg(方向,正負) の行
         For n As Integer = 0 To 1
-            L.Add(Csv(M(0, n), M(1, n), M(0, n), M(1, n)))
-            L.Add(Csv(Q(0), Q(1)))
+            L.Add(Csv(C(0, n) * Wt, C(1, n) * Wt, C(0, n) * Wt, C(1, n) * Wt))
+            L.Add(Csv(Q(0) * Wt, Q(1) * Wt))
         Next
         ' Mdsg(段,方向)、Sdsg、Mdhg、Mmmd(永久・変動): 段 0 = 上段は負曲げ、1 = 下段は正曲げ
-        Dim Md As String = Csv(M(0, 1), M(1, 1), M(0, 0), M(1, 0))
-        L.AddRange({Md, Csv(Q(0), Q(1), Q(0), Q(1)), Md, Md, Csv(0, 0, 0, 0)})
+        Dim Md As Func(Of Double, String) = Function(x) Csv(C(0, 1) * x, C(1, 1) * x, C(0, 0) * x, C(1, 0) * x)
+        L.AddRange({Md(Wt), Csv(Q(0) * Wt, Q(1) * Wt, Q(0) * Wt, Q(1) * Wt), Md(Wt), Md(w(0)), Md(w(1))})
         ' sw_Hg_TK = 0: 疲労の荷重の記録なし
         L.Add("0")
         Return L

@@ -2,8 +2,8 @@
 ' 計算(frmMain.4.vb MenuItem_CalRun_Click)が荷重ケース n ごとに起動し、CHR_FLGn を確かめてから
 ' HRp_Data{n}.csv(FILE_IO_HR.Read_HRpData)を読む。HRp_Data{n}.csv を RCJ_WIN.CAL のその梁
 ' (n = 0-3: 法線平行方向１・２、法線直角方向１・２)の照査の指定と、梁の部材(支点部・支間部)ごとの
-' 断面・鉄筋の値で書く。断面力は、梁の自重と両側の床版の半分ずつの荷重を杭の位置で支えた梁の
-' 各径間を両端固定(端の張出しは片持ち)とする式で求める。
+' 断面・鉄筋の値で書く。断面力は、梁の自重と両側の床版の半分ずつの荷重(床版と舗装の自重、上載荷重－梁
+' の 1 つ目)を杭の位置で支えた梁の各径間を両端固定(端の張出しは片持ち)とする式で求める。
 Module RCCalHRP
 
     Sub Main()
@@ -29,7 +29,7 @@ Module RCCalHRP
         ' 上部工形状の最初の行の幅 B、高さ H(m)
         Dim k As Integer = D.Find("上部工形状", e)
         Dim B As Double = D.Fld(k + 1, 1), H As Double = D.Fld(k + 1, 2)
-        Dim w As Double = B * H * D.Item("床版自重") + Haba * D.Slab_Load(D.Item("床版厚　内部"))
+        Dim w As Double = B * H * D.Item("床版自重") + Haba * (D.Slab_Load(D.Item("床版厚　内部")) + D.Item("上載荷重－梁"))
 
         ' 版 / 照査の指定 3 行 / sw_TKK,sw_TK_Cal / jbNum0(支点部),jbNum1(支間部),(空き),sw_Stn_st / 部材
         Dim HRp As New List(Of String) From {D.Version.ToString}
