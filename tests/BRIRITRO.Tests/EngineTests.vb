@@ -12,8 +12,8 @@ Public Class EngineTests
         p.Close()
     End Sub
 
-    ' MenuItem_CalRun_Click のライセンス確認より後(荷重ケース 0 だけを計算する)
-    Private Shared Sub Run_Calculation()
+    ' MenuItem_CalRun_Click のライセンス確認より後(データの確認の後、結果の表示の前まで)
+    Friend Shared Sub Run_Calculation()
         Directory.SetCurrentDirectory(RCJ_PATH)
         For Each f As String In Directory.GetFiles(RCJ_PATH, "*.csv")
             File.Delete(f)
@@ -24,16 +24,19 @@ Public Class EngineTests
 
         Run("RCCalFBP.exe")
         Assert.Equal(0, Chk_FLG_FILE("CFB_FLG", 10, 10))
-        Save_Cal_Hr_Flg(0)
-        Run("RCCreateData.exe")
-        Assert.Equal(0, Chk_Data_Kui(0))
-        Assert.Equal(0, Chk_FLG_FILE("CCD_FLG0", 0, 0))
-        Run("RCMatrix.exe")
-        Assert.Equal(0, Chk_FLG_FILE("CMT_FLG0", 1, 0))
-        Run("RCEffect.exe")
-        Assert.Equal(0, Chk_FLG_FILE("CEK_FLG0", 2, 0))
-        Run("RCCalHRP.exe")
-        Assert.Equal(0, Chk_FLG_FILE("CHR_FLG0", 3, 0))
+        For flg As Integer = 0 To 3
+            If Blgdata.Kihon.sw_Hr_Cal(flg) = 0 Then Continue For
+            Save_Cal_Hr_Flg(flg)
+            Run("RCCreateData.exe")
+            Assert.Equal(0, Chk_Data_Kui(flg))
+            Assert.Equal(0, Chk_FLG_FILE("CCD_FLG" & flg, 0, flg))
+            Run("RCMatrix.exe")
+            Assert.Equal(0, Chk_FLG_FILE("CMT_FLG" & flg, 1, flg))
+            Run("RCEffect.exe")
+            Assert.Equal(0, Chk_FLG_FILE("CEK_FLG" & flg, 2, flg))
+            Run("RCCalHRP.exe")
+            Assert.Equal(0, Chk_FLG_FILE("CHR_FLG" & flg, 3, flg))
+        Next
 
         Cal_Common_RT.Read_CalShgn()
         Cal_Common_RT.Read_EDT_HR()
@@ -41,9 +44,12 @@ Public Class EngineTests
         Assert.Equal(0, FILE_IO_FB.Read_FBpData())
         Assert.Equal(0, Cal_FB.Examin_FB())
         FILE_IO_FB.Print_Rslt_FB()
-        Assert.Equal(0, FILE_IO_HR.Read_HRpData(0))
-        Cal_HR.Examin_HR(0)
-        FILE_IO_HR.Print_Rslt_HR(0)
+        For flg As Integer = 0 To 3
+            If Blgdata.Kihon.sw_Hr_Cal(flg) = 0 Then Continue For
+            Assert.Equal(0, FILE_IO_HR.Read_HRpData(flg))
+            Cal_HR.Examin_HR(flg)
+            FILE_IO_HR.Print_Rslt_HR(flg)
+        Next
     End Sub
 
     Private Shared Function Result_Name(ByVal Head As String, ByVal Tail As String) As String

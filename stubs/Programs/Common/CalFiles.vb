@@ -53,11 +53,13 @@ Friend Module CalFiles
     End Function
 
     ''' <summary>
-    ''' 帳票ファイル *.pdt(VIEWAEC2007 が表示し、印刷が始めに消す)を書く。表題の行の後に、元にした
-    ''' 結果ファイルごとにその名前の行と全行を並べる(無いファイルは名前だけ)。
+    ''' 帳票ファイル *.pdt(VIEWAEC2007 が表示し、印刷が始めに消す)を書く。表題の行、部材の一覧 Members の
+    ''' 行の後に、元にした結果ファイルごとにその名前の行と全行を並べる(無いファイルは名前だけ)。Shift-JIS に
+    ''' 無い文字は使わない(Mono はその代わりの "?" をファイルの先頭に置く)。
     ''' </summary>
-    Friend Sub Write_Report(ByVal PdtName As String, ByVal Title As String, ByVal ParamArray Sources() As String)
+    Friend Sub Write_Report(ByVal PdtName As String, ByVal Title As String, ByVal Members As IEnumerable(Of String), ByVal ParamArray Sources() As String)
         Dim Lines As New List(Of String) From {Title}
+        Lines.AddRange(Members)
         For Each Src As String In Sources
             Lines.Add("[" & Src & "]")
             Lines.AddRange(Read_Lines(Src))

@@ -4,7 +4,7 @@
 Module RCChkList
 
     Sub Main()
-        Write_Report("RCChkList.pdt", "チェックリスト", "Cal_Shgn.csv")
+        Write_Report("RCChkList.pdt", "チェックリスト", New String() {}, "Cal_Shgn.csv")
     End Sub
 
 End Module
