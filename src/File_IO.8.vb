@@ -268,14 +268,7 @@ Partial Module File_IO
                 W_Wide = Blgdata.Kihon.W_Width
                 ' TBC and GKC hold the fixed values 2 and 3 set earlier, and all four thicknesses
                 ' hold the single value read at Bn_Atsu.
-                Call Set_Shoban_Data_Nbu(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu, 1)
-                Call Set_Shoban_Data_Tb1_HH12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.TBC(0), Blgdata.JBK.TBC(1))
-                Call Set_Shoban_Data_Tb2_HT12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.TBC(2), Blgdata.JBK.TBC(3))
-                Call Set_Shoban_Data_Gkk_GK1234(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.GKC(0), Blgdata.JBK.GKC(1), Blgdata.JBK.GKC(2), Blgdata.JBK.GKC(3))
-                frmM_JbkFlr.Set_SBD_FB_Data(1)
-                frmM_JbkFlr.Set_SBD_FB_Data(0)
-                frmM_JbkFlr.Cmb_gm0200.Items.Clear()
-                frmM_JbkFlr.Cmb_gm0201.Items.Clear()
+                Call Set_Shoban_Data_Blg()
 
                 RecStr = sr.ReadLine()          '空白(上層)
                 Blgdata.JBK.HosoAtsu = Val(Mid(RecStr, 1, 11))

@@ -290,14 +290,7 @@ Partial Module File_IO
                 BWidth = Blgdata.Kihon.B_Width
                 W_Wide = Blgdata.Kihon.W_Width
 
-                Set_Shoban_Data_Nbu(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu, 1)                                                   '製品データセット
-                Set_Shoban_Data_Tb1_HH12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.TBC(0), Blgdata.JBK.TBC(1))
-                Set_Shoban_Data_Tb2_HT12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.TBC(2), Blgdata.JBK.TBC(3))
-                Set_Shoban_Data_Gkk_GK1234(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.GKC(0), Blgdata.JBK.GKC(1), Blgdata.JBK.GKC(2), Blgdata.JBK.GKC(3))
-                frmM_JbkFlr.Set_SBD_FB_Data(1)        '割栗石データセット→製品データ変更2011.10.27
-                frmM_JbkFlr.Set_SBD_FB_Data(0)        '割栗石データセット→製品データ変更2011.10.27
-                frmM_JbkFlr.Cmb_gm0200.Items.Clear()  'コンボボックスのアイテムを消す（Form表示エラー防止）
-                frmM_JbkFlr.Cmb_gm0201.Items.Clear()  'コンボボックスのアイテムを消す（Form表示エラー防止）
+                Set_Shoban_Data_Blg()
 
                 source = reader.ReadLine
                 Blgdata.JBK.HosoAtsu = Val(Mid(source, 1, 11))

@@ -8,6 +8,22 @@ Option Explicit On
 ''' </summary>
 Module Set_Shoban
     ''' <summary>
+    ''' 床版の一覧（HSp, tHH, tHT, FBgk）と床版の図（FBE, FBD）を、Blgdata の杭配置（Num, T_Pos, Y_Pos）、
+    ''' 梁幅、床版厚と端部・隅角部の支持条件（TBC, GKC）から作る（ファイルの読込み、杭配置の変更）。
+    ''' 内部の床版は四辺固定版になり、入力済みの値（psw）は残る。
+    ''' </summary>
+    Public Sub Set_Shoban_Data_Blg()
+        Set_Shoban_Data_Nbu(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu, 1)                                                   '製品データセット
+        Set_Shoban_Data_Tb1_HH12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.TBC(0), Blgdata.JBK.TBC(1))
+        Set_Shoban_Data_Tb2_HT12(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.TBC(2), Blgdata.JBK.TBC(3))
+        Set_Shoban_Data_Gkk_GK1234(Blgdata.JBK.sw_FSPN, Blgdata.JBK.Bn_Atsu_T(0), Blgdata.JBK.Bn_Atsu_T(1), Blgdata.JBK.Bn_Atsu_T(2), Blgdata.JBK.Bn_Atsu_T(3), Blgdata.JBK.GKC(0), Blgdata.JBK.GKC(1), Blgdata.JBK.GKC(2), Blgdata.JBK.GKC(3))
+        frmM_JbkFlr.Set_SBD_FB_Data(1)        '割栗石データセット→製品データ変更2011.10.27
+        frmM_JbkFlr.Set_SBD_FB_Data(0)        '割栗石データセット→製品データ変更2011.10.27
+        frmM_JbkFlr.Cmb_gm0200.Items.Clear()  'コンボボックスのアイテムを消す（Form表示エラー防止）
+        frmM_JbkFlr.Cmb_gm0201.Items.Clear()  'コンボボックスのアイテムを消す（Form表示エラー防止）
+    End Sub
+
+    ''' <summary>
     ''' Fills HSp(i).FBn(j) for the interior spans. When B is 0 the grid span is kept as it is. Any
     ''' other B takes half of the member width a off at each end. A nonzero ksw resets every slot
     ''' before filling.

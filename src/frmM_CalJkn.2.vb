@@ -738,17 +738,21 @@ Partial Public Class frmM_CalJkn
 		For i = 0 To 4
 			If Blgdata.Cal.sw_Prn_Hr(i) <> Chk_Blg.Cal.sw_Prn_Hr(i) Then fg = -1
 		Next
-		' Pile indices are 1-based over KuiCount(0) x KuiCount(1). Only Seko.s(0) is compared.
-		For i = 1 To Blgdata.Kihon.KuiCount(0)
-			For j = 1 To Blgdata.Kihon.KuiCount(1)
-				Dim ii As Integer
-				For ii = 0 To 0
-					If Include_Pile.Pile(i).KRow(j).Seko.s(ii) <> Include_Pile.CKui(i).KRow(j).Seko.s(ii) Then
-						fg = -1
-					End If
+		' Pile indices are 1-based over KuiCount(0) x KuiCount(1). Only Seko.s(0) is compared, and
+		' only while the counts match the snapshot (CKui has the snapshot's size).
+		If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And
+			Blgdata.Kihon.KuiCount(1) = Chk_Blg.Kihon.KuiCount(1) Then
+			For i = 1 To Blgdata.Kihon.KuiCount(0)
+				For j = 1 To Blgdata.Kihon.KuiCount(1)
+					Dim ii As Integer
+					For ii = 0 To 0
+						If Include_Pile.Pile(i).KRow(j).Seko.s(ii) <> Include_Pile.CKui(i).KRow(j).Seko.s(ii) Then
+							fg = -1
+						End If
+					Next
 				Next
 			Next
-		Next
+		End If
 
 		' Walks every element of the 2-D CaseName array. Chk_Blg.Cal.CaseName must have at least
 		' the same bounds.

@@ -172,6 +172,28 @@ Public Class frmM_JbkHri
             Next
         Next
 
+        ' 梁の支点数 Num（0,1: 法線平行方向の梁 = HoHP の列数、2,3: 法線直角方向の梁 = HoTP の列数）が
+        ' 変わったら、ファイルの読込み（OpenFileAs）と同じく梁・床版・揚圧力（スパンごと）の表を合わせる。
+        ' ReDim Preserve により、残る支点・スパンの入力値はそのまま。
+        If Blgdata.Num(0) <> UBound(HoHP) Or Blgdata.Num(2) <> UBound(HoTP) Then
+            For k = 0 To 3
+                If k < 2 Then Blgdata.Num(k) = UBound(HoHP) Else Blgdata.Num(k) = UBound(HoTP)
+                If Blgdata.Num(k) > 0 Then
+                    Blgdata.JBK.RC(k).Init_Hr(Blgdata.Num(k), Blgdata.Num(k) * 3 - 1)
+                    Call HRNm(k).Set_p_Num(Blgdata.Num(k), Blgdata.JBK.RC(k).sw_Stn_St)
+                End If
+            Next
+            Blgdata.GPw.yHH = Math.Max(Blgdata.Num(0) - 1, 0)
+            Blgdata.GPw.yHT = Math.Max(Blgdata.Num(2) - 1, 0)
+            If Blgdata.Num(0) > 0 And Blgdata.Num(2) > 0 Then Set_Shoban_Data_Blg()
+        End If
+
+        ' 杭本数の設定（frmKuiNum）の表は杭の本数分（OpenFileAs_KuiPos と同じ）
+        Blgdata.Cal.KNHH(0) = Kui_P(0) : Blgdata.Cal.KNHH(1) = Kui_P(0)
+        Blgdata.Cal.KNHT(0) = Kui_P(1) : Blgdata.Cal.KNHT(1) = Kui_P(1)
+        ReDim Preserve Blgdata.Cal.KSHH(1, Kui_P(0))
+        ReDim Preserve Blgdata.Cal.KSHT(1, Kui_P(1))
+
         '杭の検討位置あり
         If Kui_P(0) > 0 And Kui_P(1) > 0 Then sw_KntPos = 1 Else sw_KntPos = 0
     End Sub
