@@ -9,14 +9,18 @@ Public Class ResultsTests
     Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
 
     ''' <summary>
-    ''' A project typed on tab 0 (deck, piles, materials, slab and beam design on), with the beam and
-    ''' slab tables set up from the pile layout as the file readers do, and the slab, beam, pile and
-    ''' load values the calculation's data check asks for.
+    ''' A new project typed on tab 0 (deck, piles, materials, slab and beam design on): the typed piles
+    ''' set up the beam and slab tables (frmM_JbkHri.Set_Knt_Pos); then the slab, beam, pile and load
+    ''' values the calculation's data check asks for.
     ''' </summary>
     Private Shared Sub Set_Project(ByVal Main As frmMain, ByVal Len As Double, ByVal Wid As Double, ByVal n0 As Integer, ByVal n1 As Integer, ByVal Genk As Boolean)
-        TestEnv.Set_Piles(Main, n0, n1)
+        With Blgdata.JBK
+            .Jiju = 24.5 : .HosoAtsu = 0.05 : .HosoJiju = 22.5 : .Bn_Atsu = 0.4
+            For i As Integer = 0 To 3 : .Bn_Atsu_T(i) = 0.4 : Next
+        End With
         Main.Txt_gm00(1).Text = Len.ToString : Main.Txt_gm00(2).Text = Wid.ToString
-        Main.Set_KuiCount_Data(0) : Main.Set_KuiCount_Data(1)
+        Main.Txt_Pil(0).Text = n0.ToString : Main.Set_KuiCount_Data(0)
+        Main.Txt_Pil(1).Text = n1.ToString : Main.Set_KuiCount_Data(1)
         Main.Txt_gm00(3).Text = "3.5" : Main.Txt_gm00(4).Text = "2.0"
         Main.Txt_gm00(14).Text = "24" : Main.Txt_gm00(15).Text = "25" : Main.Txt_gm00(16).Text = "200"
         Main.Txt_gm00(17).Text = "345" : Main.Txt_gm00(18).Text = "490" : Main.Txt_gm00(19).Text = "180"
@@ -24,20 +28,7 @@ Public Class ResultsTests
         If Genk Then Main.Opt_gm0001.Checked = True Else Main.Opt_gm0000.Checked = True
         Main.ChkRCJData()
 
-        Blgdata.Num(0) = n0 : Blgdata.Num(1) = n0 : Blgdata.Num(2) = n1 : Blgdata.Num(3) = n1
-        length = Blgdata.Kihon.B_Length : BWidth = Blgdata.Kihon.B_Width : W_Wide = Blgdata.Kihon.W_Width
         With Blgdata.JBK
-            For i As Integer = 0 To 1
-                ReDim Preserve .Snp(i).a(Blgdata.Num(i * 2))
-            Next
-            .Jiju = 24.5 : .HosoAtsu = 0.05 : .HosoJiju = 22.5 : .Bn_Atsu = 0.4
-            For i As Integer = 0 To 3 : .Bn_Atsu_T(i) = 0.4 : Next
-            Set_Shoban_Data_Nbu(.sw_FSPN, .Bn_Atsu, 1)
-            Set_Shoban_Data_Tb1_HH12(.sw_FSPN, .Bn_Atsu_T(2), .Bn_Atsu_T(3), .TBC(0), .TBC(1))
-            Set_Shoban_Data_Tb2_HT12(.sw_FSPN, .Bn_Atsu_T(0), .Bn_Atsu_T(1), .TBC(2), .TBC(3))
-            Set_Shoban_Data_Gkk_GK1234(.sw_FSPN, .Bn_Atsu_T(0), .Bn_Atsu_T(1), .Bn_Atsu_T(2), .Bn_Atsu_T(3), .GKC(0), .GKC(1), .GKC(2), .GKC(3))
-            BRIRITRO.My.MyProject.Forms.frmM_JbkFlr.Set_SBD_FB_Data(1)
-            BRIRITRO.My.MyProject.Forms.frmM_JbkFlr.Set_SBD_FB_Data(0)
             ' 床版の配筋: ピッチ 150、有効かぶり 70(すべての床版、上下段・X/Y・正負)
             For i As Integer = 0 To .np_FBn(0) - 1
                 For j As Integer = 0 To .np_FBn(1) - 1
@@ -48,9 +39,8 @@ Public Class ResultsTests
                 Next
             Next
             ' 梁: 幅 0.8 m、高さ 1.2 m、上下 5 本の 1 段
+            Assert.Equal({n0, n0, n1, n1}, Blgdata.Num)
             For i As Integer = 0 To 3
-                .RC(i).Init_Hr(Blgdata.Num(i), Blgdata.Num(i) * 3 - 1)
-                HRNm(i).Set_p_Num(Blgdata.Num(i), .RC(i).sw_Stn_St)
                 Blgdata.Kihon.sw_Hr_Cal(i) = 1
                 .RC(i).np = 1 : .RC(i).L(0) = If(i < 2, Len, Wid) : .RC(i).B(0) = 0.8 : .RC(i).H(0) = 1.2
                 For Each Hr As HariData In .RC(i).Hr
