@@ -217,6 +217,8 @@ Partial Public Class frmRslt
         Next ii
         Pnl_gm000.Left = 1
         Pnl_gm000.Top = Tab_C000.Bottom
+        ' 部品が画面の文字に合わせて拡大されている(Mono など)ときも、OK・キャンセルのある下のパネルまで見せる
+        Me.ClientSize = New Size(Math.Max(ClientSize.Width, Tab_C000.Right + 3), Math.Max(ClientSize.Height, Pnl_gm000.Bottom))
         Pnl_gm001.Enabled = False
 
         Call Set_Cmb_HR_EDT()

@@ -167,6 +167,8 @@ Public Class ResultsTests
                     Assert.Equal("支間部1", Hr.Rows(Pj.n0).HeaderCell.Value)
                     Assert.Equal(FILE_IO_FB.BnNum, CType(Part(RT, "GridofRTList" & g & "00"), DataGridView).RowCount)
                     Shown.Add(FILE_IO_HR.Hek(0).jb(0).Mdeg(0) & "/" & FILE_IO_FB.Bn(0).Mdeg(0, 0, 1))
+                    ' OK・キャンセルのパネルは窓の中(部品が文字に合わせて拡大されていても)
+                    Assert.True(F.ClientRectangle.Contains(CType(Part(F, "Pnl_gm000"), Control).Bounds))
                 End Sub))
         Next
         Assert.NotEqual(Shown(0), Shown(1))
