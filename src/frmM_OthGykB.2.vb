@@ -112,6 +112,7 @@ Partial Public Class frmM_OthGykB
         ' image is set.
         Pic_gm.Image = New Bitmap(Pic_gm.ClientRectangle.Width, Pic_gm.ClientRectangle.Height)
         Pic_bm = Graphics.FromImage(Pic_gm.Image)
+        DDK = New Draw_DKJ                  ' 基礎伏図クラス
 
         '============================
         '   格子の設定
