@@ -287,6 +287,7 @@ Partial Public Class frmMain
     '   上部工配置データのタブを表示
     '-------------------------------------------------------------------------------
     Private Sub SetTabData_Msk()
+        MenuItem_Dsp_Moshiki.Checked = True     '模式図（表示メニューと同じ）
     End Sub
 
     '-------------------------------------------------------------------------------
@@ -885,6 +886,10 @@ ExitSub:
             End Select
 
             ToolBL(Index) = True
+
+            ' タブの SelectedIndexChanged と同じく選択位置を取り直し、開いている杭位置表・模式図を描き直す
+            Call Tab_C_SelectedIndexChanged(Tab_gm(Index), EventArgs.Empty)
+            If MenuItem_Dsp_Moshiki.Checked = True Then Call MenuItem_Dsp_Moshiki_CheckedChanged(MenuItem_Dsp_Moshiki, EventArgs.Empty)
         ElseIf Not ToolBt(Index).Checked And ToolBL(Index) Then
             ToolBt(Index).Checked = True
         End If
