@@ -1139,7 +1139,7 @@ Public Class frmM_OthGyk
         TKN = TKN + 1
 
         ' TK is 1-based and element 0 is unused, so the upper bound equals the new entry number.
-        ' TKNum itself is not raised here.
+        ' TKNum is raised by frmTKList's OK.
         ReDim Preserve Blgdata.TK(TKN)
 
 
@@ -1155,6 +1155,7 @@ Public Class frmM_OthGyk
         Next
 
         frmTKList.ShowDialog()
+        frmTKList.Dispose()                 ' 次に開く時は新しいフォーム（Load で TKD を取り直す）
 
 
     End Sub
@@ -1171,6 +1172,7 @@ Public Class frmM_OthGyk
         Copy_to_TK(TKD, Blgdata.TK(TKN))
 
         frmTKList.ShowDialog()
+        frmTKList.Dispose()
 
     End Sub
 
@@ -1278,6 +1280,7 @@ Public Class frmM_OthGyk
 
                 If TK_FLG = 1 Then
                     frmTKList.ShowDialog()
+                    frmTKList.Dispose()
                 End If
             End If
         End If

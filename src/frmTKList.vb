@@ -512,12 +512,15 @@ Public Class frmTKList
             Exit Sub
         End If
 
+        ' 追加した荷重（TKN = TKNum + 1）はここで一覧に加える
+        If Include.TKN > Include.Blgdata.TKNum Then Include.Blgdata.TKNum = Include.TKN
+
         ' Refresh the list on frmM_OthGyk so it shows the edited record before this dialog is
-        ' disposed.
+        ' closed.
         Call frmM_OthGyk.Set_Grid_TKList_Data(frmM_OthGyk.GridofTKList)
         Call frmM_OthGyk.Set_Bt_gm0610_Enabled()
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -526,7 +529,7 @@ Public Class frmTKList
         ' Get_TK_Data, Bt_Rvs or a direction change.
         Call FILE_IO_TK.Copy_to_TK(Include.Blgdata.TK(Include.TKN), Include.TKD)
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

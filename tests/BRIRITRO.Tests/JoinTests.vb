@@ -1,0 +1,82 @@
+''' <summary>
+''' 他外力のタブ（frmM_OthGyk と 4 ページの frmM_OthGykB）、移動荷重の登録（frmTKList）、模式図のタブ、
+''' タブ切替後の杭位置表（frmBKDsp）。4 × 3 本の杭の新規データで、各テストは変えたものを元に戻す。
+''' </summary>
+Public Class JoinTests
+    Implements IDisposable
+
+    Private Main As frmMain
+
+    Public Sub New()
+        Main = TestEnv.Start()
+        TestEnv.Set_Piles(Main, 4, 3)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.MenuItem_Dsp_KuiPos.Checked = False
+        Main.MenuItem_Dsp_Moshiki.Checked = False
+        If Not Main.ToolBt(0).Checked Then Main.ToolBt(0).Checked = True
+        TestEnv.Start()
+    End Sub
+
+    <Fact>
+    Public Sub AddedMovingLoad_IsListed_CancelAddsNone()
+        Dim Gyk As frmM_OthGyk = BRIRITRO.My.MyProject.Forms.frmM_OthGyk
+
+        TK_Dialog("T-25", "250", "Bt_OK0")
+        Assert.Equal(1, Blgdata.TKNum)
+        Assert.Equal("T-25", Gyk.GridofTKList.Rows(0).Cells(0).Value)
+        Assert.True(Main.Enabled)
+
+        ' キャンセル: 一覧は変わらない
+        TK_Dialog("T-14", "140", "Bt_Cancel0")
+        Assert.Equal(1, Blgdata.TKNum)
+        Assert.Equal("", Gyk.GridofTKList.Rows(1).Cells(0).Value)
+        Assert.True(Main.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Tab7_ShowsTheSchematic()
+        Main.ToolBt(7).Checked = True
+
+        Assert.True(Main.MenuItem_Dsp_Moshiki.Checked)
+        Assert.Equal(1, frmMSK_Flg)
+        Assert.True(BRIRITRO.My.MyProject.Forms.frmMSK.Visible)
+        ' 全体と法線平行方向の杭列 4 つ
+        Assert.Equal(5, BRIRITRO.My.MyProject.Forms.frmMSK.Cmb_Msk.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub PileLayoutWindow_FollowsAToolButtonTabSwitch()
+        Main.Chk_gm0001.Checked = True
+        Main.MenuItem_Dsp_KuiPos.Checked = True
+        Dim BK As frmBKDsp = BRIRITRO.My.MyProject.Forms.frmBKDsp
+
+        ' 杭のタブの 1 ページ目（杭列ごとの杭寸法）: 杭位置表はその杭列を示す
+        Main.ToolBt(1).Checked = True
+
+        Assert.Equal(1, Sel_TabC_Index)
+        Assert.Equal(BRIRITRO.My.MyProject.Forms.frmM_KuiSun.Tab_C001.SelectedIndex, Sel_TabP_Index)
+        Assert.Equal(1, BK.sw_Dsp)
+        Assert.Equal(KuHNum(Sel_TabP_Index), BK.Sel_HH)
+    End Sub
+
+    ' 移動荷重追加登録で frmTKList を開き、開いた所で名称と定格荷重を入れて Btn のボタンで閉じる
+    Private Sub TK_Dialog(ByVal Name As String, ByVal STTK As String, ByVal Btn As String)
+        Dim Dlg As frmTKList = Nothing
+        Dim Tmr As New Timer With {.Interval = 50}
+        AddHandler Tmr.Tick, Sub(s, e)
+                                 Dlg = Application.OpenForms.OfType(Of frmTKList)().FirstOrDefault()
+                                 If Dlg Is Nothing OrElse Not Dlg.Visible Then Exit Sub
+                                 Tmr.Stop()
+                                 Dlg.Txt_gm000.Text = Name
+                                 Dlg.Txt_gm003.Text = STTK
+                                 CType(Dlg.Controls.Find(Btn, True)(0), Button).PerformClick()
+                             End Sub
+        Tmr.Start()
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(BRIRITRO.My.MyProject.Forms.frmM_OthGyk.Btn_gm0610, {EventArgs.Empty})
+        Tmr.Dispose()
+        Assert.True(Dlg.IsDisposed)
+    End Sub
+
+End Class
