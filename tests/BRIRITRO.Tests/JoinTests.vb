@@ -20,8 +20,25 @@ Public Class JoinTests
     End Sub
 
     <Fact>
-    Public Sub AddedMovingLoad_IsListed_CancelAddsNone()
+    Public Sub Tab6_OpensAndKeepsTypedLoadsWhenLeft()
         Dim Gyk As frmM_OthGyk = BRIRITRO.My.MyProject.Forms.frmM_OthGyk
+
+        Main.ToolBt(6).Checked = True
+        Assert.True(Main.ToolBL(6))
+
+        Gyk.Chk_gm0600.Checked = True
+        Gyk.FrmGyB(0).Txt_gm0604.Text = "12.5"
+        Main.ToolBt(0).Checked = True
+
+        Assert.Equal(1, Blgdata.GPw.sw_zcl)
+        Assert.Equal(12.5, Blgdata.GPw.FKaju(0, 0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub AddedMovingLoad_IsListedAndSaved_CancelAddsNone()
+        Dim Gyk As frmM_OthGyk = BRIRITRO.My.MyProject.Forms.frmM_OthGyk
+        Dim Fn As String = Path.Combine(Path.GetTempPath(), "JoinTests_RC3_Data.txt")
+        Main.ToolBt(6).Checked = True
 
         TK_Dialog("T-25", "250", "Bt_OK0")
         Assert.Equal(1, Blgdata.TKNum)
@@ -33,6 +50,19 @@ Public Class JoinTests
         Assert.Equal(1, Blgdata.TKNum)
         Assert.Equal("", Gyk.GridofTKList.Rows(1).Cells(0).Value)
         Assert.True(Main.Enabled)
+
+        Try
+            SaveFileAs(Fn, 0)
+            Blgdata.TKNum = 0
+            Assert.Equal(1, CInt(OpenFileAs(Fn)))
+            Assert.Equal(1, Blgdata.TKNum)
+            Assert.Equal("T-25", Trim(Blgdata.TK(1).Name))
+            Assert.Equal(250.0, Blgdata.TK(1).STTK)
+            Gyk.SetTabData_Gyk()
+            Assert.Equal("T-25", Gyk.GridofTKList.Rows(0).Cells(0).Value)
+        Finally
+            File.Delete(Fn)
+        End Try
     End Sub
 
     <Fact>
@@ -74,7 +104,7 @@ Public Class JoinTests
                                  CType(Dlg.Controls.Find(Btn, True)(0), Button).PerformClick()
                              End Sub
         Tmr.Start()
-        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(BRIRITRO.My.MyProject.Forms.frmM_OthGyk.Btn_gm0610, {EventArgs.Empty})
+        BRIRITRO.My.MyProject.Forms.frmM_OthGyk.Btn_gm0610.PerformClick()
         Tmr.Dispose()
         Assert.True(Dlg.IsDisposed)
     End Sub
