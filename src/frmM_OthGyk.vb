@@ -1155,7 +1155,7 @@ Public Class frmM_OthGyk
         Next
 
         frmTKList.ShowDialog()
-        frmTKList.Dispose()                 ' 次に開く時は新しいフォーム（Load で TKD を取り直す）
+        frmTKList.Dispose()     'Load が新しいフォームで走るように
 
 
     End Sub
