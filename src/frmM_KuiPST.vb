@@ -9,9 +9,24 @@ Public Class frmM_KuiPST
 
     Private Pic_bm As Graphics
 
+    ' カタログ（Kt_s_jpn.kui）の外径と、外径毎の肉厚（frmKuiSun の Cmb_Data_Kei / Cmb_Data_Ats と同じ並び）
+    Private Cmb_Data_Kei As BindingSource
+    Private Cmb_Data_Ats() As BindingSource
+
     Public Sub Set_Control_PST()
+        Dim i, j As Integer
 
         Set_Grid_PSTList(GridofPSTList)
+        ' カタログは frmM_KuiSun.Set_Control_Kui が先に読んでいる
+        Cmb_Data_Kei = New BindingSource
+        ReDim Cmb_Data_Ats(Blgdata.Kt_Num)
+        For i = 0 To Blgdata.Kt_Num
+            Cmb_Data_Kei.Add(Format(Blgdata.Kt_Kui(i).Kuikei, "#0.0"))
+            Cmb_Data_Ats(i) = New BindingSource
+            For j = 0 To Blgdata.Kt_Kui(i).Ns - 1
+                Cmb_Data_Ats(i).Add(Format(Blgdata.Kt_Kui(i).Atsu(j), "#0.0"))
+            Next
+        Next
         Set_Grid_PSTList_fv(GridofPSTList_fv)
         ' 腐食範囲のグリッドは杭の腐食（耐用）と同じ形（列名 I_FPOS, I_POS, I_FSK, I_BSK）
         frmM_KuiSun.Set_Grid_Fsk(GridofFsk30, 1)
@@ -172,6 +187,10 @@ Public Class frmM_KuiPST
             Next
         Next
 
+        For k = 0 To Grid.RowCount - 1
+            Set_Stt_Ktlog_Cells(Grid, k)
+        Next
+
         Grid.Set_GridofCellEditData()
         Grid.ClearSelection()
 
@@ -210,6 +229,44 @@ Public Class frmM_KuiPST
             Grid.Rows(r).Cells(22 + j).Value = Format(St.E(j), "#0.000")
             Grid.Rows(r).Cells(25 + j).Value = Format(St.W(j), "#0.000")
         Next
+    End Sub
+
+    ''' <summary>
+    ''' カタログ値が 0 でない行の外径・肉厚は、frmKuiSun の杭径・杭厚さのようにカタログにある寸法だけを
+    ''' 選ぶコンボボックスにする（カタログにない外径・肉厚は最初のものになる）。0 の行は入力欄に戻す。
+    ''' 保存（SaveFileAs_KuiPST）はカタログ値の行の寸法をカタログから探す。
+    ''' </summary>
+    Private Sub Set_Stt_Ktlog_Cells(Grid As AEC_GRID, ByVal r As Integer)
+        Dim ix, jx As Integer
+        Dim Kei As Double = Val(Grid.Rows(r).Cells(6).Value)
+        Dim Atu As Double = Val(Grid.Rows(r).Cells(7).Value)
+
+        If Val(Grid.Rows(r).Cells(8).Value) = 0 Then
+            For jx = 6 To 7
+                If TypeOf Grid.Rows(r).Cells(jx) Is DataGridViewComboBoxCell Then
+                    Dim v As Object = Grid.Rows(r).Cells(jx).Value
+                    Grid.Rows(r).Cells(jx) = New DataGridViewTextBoxCell
+                    Grid.Rows(r).Cells(jx).Value = v
+                End If
+            Next
+            Exit Sub
+        End If
+
+        For ix = 0 To Cmb_Data_Kei.Count - 1
+            If Kei = Val(Cmb_Data_Kei(ix)) Then Exit For
+        Next
+        If ix = Cmb_Data_Kei.Count Then ix = 0
+        For jx = 0 To Cmb_Data_Ats(ix).Count - 1
+            If Atu = Val(Cmb_Data_Ats(ix)(jx)) Then Exit For
+        Next
+        If jx = Cmb_Data_Ats(ix).Count Then jx = 0
+
+        If Not TypeOf Grid.Rows(r).Cells(6) Is DataGridViewComboBoxCell Then
+            Grid.Rows(r).Cells(6) = New DataGridViewComboBoxCell With {.DataSource = Cmb_Data_Kei}
+            Grid.Rows(r).Cells(7) = New DataGridViewComboBoxCell
+        End If
+        Grid.Rows(r).Cells(6).Value = Cmb_Data_Kei(ix)
+        Grid.Set_GridofCell_DisabledComboBox(7, r, Cmb_Data_Ats(ix), jx)
     End Sub
 
     ''' <summary>
@@ -564,6 +621,8 @@ Public Class frmM_KuiPST
     ''' </summary>
     Private Sub GridofPSTList_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles GridofPSTList.CellEndEdit
         If PSTNum(0) < 1 Or e.RowIndex < 0 Then Exit Sub
+        ' カタログ値・外径を変えた行は選べる寸法を合わせる
+        If e.ColumnIndex = 6 Or e.ColumnIndex = 8 Then Set_Stt_Ktlog_Cells(GridofPSTList, e.RowIndex)
         Get_Grid_PST_Data(GridofPSTList, PSTNum(0))
         Draw_PST(PSTNum(0), e.RowIndex)
     End Sub

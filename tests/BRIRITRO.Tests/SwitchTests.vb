@@ -1,0 +1,63 @@
+Imports System.Drawing
+
+''' <summary>
+''' The parts RCJ_SW.DAT switches on (部分載荷の設定, 床版の有無 ...), catalogue sizes of the 格点式ST
+''' struts, and two slips: the open project's 土質条件 copy and the beam-check highlight.
+''' Each test starts from a new blank project (TestEnv.Start) and puts back the globals it set.
+''' </summary>
+Public Class SwitchTests
+
+    ' The user types into row r: column, text, column, text ...
+    Private Shared Sub Type_Row(ByVal Grid As DataGridView, ByVal r As Integer, ParamArray Cs() As Object)
+        For i As Integer = 0 To Cs.Length - 1 Step 2
+            Grid.CurrentCell = Grid(Cs(i), r)
+            Grid.BeginEdit(False)
+            Grid.EditingControl.Text = Cs(i + 1)
+            Grid.EndEdit()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CatalogueStrut_TakesOnlyCatalogueSizes_AndReopensWhole()
+        TestEnv.Start()
+        Dim Frm As frmM_KuiPST = BRIRITRO.My.MyProject.Forms.frmM_KuiPST
+        Dim G As AEC_GRID = Frm.GridofPSTList
+        Dim Old_Kui0 As Integer = Blgdata.Kihon.KuiCount(0), Old_Kui1 As Integer = Blgdata.Kihon.KuiCount(1)
+        Dim Old_Hky As Integer = Blgdata.KuiSun.KuiHky, Old_KST As Sanbashi_Strut_Data = KST
+        Try
+            Blgdata.Kihon.KuiCount(0) = 1 : Blgdata.Kihon.KuiCount(1) = 2
+            Blgdata.KuiSun.KuiHky = 1
+            ReDim KST.PST(1)
+            Frm.SetTabData_PST()
+            ' Two struts of 610 x 11, which the catalogue does not hold; the first takes catalogue values.
+            For r As Integer = 0 To 1
+                Type_Row(G, r, 0, "1", 3, "2", 6, "610", 7, "11")
+            Next
+            Type_Row(G, 0, 8, "1")
+            Assert.IsType(Of DataGridViewComboBoxCell)(G.Rows(0).Cells(6))
+            Assert.Equal("318.5", G.Rows(0).Cells(6).Value)
+            Type_Row(G, 0, 6, "406.4")
+            Assert.Equal("6.4", G.Rows(0).Cells(7).Value)
+            Frm.GetTabData_PST()
+
+            Dim F As String = RCJ_CPATH & "PST_Data.txt"
+            FILE_IO_PST.SaveFileAs_KuiPST(F)
+            ReDim KST.PST(1)
+            FILE_IO_PST.OpenFileAs_KuiPST(F)
+
+            Assert.Equal(2, KST.PST(1).Num)
+            Assert.Equal(406.4, KST.PST(1).Stt(1).Kei)
+            Assert.Equal(610.0, KST.PST(1).Stt(2).Kei)
+            ' カタログ値 off: the row takes any size again.
+            Frm.SetTabData_PST()
+            Type_Row(G, 0, 8, "0")
+            Assert.IsType(Of DataGridViewTextBoxCell)(G.Rows(0).Cells(6))
+            Assert.Equal("406.4", G.Rows(0).Cells(6).Value)
+        Finally
+            Blgdata.Kihon.KuiCount(0) = Old_Kui0 : Blgdata.Kihon.KuiCount(1) = Old_Kui1
+            Blgdata.KuiSun.KuiHky = Old_Hky
+            KST = Old_KST
+            Frm.SetTabData_PST()
+        End Try
+    End Sub
+End Class
