@@ -372,17 +372,20 @@ Module FILE_EO_CK
                 ErMsgTitl = "設定エラー"
                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString()
 
-                Select Case i
-                    Case 0
-                        FER.Ecd.HighlightError("梁検討－法平１")
-                    Case 1
-                        FER.Ecd.HighlightError("梁検討－法平２")
-                    Case 2
-                        FER.Ecd.HighlightError("梁検討－法直１")
-                    Case 3
-                        FER.Ecd.HighlightError("梁検討－法直２")
+                ' どれも選択されていないので、４つのチェックボックスすべてを強調表示
+                For i = 0 To 3
+                    Select Case i
+                        Case 0
+                            FER.Ecd.HighlightError("梁検討－法平１")
+                        Case 1
+                            FER.Ecd.HighlightError("梁検討－法平２")
+                        Case 2
+                            FER.Ecd.HighlightError("梁検討－法直１")
+                        Case 3
+                            FER.Ecd.HighlightError("梁検討－法直２")
 
-                End Select
+                    End Select
+                Next
 
                 Set_Er_fg(4, "梁諸元")
                 Return 1

@@ -446,6 +446,7 @@ Module Include
             Bunbo = mKhn.Bunbo
             Jishin_HH = mKhn.Jishin_HH.Clone
             Jishin_HT = mKhn.Jishin_HT.Clone
+            alf = mKhn.alf.Clone
             S_Choi = mKhn.S_Choi
             Fck = mKhn.Fck
             Eck = mKhn.Eck

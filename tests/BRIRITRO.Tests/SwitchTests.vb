@@ -60,4 +60,42 @@ Public Class SwitchTests
             Frm.SetTabData_PST()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OpenedProject_ShowingTab5_LeavesItUnchanged()
+        Dim Main As frmMain = TestEnv.Start()
+        TestEnv.Set_Piles(Main, 2, 2)
+        Main.ToolBt(5).Checked = True
+        Blgdata.Kihon.alf(0) = 1.5 : Blgdata.Kihon.alf(1) = 2.5
+        Dim F As String = RCJ_CPATH & "RC3_Data.txt"
+        SaveFileAs(F, 0)
+        OpenFileAs(F)
+        Main.Set_FileOpen_Form(1)
+
+        Main.ToolBt(5).Checked = True
+        Main.ChkRCJData()
+        Assert.Equal("1.5", BRIRITRO.My.MyProject.Forms.frmM_KuiDos.Txt_gm0501.Text)
+        Assert.Equal(0, FState.Dirty)
+    End Sub
+
+    <Fact>
+    Public Sub NoBeamLineChosen_HighlightsTheFourBeamCheckBoxes()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Hri As frmM_JbkHri = BRIRITRO.My.MyProject.Forms.frmM_JbkHri
+        Try
+            Blgdata.Kihon.KPtn(1) = 1
+            Blgdata.Kihon.B_Length = 20 : Blgdata.Kihon.B_Width = 10
+            Blgdata.Kihon.Jobu_Up = 3 : Blgdata.Kihon.Jobu_Dw = 1
+            Blgdata.Kihon.KuiCount(0) = 2 : Blgdata.Kihon.KuiCount(1) = 2
+
+            Assert.Equal(1, Chk_Data())
+            Assert.Equal("梁の検討箇所が選択されておりません", ErMsgMoji)
+            For Each Chk As CheckBox In {Hri.Chk_gm0300, Hri.Chk_gm0301, Hri.Chk_gm0302, Hri.Chk_gm0303}
+                Assert.Equal(Dictionary_Event_Custom.Err_BackColor, Chk.BackColor)
+            Next
+        Finally
+            FER.Ecd.Register_ClearBackColor()
+            Er_fg_Clear()
+        End Try
+    End Sub
 End Class
