@@ -730,9 +730,9 @@ Module Include
             sw_Cal_As = mCal.sw_Cal_As
             sw_BbnJkj = mCal.sw_BbnJkj.Clone
             Dim i As Integer
-            ' The target's BJKj must already hold four entries from Init. Only the dxi and dxj
-            ' arrays of each entry are replaced.
+            ' The target's BJKj must already hold four entries from Init.
             For i = 0 To 3
+                BJKj(i).ns = mCal.BJKj(i).ns
                 BJKj(i).dxi = mCal.BJKj(i).dxi.Clone
                 BJKj(i).dxj = mCal.BJKj(i).dxj.Clone
             Next

@@ -560,8 +560,9 @@ Partial Public Class frmM_CalJkn
 			Gpb_gm0804.Top = 309
 		Else           '地震時
 			Gpb_gm0827.Visible = True
-			Gpb_gm0803.Height = 218
-			Gpb_gm0804.Top = 309
+			' 拡大表示（AutoScale）でも載荷範囲の設定が隠れないよう、配置から決める（100%で 218, 309）
+			Gpb_gm0803.Height = Gpb_gm0827.Bottom + 8
+			Gpb_gm0804.Top = Gpb_gm0803.Bottom + 6
 
 		End If
 		If Blgdata.Cal.sw_TK_KBR = 0 Then           '考慮しない
@@ -682,7 +683,7 @@ Partial Public Class frmM_CalJkn
 	End Sub
 	''' <summary>
 	''' Returns 0 when every compared field equals the Chk_Blg snapshot, and -1 otherwise.
-	''' sw_KuiNum, sw_BbnJkj and Nm_cpy_Cal are not among the compared fields.
+	''' sw_KuiNum and Nm_cpy_Cal are not among the compared fields.
 	''' </summary>
 	Public Function ChkTabData_Cal() As Integer
 		Dim fg As Integer = 0
@@ -725,6 +726,13 @@ Partial Public Class frmM_CalJkn
 		If Blgdata.Cal.sw_Ne <> Chk_Blg.Cal.sw_Ne Then fg = -1
 		If Blgdata.Cal.sw_TK_KBR <> Chk_Blg.Cal.sw_TK_KBR Then fg = -1                '考慮しない 'あり
 		If Blgdata.Cal.sw_KBR_mx <> Chk_Blg.Cal.sw_KBR_mx Then fg = -1            'トグル
+		'部分載荷の設定
+		For i = 0 To 3
+			If Blgdata.Cal.sw_BbnJkj(i) <> Chk_Blg.Cal.sw_BbnJkj(i) Or Blgdata.Cal.BJKj(i).ns <> Chk_Blg.Cal.BJKj(i).ns Then fg = -1
+			For j = 0 To Blgdata.Cal.BJKj(i).ns - 1
+				If Blgdata.Cal.BJKj(i).dxi(j) <> Chk_Blg.Cal.BJKj(i).dxi(j) Or Blgdata.Cal.BJKj(i).dxj(j) <> Chk_Blg.Cal.BJKj(i).dxj(j) Then fg = -1
+			Next
+		Next
 
 		For i = 0 To 1        ' TK_MAX
 			If Blgdata.Cal.sw_min_TK(i) <> Chk_Blg.Cal.sw_min_TK(i) Then fg = -1
