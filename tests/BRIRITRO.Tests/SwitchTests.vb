@@ -18,6 +18,39 @@ Public Class SwitchTests
     End Sub
 
     <Fact>
+    Public Sub PartialLoading_SetInFrmBJkj_CountsAsAChangeAndIsSaved()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Cal As frmM_CalJkn = BRIRITRO.My.MyProject.Forms.frmM_CalJkn
+        TestEnv.Set_Piles(Main, 4, 3)
+        ' The shipped RCJ_SW.DAT (read at start) shows the group 載荷範囲の設定, clear of the group below.
+        Read_RCJ_SW()
+        Main.ToolBt(8).Checked = True
+        Assert.Equal(1, sw_RCBKHR)
+        Assert.True(Cal.Gpb_gm0803.Bottom < Cal.Gpb_gm0804.Top)
+
+        Cal.Chk_gm0820.Checked = True
+        Assert.True(Cal.Btn_gm0880.Enabled)
+        S_B_Index = 0
+        Dim Dlg As frmBJkj = BRIRITRO.My.MyProject.Forms.frmBJkj
+        Dlg.Show()
+        Type_Row(Dlg.GridofBJKj, 0, 0, "2", 1, "8")
+        Dlg.Bt_OK.PerformClick()
+        Cal.GetTabData_Cal()
+        Assert.Equal(-1, Cal.ChkTabData_Cal())
+
+        Dim F As String = RCJ_CPATH & "RC3_Data.txt"
+        SaveFileAs(F, 0)
+        Assert.Equal(0, Cal.ChkTabData_Cal())
+        Blgdata.Cal.sw_BbnJkj(0) = 0 : Blgdata.Cal.BJKj(0).ns = 0
+        OpenFileAs(F)
+        Cal.SetTabData_Cal()
+        Assert.True(Cal.Chk_gm0820.Checked)
+        Assert.Equal(1, Blgdata.Cal.BJKj(0).ns)
+        Assert.Equal(8.0, Blgdata.Cal.BJKj(0).dxj(0))
+        Assert.Equal(0, Cal.ChkTabData_Cal())
+    End Sub
+
+    <Fact>
     Public Sub CatalogueStrut_TakesOnlyCatalogueSizes_AndReopensWhole()
         TestEnv.Start()
         Dim Frm As frmM_KuiPST = BRIRITRO.My.MyProject.Forms.frmM_KuiPST
