@@ -23,7 +23,6 @@ Public Class SwitchTests
         Dim Cal As frmM_CalJkn = BRIRITRO.My.MyProject.Forms.frmM_CalJkn
         TestEnv.Set_Piles(Main, 4, 3)
         ' The shipped RCJ_SW.DAT (read at start) shows the group 載荷範囲の設定, clear of the group below.
-        Read_RCJ_SW()
         Main.ToolBt(8).Checked = True
         Assert.Equal(1, sw_RCBKHR)
         Assert.True(Cal.Gpb_gm0803.Bottom < Cal.Gpb_gm0804.Top)
@@ -48,6 +47,35 @@ Public Class SwitchTests
         Assert.Equal(1, Blgdata.Cal.BJKj(0).ns)
         Assert.Equal(8.0, Blgdata.Cal.BJKj(0).dxj(0))
         Assert.Equal(0, Cal.ChkTabData_Cal())
+    End Sub
+
+    <Fact>
+    Public Sub SlabPresence_SetInFrmSbnExt_CountsAsAChangeAndIsSaved()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Hri As frmM_JbkHri = BRIRITRO.My.MyProject.Forms.frmM_JbkHri
+        TestEnv.Set_Piles(Main, 4, 3)
+        Main.ToolBt(4).Checked = True
+        Hri.Tab_C004.SelectedIndex = 1
+        ' The shipped switches show the button 床版の有無 on the beam pages.
+        Assert.True(Hri.FrmHrB(0).Btn_gm0318.Visible)
+
+        TKJ_Index = 0
+        Dim Dlg As frmSbnExt = BRIRITRO.My.MyProject.Forms.frmSbnExt
+        Dlg.Show()
+        ' The user unticks the left slab of span 2.
+        Assert.True(Dlg.GridofSbn.GetChecked(1, 0))
+        Dlg.GridofSbn.Rows(1).Cells(0).Value = False
+        Dlg.Bt_OK.PerformClick()
+        Assert.Equal(1, Blgdata.JBK.RC(0).SBswL(1))
+        Main.ChkRCJData()
+        Assert.Equal(-1, FState.Dirty)
+
+        Dim F As String = RCJ_CPATH & "RC3_Data.txt"
+        SaveFileAs(F, 0)
+        Blgdata.JBK.RC(0).SBswL(1) = 0
+        OpenFileAs(F)
+        Assert.Equal(1, Blgdata.JBK.RC(0).SBswL(1))
+        Assert.Equal(0, Blgdata.JBK.RC(0).SBswR(1))
     End Sub
 
     <Fact>
