@@ -79,6 +79,31 @@ Public Class SwitchTests
     End Sub
 
     <Fact>
+    Public Sub PileJointDetail_ShownInFrmKuiSun_IsSavedAndReadBack()
+        Dim Main As frmMain = TestEnv.Start()
+        TestEnv.Set_Piles(Main, 4, 3)
+        Main.ToolBt(1).Checked = True
+        Pil_Tab = 0 : Pil_Ret = 1
+        Dim Dlg As frmKuiSun = BRIRITRO.My.MyProject.Forms.frmKuiSun
+        Dlg.Show()
+        ' KUITGTFLG of the shipped switches shows 継手位置詳細設定 and its joint grid.
+        Assert.True(Dlg.Chk_gm02.Visible)
+        Dlg.Chk_gm02.Checked = True
+        Type_Row(Dlg.GridofTgt, 0, 0, "-5", 1, "800", 3, "12")
+        Dlg.Btn_OK.PerformClick()
+        Dim n As Integer = KuHNum(0)
+        Assert.Equal(1, Pile(n).KRow(1).Kui.Tgt_N)
+
+        Dim F As String = RCJ_CPATH & "RC3_Data.txt"
+        SaveFileAs(F, 0)
+        Pile(n).KRow(1).Kui.Tgtsw = 0 : Pile(n).KRow(1).Kui.Tgt_N = 0
+        OpenFileAs(F)
+        Assert.Equal(1, Pile(n).KRow(1).Kui.Tgtsw)
+        Assert.Equal(1, Pile(n).KRow(1).Kui.Tgt_N)
+        Assert.Equal(800.0, Pile(n).KRow(1).Kui.Tgt_Kuik(0))
+    End Sub
+
+    <Fact>
     Public Sub CatalogueStrut_TakesOnlyCatalogueSizes_AndReopensWhole()
         TestEnv.Start()
         Dim Frm As frmM_KuiPST = BRIRITRO.My.MyProject.Forms.frmM_KuiPST
