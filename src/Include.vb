@@ -718,7 +718,9 @@ Module Include
             sw_Ky_Knn = mCal.sw_Ky_Knn
             sw_Ky_Sgn = mCal.sw_Ky_Sgn
             sw_Ky_HkS = mCal.sw_Ky_HkS
+            sw_KyAHkS = mCal.sw_KyAHkS
             sw_Ky_Sdn = mCal.sw_Ky_Sdn
+            sw_Ky_AsS = mCal.sw_Ky_AsS
             Sw_SetSvl = mCal.Sw_SetSvl
             sw_Ne = mCal.sw_Ne
             Keta = mCal.Keta

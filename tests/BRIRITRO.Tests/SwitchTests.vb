@@ -50,6 +50,23 @@ Public Class SwitchTests
     End Sub
 
     <Fact>
+    Public Sub ShearRebarSpacingChosenOnTab8_IsNotAChangeOnceSaved()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Cal As frmM_CalJkn = BRIRITRO.My.MyProject.Forms.frmM_CalJkn
+        TestEnv.Set_Piles(Main, 4, 3)
+        Main.ToolBt(8).Checked = True
+        ' Options of the group the shipped sw_KyS_HR shows, and the one beside it.
+        Cal.Opt_gm0863.Checked = True
+        Cal.Opt_gm0865.Checked = True
+        Main.ChkRCJData()
+        Assert.Equal(-1, FState.Dirty)
+
+        SaveFileAs(RCJ_CPATH & "RC3_Data.txt", 0)
+        Main.ChkRCJData()
+        Assert.Equal(0, FState.Dirty)
+    End Sub
+
+    <Fact>
     Public Sub SlabPresence_SetInFrmSbnExt_CountsAsAChangeAndIsSaved()
         Dim Main As frmMain = TestEnv.Start()
         Dim Hri As frmM_JbkHri = BRIRITRO.My.MyProject.Forms.frmM_JbkHri
