@@ -17,13 +17,19 @@ Public Class SwitchTests
         Next
     End Sub
 
+    ' A new project with 4 x 3 piles typed on tab 0, showing tab t.
+    Private Shared Function Start_On_Tab(ByVal t As Integer) As frmMain
+        Dim Main As frmMain = TestEnv.Start()
+        TestEnv.Set_Piles(Main, 4, 3)
+        Main.ToolBt(t).Checked = True
+        Return Main
+    End Function
+
     <Fact>
     Public Sub PartialLoading_SetInFrmBJkj_CountsAsAChangeAndIsSaved()
-        Dim Main As frmMain = TestEnv.Start()
+        Start_On_Tab(8)
         Dim Cal As frmM_CalJkn = BRIRITRO.My.MyProject.Forms.frmM_CalJkn
-        TestEnv.Set_Piles(Main, 4, 3)
         ' The shipped RCJ_SW.DAT (read at start) shows the group 載荷範囲の設定, clear of the group below.
-        Main.ToolBt(8).Checked = True
         Assert.Equal(1, sw_RCBKHR)
         Assert.True(Cal.Gpb_gm0803.Bottom < Cal.Gpb_gm0804.Top)
 
@@ -51,10 +57,8 @@ Public Class SwitchTests
 
     <Fact>
     Public Sub ShearRebarSpacingChosenOnTab8_IsNotAChangeOnceSaved()
-        Dim Main As frmMain = TestEnv.Start()
+        Dim Main As frmMain = Start_On_Tab(8)
         Dim Cal As frmM_CalJkn = BRIRITRO.My.MyProject.Forms.frmM_CalJkn
-        TestEnv.Set_Piles(Main, 4, 3)
-        Main.ToolBt(8).Checked = True
         ' Options of the group the shipped sw_KyS_HR shows, and the one beside it.
         Cal.Opt_gm0863.Checked = True
         Cal.Opt_gm0865.Checked = True
@@ -68,10 +72,8 @@ Public Class SwitchTests
 
     <Fact>
     Public Sub SlabPresence_SetInFrmSbnExt_CountsAsAChangeAndIsSaved()
-        Dim Main As frmMain = TestEnv.Start()
+        Dim Main As frmMain = Start_On_Tab(4)
         Dim Hri As frmM_JbkHri = BRIRITRO.My.MyProject.Forms.frmM_JbkHri
-        TestEnv.Set_Piles(Main, 4, 3)
-        Main.ToolBt(4).Checked = True
         Hri.Tab_C004.SelectedIndex = 1
         ' The shipped switches show the button 床版の有無 on the beam pages.
         Assert.True(Hri.FrmHrB(0).Btn_gm0318.Visible)
@@ -97,9 +99,7 @@ Public Class SwitchTests
 
     <Fact>
     Public Sub PileJointDetail_ShownInFrmKuiSun_IsSavedAndReadBack()
-        Dim Main As frmMain = TestEnv.Start()
-        TestEnv.Set_Piles(Main, 4, 3)
-        Main.ToolBt(1).Checked = True
+        Start_On_Tab(1)
         Pil_Tab = 0 : Pil_Ret = 1
         Dim Dlg As frmKuiSun = BRIRITRO.My.MyProject.Forms.frmKuiSun
         Dlg.Show()
