@@ -446,6 +446,7 @@ Module Include
             Bunbo = mKhn.Bunbo
             Jishin_HH = mKhn.Jishin_HH.Clone
             Jishin_HT = mKhn.Jishin_HT.Clone
+            alf = mKhn.alf.Clone
             S_Choi = mKhn.S_Choi
             Fck = mKhn.Fck
             Eck = mKhn.Eck
@@ -717,7 +718,9 @@ Module Include
             sw_Ky_Knn = mCal.sw_Ky_Knn
             sw_Ky_Sgn = mCal.sw_Ky_Sgn
             sw_Ky_HkS = mCal.sw_Ky_HkS
+            sw_KyAHkS = mCal.sw_KyAHkS
             sw_Ky_Sdn = mCal.sw_Ky_Sdn
+            sw_Ky_AsS = mCal.sw_Ky_AsS
             Sw_SetSvl = mCal.Sw_SetSvl
             sw_Ne = mCal.sw_Ne
             Keta = mCal.Keta
@@ -729,9 +732,9 @@ Module Include
             sw_Cal_As = mCal.sw_Cal_As
             sw_BbnJkj = mCal.sw_BbnJkj.Clone
             Dim i As Integer
-            ' The target's BJKj must already hold four entries from Init. Only the dxi and dxj
-            ' arrays of each entry are replaced.
+            ' The target's BJKj must already hold four entries from Init.
             For i = 0 To 3
+                BJKj(i).ns = mCal.BJKj(i).ns
                 BJKj(i).dxi = mCal.BJKj(i).dxi.Clone
                 BJKj(i).dxj = mCal.BJKj(i).dxj.Clone
             Next
