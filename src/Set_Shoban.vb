@@ -182,6 +182,10 @@ Module Set_Shoban
 
         For i = 0 To 1
             ReDim Preserve Blgdata.JBK.tHH(i).FBn(Blgdata.JBK.np_FBt(0) - 1)
+            ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
+            For j = 0 To Blgdata.JBK.np_FBt(0) - 1
+                Blgdata.JBK.tHH(i).FBn(j).Init_FB()
+            Next
         Next
         '--------------------------
         '   頭部   
@@ -329,6 +333,10 @@ Module Set_Shoban
 
         For i = 0 To 1
             ReDim Preserve Blgdata.JBK.tHH(i).FBn(Blgdata.JBK.np_FBt(0) - 1)
+            ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
+            For j = 0 To Blgdata.JBK.np_FBt(0) - 1
+                Blgdata.JBK.tHH(i).FBn(j).Init_FB()
+            Next
         Next
         '--------------------------
         '   頭部   
@@ -471,6 +479,10 @@ Module Set_Shoban
 
         For i = 0 To 1
             ReDim Preserve Blgdata.JBK.tHT(i).FBn(Blgdata.JBK.np_FBt(1) - 1)
+            ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
+            For j = 0 To Blgdata.JBK.np_FBt(1) - 1
+                Blgdata.JBK.tHT(i).FBn(j).Init_FB()
+            Next
         Next
         '尾部   
         pww(0) = 1
@@ -612,6 +624,10 @@ Module Set_Shoban
 
         For i = 0 To 1
             ReDim Preserve Blgdata.JBK.tHT(i).FBn(Blgdata.JBK.np_FBt(1) - 1)
+            ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
+            For j = 0 To Blgdata.JBK.np_FBt(1) - 1
+                Blgdata.JBK.tHT(i).FBn(j).Init_FB()
+            Next
         Next
         '尾部   
         pww(0) = 1

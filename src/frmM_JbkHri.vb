@@ -178,15 +178,16 @@ Public Class frmM_JbkHri
         If Blgdata.Num(0) <> UBound(HoHP) Or Blgdata.Num(2) <> UBound(HoTP) Then
             For k = 0 To 3
                 If k < 2 Then Blgdata.Num(k) = UBound(HoHP) Else Blgdata.Num(k) = UBound(HoTP)
-                If Blgdata.Num(k) > 0 Then
-                    Blgdata.JBK.RC(k).Init_Hr(Blgdata.Num(k), Blgdata.Num(k) * 3 - 1)
-                    Call HRNm(k).Set_p_Num(Blgdata.Num(k), Blgdata.JBK.RC(k).sw_Stn_St)
-                End If
+                If Blgdata.Num(k) > 0 Then Blgdata.JBK.RC(k).Init_Hr(Blgdata.Num(k), Blgdata.Num(k) * 3 - 1)
             Next
             Blgdata.GPw.yHH = Math.Max(Blgdata.Num(0) - 1, 0)
             Blgdata.GPw.yHT = Math.Max(Blgdata.Num(2) - 1, 0)
             If Blgdata.Num(0) > 0 And Blgdata.Num(2) > 0 Then Set_Shoban_Data_Blg()
         End If
+        ' 梁の断面の並び（HRNm）は OpenFileAs だけが作るので、ほかの読込み（取込み）の後もここで作る
+        For k = 0 To 3
+            If Blgdata.Num(k) > 0 Then Call HRNm(k).Set_p_Num(Blgdata.Num(k), Blgdata.JBK.RC(k).sw_Stn_St)
+        Next
 
         ' 杭本数の設定（frmKuiNum）の表は杭の本数分（OpenFileAs_KuiPos と同じ）
         Blgdata.Cal.KNHH(0) = Kui_P(0) : Blgdata.Cal.KNHH(1) = Kui_P(0)

@@ -64,10 +64,7 @@ Public Class NewProjectTests
     Public Sub WithTab8Shown_SaveCloseNewAndOpenWork_AndGiveBackTheValues()
         Dim Main As frmMain = Start_Typed(4, 3)
         Dim Rcz As String = Path.Combine(Path.GetTempPath(), "i12-NewProject.rcz")
-        Dim Old_Recent(4) As String
-        For i As Integer = 1 To 4
-            Old_Recent(i) = GetSetting(ThisApp, ThisKey, "RecentFile" & i)
-        Next
+        Dim Old_Recent() As String = Keep_Recent(ThisKey, "RecentFile")
         Dim Old_State As File_IO.FormState = FState
         Try
             Type_Slab_And_Beam(Main)
@@ -91,14 +88,7 @@ Public Class NewProjectTests
             Assert_Slab_And_Beam(Main)
         Finally
             Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Nothing)
-            For i As Integer = 1 To 4
-                If Old_Recent(i) <> "" Then
-                    SaveSetting(ThisApp, ThisKey, "RecentFile" & i, Old_Recent(i))
-                ElseIf GetSetting(ThisApp, ThisKey, "RecentFile" & i) <> "" Then
-                    DeleteSetting(ThisApp, ThisKey, "RecentFile" & i)
-                End If
-            Next
-            GetRecentFile()
+            Put_Recent(ThisKey, "RecentFile", Old_Recent) : GetRecentFile()
             File.Delete(Rcz) : File.Delete(Path.ChangeExtension(Rcz, ".ifmd"))
             FState = Old_State
         End Try
@@ -141,6 +131,45 @@ Public Class NewProjectTests
         Assert.Equal({3, 2}, Rows)
         Assert.Equal(1.5, Blgdata.Cal.KSHT(0, 2))
         Assert.Equal(1.5, Blgdata.GPw.PYht(0, 1))
+    End Sub
+
+    ' .pr2 and .pir written in their readers' line order (tests/BRIRITRO.Tests/Data): 3 × 2 piles,
+    ' the first and last pile rows on the deck's edges, so the end slabs there have no length.
+    <Theory>
+    <InlineData("Deck.pr2")>
+    <InlineData("Deck.pir")>
+    Public Sub Import_HoldsBeamsAndSlabs(ByVal Name As String)
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Old_Recent() As String = Keep_Recent(ThisKey_Imp, "RecentImpFile")
+        Try
+            File_Open_Import(1, Path.Combine(Path.GetDirectoryName(GetType(NewProjectTests).Assembly.Location), "Data", Name))
+            Main.Set_FileOpen_Form(1)
+
+            Assert.EndsWith("Deck", Main.Text)
+            Assert.Equal({3, 3, 2, 2}, Blgdata.Num)
+            Assert.Equal(1.3, Blgdata.GPw.PYht(0, 1))
+            Main.ToolBt(2).Checked = True
+            Assert.True(BRIRITRO.My.MyProject.Forms.frmM_JbkFlr.Cmb_gm0200.Items.Count > 0)
+            Main.ToolBt(4).Checked = True
+            Assert.Equal(5.0 - 3.5 - 0.1, Blgdata.JBK.RC(0).H(0), 6)
+        Finally
+            Put_Recent(ThisKey_Imp, "RecentImpFile", Old_Recent) : GetRecentFile_Imp()
+        End Try
+    End Sub
+
+    ' The recent-file list in the shared registry, items 1 to 4, kept and put back.
+    Private Shared Function Keep_Recent(ByVal Key As String, ByVal Item As String) As String()
+        Return Enumerable.Range(0, 5).Select(Function(i) GetSetting(ThisApp, Key, Item & i)).ToArray()
+    End Function
+
+    Private Shared Sub Put_Recent(ByVal Key As String, ByVal Item As String, ByVal Old() As String)
+        For i As Integer = 1 To 4
+            If Old(i) <> "" Then
+                SaveSetting(ThisApp, Key, Item & i, Old(i))
+            ElseIf GetSetting(ThisApp, Key, Item & i) <> "" Then
+                DeleteSetting(ThisApp, Key, Item & i)
+            End If
+        Next
     End Sub
 
     ' Tab 2: the first beam width and the first slab's 衝撃係数; tab 4: the first section of
