@@ -278,7 +278,6 @@ Public Class AEC_GRID
     '*******************************************************************************
     Public Property Dsp_Grid_IdxC As Integer        '表示しているデータのIndex(c)
     Public Property Dsp_Grid_IdxR As Integer        '表示しているデータのIndex(r)
-    Public Property Err_Flg As Boolean              '入力エラー（CellEndEdit 処理の後で解除）
 
     'ヘルプメッセージ（列, 行）。行のメッセージがなければその列の行0のものを表示する
     Public Property AEC_HelpMsgTxt(ByVal c As Integer, ByVal r As Integer) As String
@@ -593,7 +592,6 @@ Public Class AEC_GRID
             If n > AEC_RowCount Then AEC_RowCount = n
         End If
         MyBase.OnCellEndEdit(e)
-        Err_Flg = False
     End Sub
 
     Private Function In_Range(ByVal d As Double) As Boolean

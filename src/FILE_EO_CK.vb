@@ -373,19 +373,10 @@ Module FILE_EO_CK
                 ErMsgPath = HlpPathE + "#page=" + ErNumber.ToString()
 
                 ' どれも選択されていないので、４つのチェックボックスすべてを強調表示
-                For i = 0 To 3
-                    Select Case i
-                        Case 0
-                            FER.Ecd.HighlightError("梁検討－法平１")
-                        Case 1
-                            FER.Ecd.HighlightError("梁検討－法平２")
-                        Case 2
-                            FER.Ecd.HighlightError("梁検討－法直１")
-                        Case 3
-                            FER.Ecd.HighlightError("梁検討－法直２")
-
-                    End Select
-                Next
+                FER.Ecd.HighlightError("梁検討－法平１")
+                FER.Ecd.HighlightError("梁検討－法平２")
+                FER.Ecd.HighlightError("梁検討－法直１")
+                FER.Ecd.HighlightError("梁検討－法直２")
 
                 Set_Er_fg(4, "梁諸元")
                 Return 1
