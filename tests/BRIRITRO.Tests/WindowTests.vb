@@ -63,7 +63,9 @@ Public Class WindowTests
         T_Pos(1) = 2 : T_Pos(2) = 10 : T_Pos(3) = 18 : T_Pos(4) = 20
         Y_Pos(1) = 2 : Y_Pos(2) = 8 : Y_Pos(3) = 10
 
-        ' View menu: frmDsp_Show opens the schematic and fills its selector.
+        ' View menu: frmDsp_Show opens the schematic and fills its selector (closed first, as an
+        ' earlier test may have left it open with the blank project's empty selector).
+        Main.MenuItem_Dsp_Moshiki.Checked = False
         Main.MenuItem_Dsp_Moshiki.Checked = True
         Dim Msk As frmMSK = BRIRITRO.My.MyProject.Forms.frmMSK
         Assert.Equal(1, frmMSK_Flg)
