@@ -464,6 +464,15 @@ Public Class AEC_GRID
         End If
     End Sub
 
+    'セル(c, r)のチェックを Cal(Row0 + r, c) にする（0 は OFF、それ以外は ON）
+    Public Sub Set_CheckData(ByVal Cal(,) As Integer, ByVal Row0 As Integer)
+        For r As Integer = 0 To Rows.Count - 1
+            For c As Integer = 0 To Columns.Count - 1
+                Rows(r).Cells(c).Value = (Cal(Row0 + r, c) <> 0)
+            Next
+        Next
+    End Sub
+
     Protected Overrides Sub OnCellClick(ByVal e As DataGridViewCellEventArgs)
         'イメージセルはクリックでON/OFF（フォームの CellClick より先に切り替える）
         If Aec_Img_Click_Flg AndAlso e.RowIndex >= 0 AndAlso Is_ImgCol(e.ColumnIndex) Then

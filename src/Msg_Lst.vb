@@ -43,12 +43,8 @@ Module Msg_Lst
         HlpPathN = New Uri(Path.Combine(Rcj_Path, "商品概説.pdf")).AbsoluteUri
         HlpPathE = New Uri(Path.Combine(Rcj_Path, "エラーメッセージ_説明.pdf")).AbsoluteUri
         ' Each base is the file URL of the combined path, and every HlpNm entry below adds its
-        ' "#page=" fragment to it. Uri already writes spaces (and the Japanese names) in %-form, so
-        ' a Rcj_Path of "C:\Program Files\X" gives "file:///C:/Program%20Files/X/%E6%93%8D...pdf"
-        ' and the three Replace lines find no raw space left.
-        HlpPathM = HlpPathM.Replace(" ", "%20")
-        HlpPathN = HlpPathN.Replace(" ", "%20")
-        HlpPathE = HlpPathE.Replace(" ", "%20")
+        ' "#page=" fragment to it. Uri writes spaces (and the Japanese names) in %-form, so a
+        ' Rcj_Path of "C:\Program Files\X" gives "file:///C:/Program%20Files/X/%E6%93%8D...pdf".
 
         ErPg_St_No = 93
         ErPg_Ed_No = 107

@@ -94,7 +94,7 @@ Partial Public Class frmM_GnkJkn
     ''' チェックなし、それ以外はチェックありです。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Eg_Fb_Data(ByVal Grid As AEC_GRID)
-        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Eg, 0)
+        Call Grid.Set_CheckData(Blgdata.Gnk.Cal_Eg, 0)
     End Sub
     Private Sub Set_Grid_Gnk_Eg_Hr(ByVal Grid As AEC_GRID)
         With Grid
@@ -187,7 +187,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_EG_Hr_Data の逆: 梁の行は Cal_Eg の 1 行下 (i + 1) から読みます。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Eg_Hr_Data(ByVal Grid As AEC_GRID)
-        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Eg, 1)
+        Call Grid.Set_CheckData(Blgdata.Gnk.Cal_Eg, 1)
     End Sub
     Private Sub Set_Grid_Gnk_Sg(ByVal Grid As AEC_GRID)
         With Grid
@@ -282,7 +282,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_Sg_Data の逆: Cal_Sg の同じ行・列をチェックに写します。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Sg_Data(ByVal Grid As AEC_GRID)
-        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Sg, 0)
+        Call Grid.Set_CheckData(Blgdata.Gnk.Cal_Sg, 0)
     End Sub
     Private Sub Set_Grid_Gnk_Tg(ByVal Grid As AEC_GRID)
         With Grid
@@ -373,7 +373,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_Tg_Data の逆です。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Tg_Data(ByVal Grid As AEC_GRID)
-        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Tg, 0)
+        Call Grid.Set_CheckData(Blgdata.Gnk.Cal_Tg, 0)
     End Sub
 
     Private Sub Set_Grid_Gnk_Hg(ByVal Grid As AEC_GRID)
@@ -465,22 +465,7 @@ Partial Public Class frmM_GnkJkn
     ''' Get_Grid_Gnk_HG_Data の逆です。
     ''' </summary>
     Private Sub Set_Grid_Gnk_Hg_Data(ByVal Grid As AEC_GRID)
-        Call Set_Grid_Gnk_Check(Grid, Blgdata.Gnk.Cal_Hg, 0)
-    End Sub
-
-    ''' <summary>
-    ''' Set_Grid_Gnk_*_Data の共通処理: Cal の (Row0 + 行, 列) が 0 ならチェックなし、それ以外はチェックありを
-    ''' グリッドの各セルに写します。
-    ''' </summary>
-    Private Sub Set_Grid_Gnk_Check(ByVal Grid As AEC_GRID, ByVal Cal(,) As Integer, ByVal Row0 As Integer)
-        Dim i As Integer
-        Dim j As Integer
-
-        For i = 0 To Grid.Rows.Count - 1
-            For j = 0 To Grid.Columns.Count - 1
-                Grid.Item(j, i).Value = (Cal(Row0 + i, j) <> 0)
-            Next j
-        Next i
+        Call Grid.Set_CheckData(Blgdata.Gnk.Cal_Hg, 0)
     End Sub
 
 

@@ -189,16 +189,7 @@ Partial Public Class frmM_KMSkju
     ''' Get_Grid_Combi_Fb_Data の逆: p = 0 は CbFB.Kke、それ以外は CbFB.Kss を、行 i・列 j のチェックとして表示する。
     ''' </summary>
     Private Sub Set_Grid_Combi_Fb_Data(Grid As AEC_GRID, p As Integer)
-
-        For i As Integer = 0 To Grid.Rows.Count - 1
-            For j As Integer = 0 To Grid.Columns.Count - 1
-                If p = 0 Then '  ACT
-                    Grid.Item(j, i).Value = (Blgdata.CbFB.Kke(i, j) <> 0)
-                Else         '   積雪
-                    Grid.Item(j, i).Value = (Blgdata.CbFB.Kss(i, j) <> 0)
-                End If
-            Next j
-        Next i
+        Grid.Set_CheckData(If(p = 0, Blgdata.CbFB.Kke, Blgdata.CbFB.Kss), 0)
     End Sub
 #Region "ツーフィールド"
 #End Region

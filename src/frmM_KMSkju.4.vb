@@ -133,18 +133,7 @@ Partial Public Class frmM_KMSkju
     '　　引数        Grid            : コンボボックスグリッド名
     '*******************************************************************************
     Private Sub Set_Grid_Combi_Hr_Data(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer)
-        Dim i, j As Integer
-
-        For i = 0 To Grid.Rows.Count - 1
-            For j = 0 To Grid.Columns.Count - 1
-                If p = 0 Then
-                    Grid(j, i).Value = (Include.Blgdata.CbHr(Index).Kke(i, j) <> 0)
-                Else
-                    Grid(j, i).Value = (Include.Blgdata.CbHr(Index).Kss(i, j) <> 0)
-                End If
-            Next
-        Next
-
+        Grid.Set_CheckData(If(p = 0, Include.Blgdata.CbHr(Index).Kke, Include.Blgdata.CbHr(Index).Kss), 0)
     End Sub
     '*******************************************************************************
     '　　削除▼ボタン：横にある組合せの行（Case）のチェックをすべて外す

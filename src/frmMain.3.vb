@@ -855,7 +855,7 @@ ExitSub:
 
         ' ToolBL は表示中のタブの印。CheckOnClick で Checked は既に変わっている。新しくチェックされた
         ' ボタンならタブを切り替え、表示中のボタンを外されたらチェックを戻す（常にひとつのタブを表示）。
-        If ToolBt(Index).Checked And ToolBt(Index).Checked = Not ToolBL(Index) Then
+        If ToolBt(Index).Checked And Not ToolBL(Index) Then
 
             ' 他のボタンを外す間（CheckedChanged → ChkRCJData）はどのタブも表示中にしない。
             ' ToolBL(Index) は画面へ書き込んだ後に立てる。
