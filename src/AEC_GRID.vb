@@ -349,6 +349,12 @@ Public Class AEC_GRID
         If src.Count > sel Then cell.Value = src(sel)
     End Sub
 
+    'セル(c, r)を cell に替える（Mono の Cells(c) = cell は置き換えずに差し込むので、押し出された元のセルを除く）
+    Public Sub Set_Cell(ByVal c As Integer, ByVal r As Integer, ByVal cell As DataGridViewCell)
+        Rows(r).Cells(c) = cell
+        If Rows(r).Cells.Count > ColumnCount Then Rows(r).Cells.RemoveAt(c + 1)
+    End Sub
+
     'セル(c, r)のコンボボックスの選択可・不可
     Public Sub Set_DisabledComboBoxEnabled(ByVal r As Integer, ByVal c As Integer, ByVal Enb As Boolean)
         Dim cell As DataGridViewComboBoxCell = Rows(r).Cells(c)

@@ -245,7 +245,7 @@ Public Class frmM_KuiPST
             For jx = 6 To 7
                 If TypeOf Grid.Rows(r).Cells(jx) Is DataGridViewComboBoxCell Then
                     Dim v As Object = Grid.Rows(r).Cells(jx).Value
-                    Grid.Rows(r).Cells(jx) = New DataGridViewTextBoxCell
+                    Grid.Set_Cell(jx, r, New DataGridViewTextBoxCell)
                     Grid.Rows(r).Cells(jx).Value = v
                 End If
             Next
@@ -262,8 +262,8 @@ Public Class frmM_KuiPST
         If jx = Cmb_Data_Ats(ix).Count Then jx = 0
 
         If Not TypeOf Grid.Rows(r).Cells(6) Is DataGridViewComboBoxCell Then
-            Grid.Rows(r).Cells(6) = New DataGridViewComboBoxCell With {.DataSource = Cmb_Data_Kei}
-            Grid.Rows(r).Cells(7) = New DataGridViewComboBoxCell
+            Grid.Set_Cell(6, r, New DataGridViewComboBoxCell With {.DataSource = Cmb_Data_Kei})
+            Grid.Set_Cell(7, r, New DataGridViewComboBoxCell)
         End If
         Grid.Rows(r).Cells(6).Value = Cmb_Data_Kei(ix)
         Grid.Set_GridofCell_DisabledComboBox(7, r, Cmb_Data_Ats(ix), jx)

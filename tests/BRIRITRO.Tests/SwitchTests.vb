@@ -135,9 +135,14 @@ Public Class SwitchTests
             For r As Integer = 0 To 1
                 Type_Row(G, r, 0, "1", 3, "2", 6, "610", 7, "11")
             Next
+            Type_Row(G, 0, 10, "1", 11, "-1", 12, "-3")
             Type_Row(G, 0, 8, "1")
             Assert.IsType(Of DataGridViewComboBoxCell)(G.Rows(0).Cells(6))
             Assert.Equal("318.5", G.Rows(0).Cells(6).Value)
+            ' The row keeps its cells in place: カタログ値 and the sleeve stay where they were typed.
+            Assert.Equal(G.ColumnCount, G.Rows(0).Cells.Count)
+            Assert.Equal("1", G.Rows(0).Cells(8).Value)
+            Assert.Equal("-3.000", G.Rows(0).Cells(12).Value)
             Type_Row(G, 0, 6, "406.4")
             Assert.Equal("6.4", G.Rows(0).Cells(7).Value)
             Frm.GetTabData_PST()
@@ -149,12 +154,16 @@ Public Class SwitchTests
 
             Assert.Equal(2, KST.PST(1).Num)
             Assert.Equal(406.4, KST.PST(1).Stt(1).Kei)
+            Assert.Equal(1, KST.PST(1).Stt(1).ktlog)
+            Assert.Equal(-1.0, KST.PST(1).Stt(1).Sykn(0).P_Hyko(0))
             Assert.Equal(610.0, KST.PST(1).Stt(2).Kei)
             ' カタログ値 off: the row takes any size again.
             Frm.SetTabData_PST()
             Type_Row(G, 0, 8, "0")
             Assert.IsType(Of DataGridViewTextBoxCell)(G.Rows(0).Cells(6))
             Assert.Equal("406.4", G.Rows(0).Cells(6).Value)
+            Assert.Equal(G.ColumnCount, G.Rows(0).Cells.Count)
+            Assert.Equal("-3.000", G.Rows(0).Cells(12).Value)
         Finally
             Blgdata.Kihon.KuiCount(0) = Old_Kui0 : Blgdata.Kihon.KuiCount(1) = Old_Kui1
             Blgdata.KuiSun.KuiHky = Old_Hky
