@@ -416,7 +416,7 @@ Module Cal_Common_RT
                     End If
                 ElseIf Flds.Length > 9 Then      '10
                     Khn.sw_Keta_TKK = Val(Flds(9)) '2009/12/25
-                    Khn.Marume = Val(Flds(10))      '2009/05/16
+                    If Flds.Length > 10 Then Khn.Marume = Val(Flds(10)) Else Khn.Marume = Include.Blgdata.Cal.Keta '2009/05/16
 
                 Else
                     ' With 9 or fewer fields, the rounding digits come from the building data
@@ -450,7 +450,7 @@ Module Cal_Common_RT
                 Khn.m_dTKsg = Val(Flds(6))
                 If Flds.Length > 7 Then
                     Khn.k2_mrm = Val(Flds(7))
-                    Khn.k3_mrm = Val(Flds(8))
+                    If Flds.Length > 8 Then Khn.k3_mrm = Val(Flds(8)) Else Khn.k3_mrm = 0
                 Else
                     Khn.k2_mrm = 0
                     Khn.k3_mrm = 0
@@ -541,9 +541,9 @@ Module Cal_Common_RT
                     Next
                     Khn.Gcl = Val(Flds(2))
                 End If
-                ' This check applies to both layouts. With more than 3 fields, the switches come
+                ' This check applies to both layouts. With more than 8 fields, the switches come
                 ' from fields 5 to 8.
-                If Flds.Length > 3 Then
+                If Flds.Length > 8 Then
                     Khn.sw_HkyCl_FB(0) = Val(Flds(5))
                     Khn.sw_HkyCl_FB(1) = Val(Flds(6))
                     Khn.sw_HkyCl_HR(0) = Val(Flds(7))
