@@ -786,7 +786,7 @@ Module Cal_FB
         '   　　Return   整数    : 各判定項目でエラーと判断された数。エラーが無ければ０
         '-----------------------------------------------------------------------
         Dim p As Integer, H As Integer = 0
-        For p = 0 To 8
+        For p = 0 To 9
             If Gkf.Cal_FB_Flg(p) = 0 Then Continue For
             Select Case p
                 Case 0 : If Bn(i).MdMu(j, k, m) > 1.0# Then H += 1
