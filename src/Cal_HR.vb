@@ -598,7 +598,7 @@ Module Cal_HR
         sinsg = 1.570796326794895
         Aws = Hek(n).jb(i).HTK.Aws
 
-        Hek(n).jb(i).Vcdeg(m) = rnd455(b * Bp * BN * Khn.Fvcd(0) * bb * d / Khn.Gb(1, 0) / 1000.0#, 3)
+        Hek(n).jb(i).Vcdeg(m) = rnd455(b * Bp * BN * Khn.Fvcd(0) * bb * d / Gb_s_p / 1000.0#, 3)
 
         ' With HTK.Kei = 0 the reinforcement share is zero and Vydeg equals Vcdeg.
         If Hek(n).jb(i).HTK.Kei = 0 Then
@@ -1555,7 +1555,7 @@ Module Cal_HR
 
             Gs2_sk2_j = Khn.Gi(5)
 
-            Hek(n).jb(i).Vcdhg(m) = rnd455((Bw * Bp * BN * Khn.Fvcd(2) * Hek(n).jb(i).m_db) * ss7 * Gb_s_p / 1000.0#, 3)
+            Hek(n).jb(i).Vcdhg(m) = rnd455((Bw * Bp * BN * Khn.Fvcd(2) * Hek(n).jb(i).m_db) * ss7 / Gb_s_p / 1000.0#, 3)
             Temp1 = Hek(n).jb(i).Vcdhg(m)
 
             Hek(n).jb(i).Nkc(m) = 0.0#
