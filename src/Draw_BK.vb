@@ -459,6 +459,7 @@ Module Draw_BK
             End If
             Pic_gm.Invalidate()
         End If
+        Fnt11.Dispose()
     End Sub
 
     ''' <summary>
@@ -603,6 +604,7 @@ Module Draw_BK
                 St = "法"
                 Pic_bm.DrawString(St, Fnt11, Bsh11, CSng(P1 + Y_Pos(HT) * Scl - Col / 2), CSng(Q1 - 10 - Col * 9 * 1.3))
         End Select
+        Fnt11.Dispose()
     End Sub
 
     ''' <summary>
@@ -910,6 +912,7 @@ Module Draw_BK
             Pic_bm.DrawString(Moji, Fnt10, Brushes.Cyan, Csx + 77, Csy + 35)
             ' Support codes: 1 four sides fixed; 2 three sides fixed and one free, with "(法平)"
             ' added when sww = 2; 3 three fixed and one free (法直); 4 cantilever.
+            Moji = ""
             If SBD.STp(n).Dsw = 1 Then
                 Moji = "四辺固定"
             ElseIf SBD.STp(n).Dsw = 2 Then
@@ -2042,9 +2045,9 @@ Module Draw_BK
                 Pic_bm.DrawLine(Pens.Yellow, Sx(0) + Sx(i), Hk(0) - 5, Sx(0) + Sx(i), Hk(0) + 5)
                 Pic_bm.DrawLine(Pens.Yellow, Sx(0) + Sx(i), Sy(0) + 20, Sx(0) + Sx(i), Sy(0) + 65)
             Next
-            Fnt14.Dispose() : Fnt12.Dispose() : Fnt11.Dispose() : Fnt10.Dispose()
             Pic_gm.Invalidate()
         End If
+        Fnt14.Dispose() : Fnt12.Dispose() : Fnt11.Dispose() : Fnt10.Dispose()
     End Sub
 
     ''' <summary>
@@ -2125,6 +2128,7 @@ Module Draw_BK
             Next
             Pic_gm.Invalidate()
         End If
+        Fnt11.Dispose()
     End Sub
 
 
