@@ -283,8 +283,8 @@ Module Draw_TK
                         Moji = "ｘ方向位置"
                         Longes = Len(Moji)
                         ' Centring assumes about 15 pixels per character, so a 5-character label
-                        ' shifts 75 pixels left.
-                        ix0 = (ix0 + ix2) / 2 - Longes * 15
+                        ' shifts 37.5 pixels left.
+                        ix0 = (ix0 + ix2) / 2 - Longes * 15 / 2
                         ' The label goes 20 pixels on the axis side of the line.
                         If y0 >= 0 Then
                             iy0 = iy0 + 20
@@ -459,9 +459,9 @@ Module Draw_TK
         Dim ISEL As Integer
         ' These local fonts shadow the module-level ones with the same names, so obFnt1 is 12
         ' point in this method rather than 11.
-        Dim obFnt0 = New System.Drawing.Font("ＭＳ Ｐゴシック", 14)
-        Dim obFnt1 = New System.Drawing.Font("ＭＳ Ｐゴシック", 12)
-        Dim obFnt2 = New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
+        Using obFnt0 As New System.Drawing.Font("ＭＳ Ｐゴシック", 14),
+              obFnt1 As New System.Drawing.Font("ＭＳ Ｐゴシック", 12),
+              obFnt2 As New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
         Pic_bm.Clear(Color.Black)
         Dim BB As Double
         Dim A As Double
@@ -593,6 +593,7 @@ Module Draw_TK
                     Pic_bm.DrawString(Moji, obFnt2, Brushes.LightGreen, ix0 + 3, (iy0 + iy2) / 2 - 6)
             End Select
         End If
+        End Using
     End Sub
 
     Public Sub Draw_TK_P(n As Integer, Index As Integer, Pic_bm As Graphics, Pic_gm As PictureBox, Grid As AEC_GRID, Txt1 As TextBox, Txt2 As TextBox)
@@ -663,9 +664,9 @@ Module Draw_TK
 
     Private Sub Draw_TK_P_Data(ByVal Pic_bm As Graphics, Grid As AEC_GRID, Txt1 As TextBox, Txt2 As TextBox, n As Integer, Index As Integer)
         Dim i As Integer
-        Dim obFnt0 = New System.Drawing.Font("ＭＳ Ｐゴシック", 14)
-        Dim obFnt1 = New System.Drawing.Font("ＭＳ Ｐゴシック", 12)
-        Dim obFnt2 = New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
+        Using obFnt0 As New System.Drawing.Font("ＭＳ Ｐゴシック", 14),
+              obFnt1 As New System.Drawing.Font("ＭＳ Ｐゴシック", 12),
+              obFnt2 As New System.Drawing.Font("ＭＳ Ｐゴシック", 9)
 
         Pic_bm.Clear(Color.Black)
 
@@ -824,6 +825,7 @@ Module Draw_TK
                         Pic_bm.DrawString(Moji, obFnt2, Brushes.LightGreen, ix0 + 3, (iy0 + iy2) / 2 - 6)
                 End Select
         End Select
+        End Using
     End Sub
 
     Public Sub Draw_Shbn_TK_Pattern1(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal sw As Integer)
