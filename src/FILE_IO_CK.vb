@@ -27,8 +27,8 @@ Module FILE_IO_CK
 
 
             rCount = 1
-            ' Only the first file's end stops the loop. Extra lines in the second file are
-            ' ignored, and a shorter second file makes LineInput throw, which gives 4.
+            ' Only the first file's end stops the loop. Extra lines in the second file give 3
+            ' after the loop, and a shorter second file makes LineInput throw, which gives 4.
             Do Until EOF(rFileNum1)
                 rCount = rCount + 1
                 rVal1 = LineInput(rFileNum1)
@@ -38,6 +38,9 @@ Module FILE_IO_CK
                     Exit Do
                 End If
             Loop
+            If Not EOF(rFileNum2) Then
+                Result = 3
+            End If
             FileClose(rFileNum1)
             FileClose(rFileNum2)
         Catch exc As Exception
@@ -115,15 +118,18 @@ Module FILE_IO_CK
         rFileNmae = 10
         wFileName = 20
 
-        FileOpen(rFileNmae, rFullName, OpenMode.Input)
-        FileOpen(wFileName, wFullName, OpenMode.Output)
-        Do Until EOF(rFileNmae)
-            rVal = LineInput(rFileNmae)
-            PrintLine(wFileName, rVal)
-        Loop
+        Try
+            FileOpen(rFileNmae, rFullName, OpenMode.Input)
+            FileOpen(wFileName, wFullName, OpenMode.Output)
+            Do Until EOF(rFileNmae)
+                rVal = LineInput(rFileNmae)
+                PrintLine(wFileName, rVal)
+            Loop
 
-        FileClose(rFileNmae)
-        FileClose(wFileName)
+        Finally
+            FileClose(rFileNmae)
+            FileClose(wFileName)
+        End Try
         Return 0
     End Function
 
