@@ -117,6 +117,7 @@ Module FILE_IO_PST
             Call Copy_PSTData() 'PSTの複写処理
 
         Catch ex As Exception
+            Return 1
         End Try
 
         Return 0
@@ -132,7 +133,9 @@ Module FILE_IO_PST
         Try
             ' Shift-JIS matches the save, which writes Japanese header text.
             Using Sr As New IO.StreamReader(OpenFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
-                OpenFileAs_KuiPST(Sr)
+                If OpenFileAs_KuiPST(Sr) <> 0 Then
+                    Return 1
+                End If
                 Sr.Close()
             End Using
 
@@ -277,7 +280,7 @@ Module FILE_IO_PST
 
             End Using
         Catch ex As Exception
-
+            Return 1
         End Try
         Return 0
 
