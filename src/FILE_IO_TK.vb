@@ -18,13 +18,19 @@ Module FILE_IO_TK
             Dim FileName As String = frmTKList.OpenFileDialog1.FileName
             ' The last three characters are compared in lower case, so ".TK3" and ".tk3" both use
             ' the TK3 reader. Every other name, not only ".TKD", goes to the older-format reader.
-            If StrConv(Right(FileName, 3), VbStrConv.Lowercase) = "tk3" Then
-                Open_TK_Data(FileName)
-            Else
-                Open_TK_Data_TKD(FileName)
-            End If
+            Try
+                If StrConv(Right(FileName, 3), VbStrConv.Lowercase) = "tk3" Then
+                    Open_TK_Data(FileName)
+                Else
+                    Open_TK_Data_TKD(FileName)
+                End If
+            Catch ex As Exception
+                AS_MSG_BOX.AS_MSG("ファイルの読み込みに失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "データエラー", Nothing)
+                Return 1
+            End Try
 
-            ' Returns 0 when a file was chosen and read, and 1 when the dialog was cancelled.
+            ' Returns 0 when a file was chosen and read, and 1 when the dialog was cancelled or the
+            ' file could not be read.
             File_Open_TK = 0
             Exit Function
         End If
@@ -53,8 +59,8 @@ Module FILE_IO_TK
             Loop
 
 
-            ' Returns 0 when the dialog was confirmed and 1 when it was cancelled. An empty file
-            ' name also gives 1, and nothing is written.
+            ' Returns 0 when the dialog was confirmed and 1 when it was cancelled or the file could
+            ' not be written. An empty file name also gives 1, and nothing is written.
             File_Save_TK = 0
         Else
             File_Save_TK = 1
@@ -62,7 +68,12 @@ Module FILE_IO_TK
         End If
 
         If FileName <> "" Then
-            Save_TK_Data(FileName)
+            Try
+                Save_TK_Data(FileName)
+            Catch ex As Exception
+                AS_MSG_BOX.AS_MSG("ファイルの保存に失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "エラー", Nothing)
+                File_Save_TK = 1
+            End Try
         Else
             File_Save_TK = 1
         End If
@@ -144,7 +155,7 @@ Module FILE_IO_TK
                 sr.Close()      'ファイルを閉じる
             End Using
         Catch Ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -208,7 +219,7 @@ Module FILE_IO_TK
 
             End Using
         Catch Ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -270,7 +281,7 @@ Module FILE_IO_TK
                 sr.Close()      'ファイルを閉じる
             End Using
         Catch Ex As Exception
-
+            Throw
         End Try
 
     End Sub
