@@ -177,7 +177,13 @@ Partial Module File_IO
                         HT_Len = Blgdata.Kihon.T_Kui(c_TP + 1) - (Blgdata.Kihon.T_Kui(c_TP) + Blgdata.Kihon.T_Kui(c_TP - 1)) / 2
                     End If
                 Else
-                    HT_Len = (Blgdata.Kihon.T_Kui(c_TP + 1) - Blgdata.Kihon.T_Kui(c_TP - 2)) / 2
+                    If i <> Blgdata.Kihon.KuiCount(0) And i <> 2 Then
+                        HT_Len = (Blgdata.Kihon.T_Kui(c_TP + 1) - Blgdata.Kihon.T_Kui(c_TP - 2)) / 2
+                    ElseIf i = 2 Then
+                        HT_Len = (Blgdata.Kihon.T_Kui(c_TP + 1) + Blgdata.Kihon.T_Kui(c_TP)) / 2
+                    Else
+                        HT_Len = Blgdata.Kihon.T_Kui(c_TP + 1) - (Blgdata.Kihon.T_Kui(c_TP) + Blgdata.Kihon.T_Kui(c_TP - 2)) / 2
+                    End If
                 End If
             End If
         Next
@@ -478,7 +484,7 @@ Partial Module File_IO
 		Try
 			Using fls As New System.IO.StreamWriter("TIMEDATE", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
 				fls.WriteLine(Format(Now, "yy/MM/dd"))
-				fls.WriteLine(Format(Now, "hh:mm:ss"))
+				fls.WriteLine(Format(Now, "HH:mm:ss"))
 				fls.Close()
 			End Using
 		Catch ex As Exception
