@@ -1419,7 +1419,7 @@ Partial Module File_IO
                     Next i
                     TmpAryStr = fr.ReadLine()
                     For i = 0 To 1
-                        Blgdata.Gnk.Ganmasp(i) = Val(Mid(TmpAryStr, 1, 11))
+                        Blgdata.Gnk.Ganmasp(i) = Val(Mid(TmpAryStr, 1 + (i * 11), 11))
                     Next i
                 Else
                     TmpAryStr = fr.ReadLine()
