@@ -1587,10 +1587,10 @@ Partial Module File_IO
             End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
-        ' This is reached both after a normal save and after an exception swallowed by the Catch,
-        ' so the caller gets 0 in either case.
+        ' This is reached only after a normal save. Any error while writing is passed on to the
+        ' caller.
         Return (0)
     End Function
 End Module
