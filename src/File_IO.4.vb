@@ -440,7 +440,7 @@ Partial Module File_IO
                     For LP = 0 To 2
                         inString = inFile.ReadLine
                         ysR(1) = Val(Mid(inString, 1, 11))
-                        ysR(1) *= ysR(0)
+                        ysR(0) *= ysR(1)
                     Next 'LP
                     For LP = 0 To 1
                         Blgdata.Kihon.Jishin_HH(LP) = rnd455(ysR(0), 3)
