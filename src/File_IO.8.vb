@@ -146,7 +146,7 @@ Partial Module File_IO
                 If Blgdata.Kihon.KuiCount(0) = 1 Or Blgdata.Kihon.KuiCount(1) = 1 Then
                     AS_MSG_BOX.AS_MSG("本システムは杭が１本のデータには対応しておりません", MsgBoxStyle.Critical, "データエラー", Nothing)
                     Call sr.Close()
-                    Return (1)
+                    Return (0)
                 End If
                 ' This shares the same reader and consumes the pile layout lines, so it must stay
                 ' at exactly this point in the sequence.
