@@ -59,7 +59,7 @@ Partial Module File_IO
     Public Function File_Save() As Integer
         ' A title equal to rcj_newName marks an unsaved new project.
         If (frmMain.Text = rcj_newName) Then
-            Call File_SaveAs()
+            If File_SaveAs() = False Then Return 1
         Else
             Dim StrBuff = Microsoft.VisualBasic.Right(frmMain.Text, Len(frmMain.Text) - Len(frmMainName))
             Dim FSW As Integer = 0
@@ -133,7 +133,7 @@ Write1: ' ********** 入力ファイル  出力 **********
         ' FSW=0 means StrFileName is a bare project name from the window title, so the folder and
         ' ".rcz" are added. Save As passes a full path with FSW=1.
         If FSW = 0 Then
-            StrFileName = RCJ_FPath + StrFileName + ".rcz"
+            StrFileName = RCJ_FPath + If(RCJ_FPath <> "" AndAlso Not RCJ_FPath.EndsWith("\"), "\", "") + StrFileName + ".rcz"
         End If
 
         Call Zip_Process.File_to_Zip(RCJ_PATH, RCJ_CPATH, StrFileName)
@@ -392,8 +392,8 @@ Write1: ' ********** 入力ファイル  出力 **********
             Dim rtn As Integer
             rtn = AS_MSG_BOX.AS_MSG("現在開いているデータは更新されています。" + vbCr + "保存しますか？", vbOKCancel + vbAbortRetryIgnore + vbCritical + vbQuestion, "保存確認")
             If rtn = vbYes Then
-                ' Returns 1 when File_Save returns 0, and 0 otherwise.
-                Return If(File_Save() = 0, 1, 0)
+                ' Returns 1 when File_Save returns 0, and 2 otherwise.
+                Return If(File_Save() = 0, 1, 2)
             ElseIf rtn = vbNo Then
                 Return 1
             Else
