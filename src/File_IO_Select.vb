@@ -17,8 +17,7 @@ Partial Module File_IO
     ''' Reads a whole project file into Blgdata, Pile and the related shared fields, strictly in
     ''' file order. Every ReadLine, including the ones whose text is thrown away, moves the reader
     ''' one line forward, so adding or removing one shifts every field after it. Returns 1 when
-    ''' either pile count is exactly 1, and 0 otherwise, including when reading stops on an
-    ''' exception.
+    ''' either pile count is exactly 1 or when reading stops on an exception, and 0 otherwise.
     ''' </summary>
     Public Function OpenFileAs_pj2(ByVal OpenFileName As String) As Object
         'ファイル名： OpenFileAs_pj2(ByVal OpenFileName As String)
@@ -1584,9 +1583,10 @@ Partial Module File_IO
                 Dirty_state = 0
             End Using
         Catch ex As Exception
+            AS_MSG("ファイルの読み込みに失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "データエラー", Nothing)
+            Return 1
         End Try
-        ' Also reached after an exception caught above, so 0 does not guarantee that every field
-        ' was read.
+        ' Reached only after the whole file has been read, since an exception above returns 1.
         Return 0
 
     End Function
