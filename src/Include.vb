@@ -9,7 +9,7 @@ Module Include
     ''' of the opened process.
     ''' </summary>
     Public Const PROCESS_QUERY_INFORMATION As Integer = &H400
-    Public Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByVal lpExitCode As Long) As Long
+    Public Declare Function GetExitCodeProcess Lib "kernel32" (ByVal hProcess As Long, ByRef lpExitCode As Integer) As Long
     Public Declare Function OpenProcess Lib "kernel32" (ByVal dwDesiredAccess As Long, ByVal bInheritHandle As Long, ByVal dwProcessId As Long) As Long
     Public g_VerCheckFlag As Boolean
     '2015.05.18 UP↓
