@@ -21,9 +21,11 @@ Module Include_Copy
             If sBlg.Num(i) > 0 Then
                 ' Rows must be allocated here, before Copy_Jobuko runs, because that routine
                 ' copies a structure's settings only when its Hr array already exists. For
-                ' example, Num(i) = 4 gives Init_Hr(4, 11). A structure with Num(i) = 0 is not
-                ' reallocated, so its settings are skipped whenever its Hr is Nothing.
+                ' example, Num(i) = 4 gives Init_Hr(4, 11). A structure with Num(i) = 0 is
+                ' given Nothing as its Hr, so its settings are skipped.
                 sBlg.JBK.RC(i).Init_Hr(sBlg.Num(i), sBlg.Num(i) * 3 - 1)
+            Else
+                sBlg.JBK.RC(i).Hr = Nothing
             End If
         Next
 
