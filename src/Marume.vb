@@ -186,6 +186,7 @@ Module Marume
 		' -3, then 99, then 99000.
 		Do
 			kt_mv = CInt(Fix(Log10(myvl))) + 1
+			If myvl >= 10 ^ kt_mv Then kt_mv += 1
 			If kt_mv = kt Then
 				myvl = rnd455(myvl, 0)
 				Exit Do
