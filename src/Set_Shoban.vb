@@ -185,6 +185,7 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(0) - 1
                 Blgdata.JBK.tHH(i).FBn(j).Init_FB()
+                Blgdata.JBK.tHH(i).FBn(j).llx = 0
             Next
         Next
         '--------------------------
@@ -336,6 +337,7 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(0) - 1
                 Blgdata.JBK.tHH(i).FBn(j).Init_FB()
+                Blgdata.JBK.tHH(i).FBn(j).llx = 0
             Next
         Next
         '--------------------------
@@ -482,6 +484,7 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(1) - 1
                 Blgdata.JBK.tHT(i).FBn(j).Init_FB()
+                Blgdata.JBK.tHT(i).FBn(j).llx = 0
             Next
         Next
         '尾部   
@@ -627,6 +630,7 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(1) - 1
                 Blgdata.JBK.tHT(i).FBn(j).Init_FB()
+                Blgdata.JBK.tHT(i).FBn(j).llx = 0
             Next
         Next
         '尾部   
@@ -839,6 +843,8 @@ Module Set_Shoban
                 ' myuk is 3, so ijkl is 1 only when Dsw is 1. As a result, Dsw 1 and 3 put the Y
                 ' length in ldx, and Dsw 2 and 4 put the T length in ldx.
                 With Blgdata.JBK.FBgk(k)
+                    lvx = 0
+                    lvy = 0
                     If .Dsw = 2 Then
                         lvx = lly
                         lvy = llx
@@ -869,6 +875,7 @@ Module Set_Shoban
                     End If
 
                     .mdR = Math.Round(.ldx / .ldy, 3)
+                    If Double.IsNaN(.mdR) Then .mdR = 0
 
                     ' An sww of 3 marks cage pieces for grouping.
                     .sww = myuk
@@ -996,6 +1003,8 @@ Module Set_Shoban
                 With Blgdata.JBK.FBgk(k)
                     ' Dsw 1 and 3 put the Y length in ldx, and Dsw 2 and 4 the T length, as in
                     ' Set_Shoban_Data_Gkk.
+                    lvx = 0
+                    lvy = 0
                     If GK = 2 Then
                         lvx = lly
                         lvy = llx
@@ -1026,6 +1035,7 @@ Module Set_Shoban
                     End If
 
                     .mdR = Math.Round(.ldx / .ldy, 3)
+                    If Double.IsNaN(.mdR) Then .mdR = 0
 
                     .sww = myuk
                     ' Dsw is stored after ldx and ldy, which were worked out from GK.
