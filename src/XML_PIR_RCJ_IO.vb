@@ -28,6 +28,7 @@ Module XML_PIR_RCJ_IO
             End Using
         Catch ex As Exception
             SaveFileName = ""
+            AS_MSG("ファイルの保存に失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "エラー", Nothing)
         Finally
         End Try
 
@@ -298,7 +299,6 @@ Module XML_PIR_RCJ_IO
                 Else
                     kpprh.KuiKei_S = Include_Pile.Pile(nm_PR(i)).KRow(Coutn).Hky.KuiKei_S
                 End If
-                kpprh.KuiKei_S = Include_Pile.Pile(nm_PR(i)).KRow(Coutn).Hky.KuiKei_S
             Next
 
         Next
