@@ -76,6 +76,7 @@ Public Class frmKuiNum
         End Select
         If N > 20 Then
             Fol = 17
+            Grid.RowCount = N
         End If
         Dim I As Integer
         For I = 0 To N - 1
@@ -87,6 +88,7 @@ Public Class frmKuiNum
                     Grid.Rows(I).Cells(0).Value _
                     = Format(Blgdata.Cal.KSHT(NK, I), "##0.000")
             End Select
+            Grid.Rows(I).Height = 21 : Grid.Rows(I).HeaderCell.Value = CStr(I + 1)
             Grid.Rows(I).Visible = True
         Next
         ' Rows past the pile count are hidden, so only rows 0 to N-1 can be edited.
