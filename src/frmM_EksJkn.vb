@@ -218,11 +218,13 @@ Public Class frmM_EksJkn
             Cmb_gm09(iKSKS, 2).SelectedIndex = Blgdata.Ekn.sw_EK_Cal(iKSKS)
             Cmb_gm09(iKSKS, 3).SelectedIndex = Blgdata.Ekn.sw_TK_Crn(iKSKS)
 
-            ' Only the label and the four combos follow sw_Hr_Cal. The step buttons keep their
-            ' state.
+            ' The label, the four combos and the eight step buttons follow sw_Hr_Cal.
             Lbl_gm09(iKSKS).Enabled = Blgdata.Kihon.sw_Hr_Cal(iKSKS)
             For iCMBS As Integer = 0 To 3
                 Cmb_gm09(iKSKS, iCMBS).Enabled = Blgdata.Kihon.sw_Hr_Cal(iKSKS)
+            Next
+            For iBTNS As Integer = 0 To 7
+                Btn_gm09(iKSKS, iBTNS).Enabled = Blgdata.Kihon.sw_Hr_Cal(iKSKS)
             Next
         Next
 
