@@ -310,7 +310,7 @@ Partial Public Class frmM_JbkFlr
 		' For example, ldx 2.5 and ldy 4.0 give mdR 0.625.
 		FB.mdR = Round(FB.ldx / FB.ldy, 3)
 
-		If IsNumeric(FB.mdR) = False Then
+		If Double.IsNaN(FB.mdR) Then
 			FB.mdR = 0
 		End If
 
