@@ -676,24 +676,6 @@ Partial Public Class frmM_JbkFlr
     Private Sub Tab_C_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tab_C002.SelectedIndexChanged
         Dim i, j, k As Integer
 
-        If (Tab_C002.SelectedIndex = 2) Then
-            If (FBD.Np = 0) Then
-                Tab_C002.TabPages(2).Enabled = False
-                ' This exit skips the update at the end, so Tab_Sel_Index(2) keeps the tab that
-                ' was active before.
-                Exit Sub
-
-            End If
-            If (Blgdata.Kihon.KPtn(0) = 0) Then
-                Tab_C002.TabPages(2).Enabled = False
-            Else
-                Tab_C002.TabPages(2).Enabled = True
-
-            End If
-            Call FB_Shgn_Copy_Button_Enabled()
-
-        End If
-
         ' Tab_Sel_Index(2) still holds the tab being left. It must be updated last, so the next
         ' change sees this tab as the previous one.
         If (Tab_Sel_Index(2) = 0) Then  '移動前のタブが目地設定の時　目地の取得を行う
@@ -739,6 +721,24 @@ Partial Public Class frmM_JbkFlr
                 End If
 
             End If
+
+        End If
+
+        If (Tab_C002.SelectedIndex = 2) Then
+            If (FBD.Np = 0) Then
+                Tab_C002.TabPages(2).Enabled = False
+                ' This exit skips the update at the end, so Tab_Sel_Index(2) keeps the tab that
+                ' was active before.
+                Exit Sub
+
+            End If
+            If (Blgdata.Kihon.KPtn(0) = 0) Then
+                Tab_C002.TabPages(2).Enabled = False
+            Else
+                Tab_C002.TabPages(2).Enabled = True
+
+            End If
+            Call FB_Shgn_Copy_Button_Enabled()
 
         End If
 
