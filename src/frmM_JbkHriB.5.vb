@@ -67,7 +67,7 @@ Partial Public Class frmM_JbkHriB
                     ' The layer count is set before the per-layer TKDN and TKKN entries below are
                     ' filled.
                     Blgdata.JBK.RC(Vl_Index).Hr(I).TKDan(J) = Blgdata.JBK.RC(Vl_Index).Hr(Cpy_Hr).TKDan(J)
-                    For k = 0 To Blgdata.JBK.RC(Vl_Index).Hr(Include.cmb_HR_Nm(Vl_Index)).TKDan(J) - 1
+                    For k = 0 To Blgdata.JBK.RC(Vl_Index).Hr(Cpy_Hr).TKDan(J) - 1
                         Blgdata.JBK.RC(Vl_Index).Hr(I).TKDN(J, k) = Blgdata.JBK.RC(Vl_Index).Hr(Cpy_Hr).TKDN(J, k)
                         Blgdata.JBK.RC(Vl_Index).Hr(I).TKKN(J, k) = Blgdata.JBK.RC(Vl_Index).Hr(Cpy_Hr).TKKN(J, k)
                     Next
