@@ -373,8 +373,8 @@ Public Class frmM_KuiDos
     End Sub
 
     ''' <summary>
-    ''' Returns -1 at the first difference from the Chk_Blg and CKui copies, otherwise 0. SijiSW and
-    ''' Nm_cpy_Dos are not compared.
+    ''' Returns -1 at the first difference from the Chk_Blg and CKui copies, otherwise 0.
+    ''' Nm_cpy_Dos is not compared.
     ''' </summary>
     Public Function ChkTabData_Dos() As Integer
         ChkTabData_Dos = 0
@@ -410,6 +410,9 @@ Public Class frmM_KuiDos
                                 ChkTabData_Dos = -1
                             End If
                             If Include_Pile.Pile(j).KRow(i).Doso.kz(i0) <> Include_Pile.CKui(j).KRow(i).Doso.kz(i0) Then
+                                ChkTabData_Dos = -1
+                            End If
+                            If Include_Pile.Pile(j).KRow(i).Doso.SijiSW(i0) <> Include_Pile.CKui(j).KRow(i).Doso.SijiSW(i0) Then
                                 ChkTabData_Dos = -1
                             End If
                             If Include_Pile.Pile(j).KRow(i).Doso.khCal(i0) <> Include_Pile.CKui(j).KRow(i).Doso.khCal(i0) Then
