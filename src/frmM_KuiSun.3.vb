@@ -239,8 +239,9 @@ Partial Public Class frmM_KuiSun
 
             Grid.Rows(i).HeaderCell.Value = CStr(i + 1)
 
-            ' The elevation cell is written only for direct input. Levels 1 and 2 are derived, not
-            ' typed.
+            ' The elevation is filled in only for direct input, and is blank otherwise. Levels 1 and
+            ' 2 are derived, not typed.
+            Grid.Rows(i).Cells(1).Value = ""
             If Pile(KHN).KRow(KuN).Fsk(Index).LvSW(i) = 1 Then
                 Grid.Rows(i).Cells(0).Value = "仮想地表面"
             ElseIf Pile(KHN).KRow(KuN).Fsk(Index).LvSW(i) = 2 Then
@@ -564,17 +565,19 @@ Partial Public Class frmM_KuiSun
             ChkTabData_Kui = -1
         End If
 
-        If Blgdata.KuiSun.Taiyo_Nensu(1) <> Chk_Blg.KuiSun.Taiyo_Nensu(1) Then
-            ChkTabData_Kui = -1
-        End If
+        For i = 0 To 1
+            If Blgdata.KuiSun.Taiyo_Nensu(i) <> Chk_Blg.KuiSun.Taiyo_Nensu(i) Then
+                ChkTabData_Kui = -1
+            End If
 
-        If Blgdata.KuiSun.Denki_Nensu(1) <> Chk_Blg.KuiSun.Denki_Nensu(1) Then
-            ChkTabData_Kui = -1
-        End If
+            If Blgdata.KuiSun.Denki_Nensu(i) <> Chk_Blg.KuiSun.Denki_Nensu(i) Then
+                ChkTabData_Kui = -1
+            End If
 
-        If Blgdata.KuiSun.Denki_Ritsu(1) <> Chk_Blg.KuiSun.Denki_Ritsu(1) Then
-            ChkTabData_Kui = -1
-        End If
+            If Blgdata.KuiSun.Denki_Ritsu(i) <> Chk_Blg.KuiSun.Denki_Ritsu(i) Then
+                ChkTabData_Kui = -1
+            End If
+        Next
         ' Per-pile fields are compared only when both pile counts match the snapshot, so the j and
         ' k indices stay valid in both arrays.
         If Blgdata.Kihon.KuiCount(0) = Chk_Blg.Kihon.KuiCount(0) And
