@@ -64,7 +64,8 @@ Partial Public Class frmM_OthGykB
         Select Case sw
             Case 0
                 ' The first row whose first cell is empty ends the list; rows below it are not
-                ' read.
+                ' read. With no empty row, the list holds as many rows as the arrays do.
+                n = Math.Min(Grid.Rows.Count, Blgdata.DKJ(Index).GKJ(p).Xi.Length)
                 For i As Integer = 0 To Grid.Rows.Count - 1
                     If Grid.Rows(i).Cells(0).Value = "" Or Grid.Rows(i).Cells(0).Value = "" Then
                         n = i
@@ -83,6 +84,7 @@ Partial Public Class frmM_OthGykB
                 Next
 
             Case Else
+                n = Math.Min(Grid.Rows.Count, Blgdata.DKJ(Index).GKJ(p).Ys.Length)
                 For i As Integer = 0 To Grid.Rows.Count - 1
                     If Grid.Rows(i).Cells(0).Value = "" Then
                         n = i
