@@ -409,6 +409,7 @@ Partial Public Class frmR_Hr_Page
         Dim W_Tkei(2) As Double
         Dim W_Tkno(2) As Double
         Dim W_flg As Integer
+        Dim W_Old As Integer
 
         Dim YY As Integer
 
@@ -449,6 +450,7 @@ Partial Public Class frmR_Hr_Page
                     ' packed down from index 0 together with their diameters. For example, counts
                     ' {5,0,3} become {5,3} and TKDan becomes 2. Clearing every layer is refused
                     ' with a message.
+                    W_Old = FILE_IO_HR.Hek(IK).jb(iCmb_HR).TKDN(iKekJ, Hdan)
                     FILE_IO_HR.Hek(IK).jb(iCmb_HR).TKDN(iKekJ, Hdan) = W_Suu
                     W_Suu1 = 0
                     For i = 0 To FILE_IO_HR.Hek(IK).jb(iCmb_HR).TKDan(iKekJ) - 1
@@ -460,6 +462,7 @@ Partial Public Class frmR_Hr_Page
                     Next i
 
                     If W_Suu1 = 0 Then
+                        FILE_IO_HR.Hek(IK).jb(iCmb_HR).TKDN(iKekJ, Hdan) = W_Old
                         AS_MSG("鉄筋段数をゼロにすることはできません", MsgBoxStyle.OkOnly, "メッセージ", Nothing)
                         Exit Sub
                     End If
