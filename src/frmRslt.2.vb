@@ -230,7 +230,7 @@ Partial Public Class frmRslt
                 Case 6   'Sg
                     Call Set_Grid_Gk_FB_Data_Sg_c(Grid, j, k, m)
                 Case 7   'hg
-                    Call Set_Grid_Gk_FB_Data_hg_m(Grid, j, k, k)
+                    Call Set_Grid_Gk_FB_Data_hg_m(Grid, j, k, m)
                 Case 8   'hg
                     Call Set_Grid_Gk_FB_Data_hg_s(Grid, j, k, m)
                 Case 9   'Sg
