@@ -28,10 +28,16 @@ Public Class JoinTests
 
         Gyk.Chk_gm0600.Checked = True
         Gyk.FrmGyB(0).Txt_gm0604.Text = "12.5"
+        ' 全行を埋めた区間：配列に入る 39 行が残る
+        Dim Grid As DataGridView = Gyk.FrmGyB(0).GridofDKJ00
+        For r As Integer = 0 To Grid.Rows.Count - 1
+            Grid.Rows(r).Cells(0).Value = "1.000"
+        Next
         Main.ToolBt(0).Checked = True
 
         Assert.Equal(1, Blgdata.GPw.sw_zcl)
         Assert.Equal(12.5, Blgdata.GPw.FKaju(0, 0, 0))
+        Assert.Equal(39, Blgdata.DKJ(0).GKJ(0).np)
     End Sub
 
     <Fact>

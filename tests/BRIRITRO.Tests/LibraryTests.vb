@@ -158,6 +158,47 @@ Public Class LibraryTests
         End Try
     End Sub
 
+    ' 部材の照査：地震時の荷重ケース（Seg > 4）の梁のせん断耐力はそのケースの部材係数 γb(1,1) で割り、
+    ' 床版の NG 数にはコンクリート応力度（項目 9）も数える。
+    <Fact>
+    Public Sub MemberChecks_SeismicShearFactor_AndSlabConcreteStressCounted()
+        TestEnv.Start()
+        Dim sKhn = Cal_Common_RT.Khn, sBn = FILE_IO_FB.Bn, sGkf = FILE_IO_FB.Gkf
+        Dim sHek = CType(FILE_IO_HR.Hek.Clone(), FILE_IO_HR.Kihon_HR_List())
+        Dim sGkh = CType(FILE_IO_HR.Gkh.Clone(), FILE_IO_HR.Genk_HR_List())
+        Try
+            Cal_Common_RT.Khn.Init()
+            Cal_Common_RT.Khn.Gb(1, 0) = 1.3 : Cal_Common_RT.Khn.Gb(1, 1) = 1.0
+            Cal_Common_RT.Khn.Fvcd(0) = 0.5 : Cal_Common_RT.Khn.Gi(1) = 1.0
+            FILE_IO_HR.Gkh(0).Init() : FILE_IO_HR.Gkh(0).Cal_HR_Eg(1) = 1
+            ReDim FILE_IO_HR.Hek(0).jb(0) : FILE_IO_HR.Hek(0).jb(0).Init()
+            With FILE_IO_HR.Hek(0).jb(0)
+                .m_db = 1000 : .ddy(0) = 1000 : .Bd(0) = 1 : .Bp(0) = 1 : .Bn(0) = 1
+                .Sdeg(0) = 100 : .Seg(0) = 5 : .HTK.Kei = 0
+            End With
+            Cal_HR.Cal_Genk_HR_eg_s1(0, 0, 0)
+            ' 1·1·1·0.5·1000·1000 / 1.0 / 1000
+            Assert.Equal(500.0, FILE_IO_HR.Hek(0).jb(0).Vcdeg(0), 3)
+
+            FILE_IO_FB.Gkf.Init() : FILE_IO_FB.Gkf.Cal_FB_Flg(9) = 1
+            ReDim FILE_IO_FB.Bn(0) : FILE_IO_FB.Bn(0).Init()
+            Cal_Common_RT.Khn.Fck = 30.0
+            FILE_IO_FB.Bn(0).SGsc(0, 0) = 20.0   ' > 0.4·30
+            Assert.Equal(1, Cal_FB.Chk_GK_FB_Data(0, 0, 0, 0))
+        Finally
+            Cal_Common_RT.Khn = sKhn : FILE_IO_FB.Bn = sBn : FILE_IO_FB.Gkf = sGkf
+            FILE_IO_HR.Hek = sHek : FILE_IO_HR.Gkh = sGkh
+        End Try
+    End Sub
+
+    ' 有効桁数の丸め：ちょうど 10 の累乗でも終わる。
+    <Fact>
+    Public Sub SignificantDigits_PowerOfTen_Ends()
+        Dim t = Threading.Tasks.Task.Run(Function() Marume.Mrm_ykk(1000.0, 4))
+        Assert.True(t.Wait(5000))
+        Assert.Equal(1000.0, t.Result)
+    End Sub
+
     ' 計算：ライセンスが無い（キーなし・Web 認証拒否）ので SP_MODE が負になり、CAL ファイルを書かずに止まる。
     <Fact>
     Public Sub Calculation_StopsAtLicenceCheck()

@@ -45,6 +45,23 @@ Public Class NewProjectTests
         Tour(Main)
     End Sub
 
+    ' Corner slabs (codes 0 not checked, 1 four edges fixed, 2 and 3 three edges fixed, 4
+    ' cantilever), by the file readers' routine and then by tab 2's: only codes 2 and 3 have
+    ' free-edge lengths, as the slab editor gives them, and an unchecked corner has ratio 0.
+    <Fact>
+    Public Sub CornerSlabs_FreeEdgesOnlyWhenThreeEdgesAreFixed()
+        Start_Typed(4, 3)
+        For Each Build As Action In {Sub() Set_Shoban.Set_Shoban_Data_Gkk_GK1234(0, 0.3, 0.3, 0.3, 0.3, 0, 3, 1, 4),
+                                     Sub() Set_Shoban.Set_Shoban_Data_Gkk(0, 0.3, 0.3, 0.3, 0.3)}
+            Build()
+            With Blgdata.JBK
+                Assert.Equal(0.0, .FBgk(0).mdR)
+                Assert.Equal({.FBgk(1).llx, .FBgk(1).lly}, {.FBgk(1).hn3, .FBgk(1).hnF})
+                Assert.Equal({0.0, 0.0, 0.0, 0.0}, {.FBgk(2).hn3, .FBgk(2).hnF, .FBgk(3).hn3, .FBgk(3).hnF})
+            End With
+        Next
+    End Sub
+
     <Fact>
     Public Sub ChangedCounts_KeepWhatWasTypedOnTheTabs()
         Dim Main As frmMain = Start_Typed(4, 3)
@@ -58,6 +75,26 @@ Public Class NewProjectTests
         Assert.Equal(5, Blgdata.Cal.KNHH(1))
         Assert.Equal(4, Blgdata.GPw.yHH)
         Assert_Slab_And_Beam(Main)
+    End Sub
+
+    ' Piles of one direction cut to 1 and then to none: the project still saves, and its
+    ' snapshot has no rows for the beams of that direction.
+    <Fact>
+    Public Sub PilesCutToNone_TheProjectStillSaves()
+        Dim Main As frmMain = Start_Typed(4, 3)
+        Dim Fn As String = Path.Combine(Path.GetTempPath(), "NewProjectTests_NoPiles_RC3_Data.txt")
+        Try
+            Main.ChkRCJData() : SaveFileAs(Fn, 0)
+            Main.Txt_Pil(0).Text = "1" : Main.Set_KuiCount_Data(0)
+            Main.Txt_Pil(0).Text = "0" : Main.Set_KuiCount_Data(0)
+            ' The beam positions are set again (as a change of the slab edges on tab 2 does).
+            BRIRITRO.My.MyProject.Forms.frmM_JbkHri.Set_Knt_Pos()
+            Assert.Equal(0, Blgdata.Num(0))
+            Main.ChkRCJData() : SaveFileAs(Fn, 0)
+            Assert.Null(Chk_Blg.JBK.RC(0).Hr)
+        Finally
+            File.Delete(Fn)
+        End Try
     End Sub
 
     <Fact>
@@ -154,6 +191,29 @@ Public Class NewProjectTests
             Assert.Equal(5.0 - 3.5 - 0.1, Blgdata.JBK.RC(0).H(0), 6)
         Finally
             Put_Recent(ThisKey_Imp, "RecentImpFile", Old_Recent) : GetRecentFile_Imp()
+        End Try
+    End Sub
+
+    ' A .pr2 with a single pile in a row is refused: the program goes back to a new project.
+    <Fact>
+    Public Sub Import_SinglePileRow_IsRefusedAndGivesANewProject()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Old_Recent() As String = Keep_Recent(ThisKey_Imp, "RecentImpFile")
+        Dim F As String = Path.Combine(Path.GetTempPath(), "NewProjectTests_OnePile.pr2")
+        Dim Sjis As Text.Encoding = Text.Encoding.GetEncoding(932)
+        Dim L() As String = File.ReadAllLines(Path.Combine(Path.GetDirectoryName(GetType(NewProjectTests).Assembly.Location), "Data", "Deck.pr2"), Sjis)
+        L(58) = L(58).Replace("          2 ", "          1 ")   ' $KuiCount(1)
+        File.WriteAllLines(F, L, Sjis)
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+        Try
+            File_Open_Import(1, F)
+
+            Assert.Equal(rcj_newName, Main.Text)
+            Assert.Equal(0.0, Blgdata.Kihon.B_Length)
+        Finally
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Nothing)
+            Put_Recent(ThisKey_Imp, "RecentImpFile", Old_Recent) : GetRecentFile_Imp()
+            File.Delete(F)
         End Try
     End Sub
 

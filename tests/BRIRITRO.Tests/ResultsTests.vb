@@ -190,6 +190,14 @@ Public Class ResultsTests
                 Dim Page As frmR_Hr_Page = CType(Part(F, "frmRH"), frmR_Hr_Page())(0)
                 Dim Hr As DataGridView = Part(RT, "GridofRTList101")
                 Assert.Equal("××××○○○", Column(Hr))
+                ' 0 本(段が無くなる)は断られ、5 本のまま
+                Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "Ok")
+                Try
+                    Edit_Cell(Page, Page.GridofTK_Hr100, 0, 2, "GridofTK_Hr", Page.Txt_EdH100, "0")
+                Finally
+                    Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Nothing)
+                End Try
+                Assert.Equal(5, FILE_IO_HR.Hek(0).jb(0).TKDN(0, 0))
                 Edit_Cell(Page, Page.GridofTK_Hr100, 0, 2, "GridofTK_Hr", Page.Txt_EdH100, "15")
                 Assert.Equal("○○○○○○○", Column(Hr))
             End Sub))
