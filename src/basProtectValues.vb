@@ -9,7 +9,7 @@ Module basProtectValues
     ''' <summary>
     ''' ライセンスの状態。Chk_Protect_Attest が 1（ハードウェアキー）、2（Web ライセンス）、ライセンスが
     ''' 無ければ -2 にする。負なら計算と印刷をしない。-1 は保存確認・ChDir・データチェックを省く別の
-    ''' 動作（File_IO.vb、frmMain.4.vb）なので、ライセンス無しには使わない。
+    ''' 動作（File_IO.vb、frmMain.MenuCommands.vb）なので、ライセンス無しには使わない。
     ''' </summary>
     Public SP_MODE As Integer
 

@@ -1,11 +1,11 @@
 ' 代替：メーカー製文字列ライブラリ ykLib（モジュール StrTool）。
 ' Stands in for the maker's string library ykLib. ValToStr writes the fixed-width fields of the
 ' project, CAL and load files, which are read back by column with Mid(s, 1 + 11k, 11) and Val
-' (File_IO.2.vb), so it returns exactly width characters: the formatted number right-aligned
+' (File_IO.ReadProjectText.vb), so it returns exactly width characters: the formatted number right-aligned
 ' with leading blanks; a number longer than the field loses its last decimals, so the following
 ' columns never shift. Only a number whose integer part alone is wider than the field is returned
 ' whole, since cutting it would change its value: row headers such as "D" & ValToStr(TKK(i), "##", 1)
-' (frmM_CalJkn.2.vb:78, bar diameters 6 to 51) and ValToStr(row, "#0", 1) rely on that.
+' (frmM_CalJkn.TabData.vb:78, bar diameters 6 to 51) and ValToStr(row, "#0", 1) rely on that.
 Namespace ykLib
 
     Public Module StrTool

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The calculation (frmMain.4.vb MenuItem_CalRun_Click) through the outside programs beside
+''' The calculation (frmMain.MenuCommands.vb MenuItem_CalRun_Click) through the outside programs beside
 ''' BRIRITRO.exe, and RCFileCreate keeping its results with the project. The licence stand-in
 ''' always refuses, so each test begins behind the check and runs the handler's own steps.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The File menu (frmMain.4.vb, File_IO.vb): the recent files and recent imports, the title of a
+''' The File menu (frmMain.MenuCommands.vb, File_IO.vb): the recent files and recent imports, the title of a
 ''' saved project, and the help links (Msg_Lst.Set_HelpName) that the ヘルプ buttons and the error
 ''' window hand the opener. The recent lists live in Mono's registry, which other programs share:
 ''' each test keeps the values it touches and puts them back.

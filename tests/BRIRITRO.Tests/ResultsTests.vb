@@ -1,5 +1,5 @@
 ''' <summary>
-''' The calculation (frmMain.4.vb MenuItem_CalRun_Click) with slabs and beams, the results window
+''' The calculation (frmMain.MenuCommands.vb MenuItem_CalRun_Click) with slabs and beams, the results window
 ''' (Disp_Rslt: frmRslt, frmRTList, frmR_Hr_Page) and the reports, through the engine and report
 ''' stand-ins beside BRIRITRO.exe. The licence stand-in always refuses, so each test runs the
 ''' handler's own steps after Chk_Protect_Attest.

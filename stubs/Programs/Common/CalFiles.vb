@@ -68,7 +68,7 @@ Friend Module CalFiles
     End Sub
 
     ''' <summary>
-    ''' 計算に渡されるプロジェクトのデータ RCJ_WIN.CAL(File_IO.3.vb SaveFileAs の書式)。1 行目は版、
+    ''' 計算に渡されるプロジェクトのデータ RCJ_WIN.CAL(File_IO.WriteProjectText.vb SaveFileAs の書式)。1 行目は版、
     ''' 2 行目は名称、以降は 11 桁ずつの値の行で、多くは "$" の後に項目名を持つ。
     ''' </summary>
     Friend Class CalData
@@ -105,7 +105,7 @@ Friend Module CalFiles
 
         ''' <summary>
         ''' 杭の位置(m)。Dir 0 = 法線平行方向(延長)、1 = 法線直角方向(幅)。項目「…の杭間隔」の後に杭の
-        ''' 列数 + 1 行(File_IO.3.vb: T_Kui(1)～、最後は上部工の端)があり、先頭に上部工の始まり 0 を加える。
+        ''' 列数 + 1 行(File_IO.WriteProjectText.vb: T_Kui(1)～、最後は上部工の端)があり、先頭に上部工の始まり 0 を加える。
         ''' </summary>
         Friend Function Pile_Pos(ByVal Dir As Integer) As List(Of Double)
             Dim Name As String = If(Dir = 0, "法線平行方向", "法線直角方向")

@@ -1,5 +1,5 @@
 ' RCCalFBP.exe(床版解析の計算エンジン)の代わり。構造解析はしない。
-' 計算(frmMain.4.vb MenuItem_CalRun_Click)が最初に起動し、CFB_FLG を確かめてから Cal_Shgn.csv
+' 計算(frmMain.MenuCommands.vb MenuItem_CalRun_Click)が最初に起動し、CFB_FLG を確かめてから Cal_Shgn.csv
 ' (Cal_Common_RT.Read_CalShgn)、SW_EDT_HR.csv(Read_EDT_HR)、FBp_Data.csv(FILE_IO_FB.Read_FBpData)を
 ' 読む。これらをプロジェクトのデータ RCJ_WIN.CAL の値で書く。床版は検討する床版(床版の一覧の各床版で
 ' 計算方法が「検討しない」でないもの)ごとに 1 つ、断面と鉄筋は RCJ_WIN.CAL のその床版の値、断面力は
@@ -135,7 +135,7 @@ Module RCCalFBP
     End Function
 
     ''' <summary>
-    ''' 検討する床版の記録(File_IO.5.vb SaveFileAs_ShoBanData の 20 行)の先頭行。RCJ_WIN.CAL の
+    ''' 検討する床版の記録(File_IO.SlabPanelRecord.vb SaveFileAs_ShoBanData の 20 行)の先頭行。RCJ_WIN.CAL の
     ''' 「床版数（内部）」から内部 HSp(i).FBn(j)、端部 tHH・tHT(各 2 列)、隅角部 FBgk の記録が並び、
     ''' 次の「床版数」の一覧(床版の種類ごとに、内部/端部/隅角部の別 sww、代表の記録の番号、表示する
     ''' 床版の座標)の代表の記録のうち、計算方法 Dsw が 0(検討しない)でないもの(Chk_Data と同じ数え方)。

@@ -1,5 +1,5 @@
 ' RCCalHRP.exe(梁－設計部材力の計算)の代わり。構造解析はしない。
-' 計算(frmMain.4.vb MenuItem_CalRun_Click)が荷重ケース n ごとに起動し、CHR_FLGn を確かめてから
+' 計算(frmMain.MenuCommands.vb MenuItem_CalRun_Click)が荷重ケース n ごとに起動し、CHR_FLGn を確かめてから
 ' HRp_Data{n}.csv(FILE_IO_HR.Read_HRpData)を読む。HRp_Data{n}.csv を RCJ_WIN.CAL のその梁
 ' (n = 0-3: 法線平行方向１・２、法線直角方向１・２)の照査の指定と、梁の部材(支点部・支間部)ごとの
 ' 断面・鉄筋の値で書く。断面力は、梁の自重と両側の床版の半分ずつの荷重(床版と舗装の自重、上載荷重－梁

@@ -1,5 +1,5 @@
 ' RCFileCreate.exe(計算結果ファイルの保管と復元)の代わり。本当の処理をする。
-' File_IO.11.vb Run_RCFileCreate が CAL_FILE("Cal_RCj3" / 作業フォルダ RCJ_CPATH / n / S_Sekkei)を
+' File_IO.ProgramFolderFiles.vb Run_RCFileCreate が CAL_FILE("Cal_RCj3" / 作業フォルダ RCJ_CPATH / n / S_Sekkei)を
 ' 書いてから、カレントディレクトリ RCJ_PATH で起動して終わるまで待つ。
 '   n = 0  : 計算の結果ファイル(RCJ_PATH の *.csv と RCJ_WIN_SI.CAL)を RCJ_CPATH の Cal_RCj3.* に納め、
 '            .rcz プロジェクト(RCJ_CPATH の zip)と一緒に保存されるようにする。

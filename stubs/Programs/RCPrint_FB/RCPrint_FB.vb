@@ -1,5 +1,5 @@
 ' RCPrint_FB.exe(帳票: 床版の計算書)の代わり。帳票の体裁は作らない。
-' 印刷(frmMain.5.vb ProgressDialog_DoWork)が RCChkList.exe の次に起動する。床版ごとに 1 行(名前、厚さ、
+' 印刷(frmMain.ViewMenuAndBasicTabEvents.vb ProgressDialog_DoWork)が RCChkList.exe の次に起動する。床版ごとに 1 行(名前、厚さ、
 ' 計算方法、曲げモーメントとせん断力: 計算エンジンの FBp_Data.csv から)の一覧と、床版の結果ファイル
 ' FB_Ky_Data.csv / FB_Gk_Data.csv(RCJ_WIN.CAL の計算の種類で選ぶ)を並べた RCPrint_FB.pdt を書く。
 Module RCPrint_FB

@@ -1,5 +1,5 @@
 ' RCPrint_HR.exe(帳票: 梁の計算書)の代わり。帳票の体裁は作らない。
-' 印刷(frmMain.5.vb ProgressDialog_DoWork)が計算した梁 n ごとに PLT_HR_FLG(n / 帳票の通し番号 p)を
+' 印刷(frmMain.ViewMenuAndBasicTabEvents.vb ProgressDialog_DoWork)が計算した梁 n ごとに PLT_HR_FLG(n / 帳票の通し番号 p)を
 ' 書いてから起動する。梁 n の部材ごとに 1 行(支点部・支間部の名前、位置、幅、高さ、上側・下側の曲げ
 ' モーメントとせん断力: 計算エンジンの HRp_Data{n}.csv から)の一覧と、結果ファイル HR_Ky_Data{n}.csv /
 ' HR_Gk_Data{n}.csv(RCJ_WIN.CAL の計算の種類で選ぶ)を並べた RCPrint_HR{p}.pdt を書く。
