@@ -1,4 +1,0 @@
-Partial Class frmM_CalJkn
-    Inherits System.Windows.Forms.Form
-
-End Class
