@@ -1,4 +1,0 @@
-Partial Class frmM_KuiSun
-    Inherits System.Windows.Forms.Form
-
-End Class
