@@ -1,4 +1,0 @@
-Partial Class frmRTList
-    Inherits System.Windows.Forms.Form
-
-End Class
