@@ -15,7 +15,7 @@ Public Class LibraryTests
     <Fact>
     Public Sub ProjectFile_WrittenAndReadBack_KeepsFieldValues()
         TestEnv.Start()
-        Dim dat As String = Path.Combine(Path.GetTempPath(), "hlib_RC3_Data.txt")
+        Dim dat As String = Path.Combine(Path.GetTempPath(), "LibraryTests_RC3_Data.txt")
         Dim Old_Kihon = Blgdata.Kihon, Old_Cal = Blgdata.Cal
         Dim Old_Kobai As Double = Blgdata.Kihon.KobaiPos(1)
         Dim Old_GanmaM(,) As Double = CType(Blgdata.Gnk.GanmaM.Clone(), Double(,))

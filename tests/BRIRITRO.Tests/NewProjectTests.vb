@@ -100,7 +100,7 @@ Public Class NewProjectTests
     <Fact>
     Public Sub WithTab8Shown_SaveCloseNewAndOpenWork_AndGiveBackTheValues()
         Dim Main As frmMain = Start_Typed(4, 3)
-        Dim Rcz As String = Path.Combine(Path.GetTempPath(), "i12-NewProject.rcz")
+        Dim Rcz As String = Path.Combine(Path.GetTempPath(), "NewProjectTests.rcz")
         Dim Old_Recent() As String = Keep_Recent(ThisKey, "RecentFile")
         Dim Old_State As File_IO.FormState = FState
         Try

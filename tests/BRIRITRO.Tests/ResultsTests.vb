@@ -80,8 +80,8 @@ Public Class ResultsTests
     Private Shared Sub Run_Calculation(ByVal Main As frmMain)
         Directory.SetCurrentDirectory(RCJ_PATH)
         Main.ChkRCJData()
-        Assert.Equal(0, CInt(Chk_Data()))
-        Assert.Equal(0, CInt(Chk_Data_PST()))
+        Assert.Equal(0, Chk_Data())
+        Assert.Equal(0, Chk_Data_PST())
         EngineTests.Run_Calculation()
         Run_RCFileCreate(0)
     End Sub

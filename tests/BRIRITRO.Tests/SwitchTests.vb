@@ -191,7 +191,7 @@ Public Class SwitchTests
 
     <Fact>
     Public Sub NoBeamLineChosen_HighlightsTheFourBeamCheckBoxes()
-        Dim Main As frmMain = TestEnv.Start()
+        TestEnv.Start()
         Dim Hri As frmM_JbkHri = BRIRITRO.My.MyProject.Forms.frmM_JbkHri
         Try
             Blgdata.Kihon.KPtn(1) = 1

@@ -37,7 +37,7 @@ Public Class WindowTests
     Public Sub MissingProgramsAreShownWithoutInputPlace()
         TestEnv.Start()
         Dim Cur As String = Directory.GetCurrentDirectory()
-        Dim Tmp As String = Path.Combine(Path.GetTempPath(), "hform_noexe")
+        Dim Tmp As String = Path.Combine(Path.GetTempPath(), "WindowTests_noexe")
         Directory.CreateDirectory(Tmp)
         Directory.SetCurrentDirectory(Tmp)
         Try
