@@ -492,11 +492,11 @@ Public Class AEC_GRID
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             Dim cell As DataGridViewCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
             If Is_ImgCol(e.ColumnIndex) Then
-                Dim on_ As Boolean = Chk_Val(cell.Value)
+                Dim Chk_On As Boolean = Chk_Val(cell.Value)
                 Dim img As Image
                 If cell.ReadOnly Then
                     img = Img_Enb_False(e.ColumnIndex)
-                ElseIf on_ Then
+                ElseIf Chk_On Then
                     img = Img_Val_True(e.ColumnIndex)
                 Else
                     img = Img_Val_False(e.ColumnIndex)
@@ -504,7 +504,7 @@ Public Class AEC_GRID
                 If img Is Nothing Then img = CType(Columns(e.ColumnIndex), DataGridViewImageColumn).Image
                 e.Value = img
                 e.FormattingApplied = True
-                If on_ AndAlso AEC_SelectCellColor_Flg AndAlso cell.Style.BackColor.IsEmpty Then e.CellStyle.BackColor = AEC_CellColorCheckOn
+                If Chk_On AndAlso AEC_SelectCellColor_Flg AndAlso cell.Style.BackColor.IsEmpty Then e.CellStyle.BackColor = AEC_CellColorCheckOn
             ElseIf cell.ReadOnly AndAlso cell.Style.BackColor.IsEmpty Then
                 '編集不可セルの色
                 e.CellStyle.BackColor = AEC_CellBackColorNotEdit

@@ -40,20 +40,20 @@ Public Class Dictionary_Event_Custom
 
     Private Sub Hook_Input(ByVal Ctl As Control, ByVal Target As Control)
         If TypeOf Ctl Is TextBox Then
-            AddHandler Ctl.TextChanged, Sub(s, e) If Ctl.Focused Then Clear_Input(Target)
+            AddHandler Ctl.TextChanged, Sub(s, e) If Ctl.Focused Then Clear_Mark_On_Input(Target)
         ElseIf TypeOf Ctl Is ComboBox Then
             Dim Cmb As ComboBox = Ctl
-            AddHandler Cmb.SelectionChangeCommitted, Sub(s, e) Clear_Input(Target)
-            AddHandler Cmb.TextUpdate, Sub(s, e) Clear_Input(Target)
+            AddHandler Cmb.SelectionChangeCommitted, Sub(s, e) Clear_Mark_On_Input(Target)
+            AddHandler Cmb.TextUpdate, Sub(s, e) Clear_Mark_On_Input(Target)
         ElseIf TypeOf Ctl Is ButtonBase Then
-            AddHandler Ctl.Click, Sub(s, e) Clear_Input(Target)
+            AddHandler Ctl.Click, Sub(s, e) Clear_Mark_On_Input(Target)
         End If
         For Each Child As Control In Ctl.Controls
             Hook_Input(Child, Target)
         Next
     End Sub
 
-    Private Sub Clear_Input(ByVal Target As Control)
+    Private Sub Clear_Mark_On_Input(ByVal Target As Control)
         If Clear_Mark(Target) Then Err_Ocr_Flg = 0
     End Sub
 

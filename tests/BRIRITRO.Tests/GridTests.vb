@@ -66,11 +66,11 @@ Public Class GridTests
     Public Sub ClickingACheckCellTurnsItOnBeforeTheFormSeesTheClick()
         Dim f As Form = Nothing
         Dim Grid As GARDENIA_GRID = New_Grid(1, 1, f)
-        Dim Off As New Bitmap(8, 8), OnImg As New Bitmap(8, 8)
-        Grid.Set_GridofRowCount_ImgAll(2, Off)
+        Dim OffImg As New Bitmap(8, 8), OnImg As New Bitmap(8, 8)
+        Grid.Set_GridofRowCount_ImgAll(2, OffImg)
         Grid.RowCount = 2
         For c As Integer = 0 To 1
-            Grid.Img_Val_False(c) = Off : Grid.Img_Val_True(c) = OnImg : Grid.Img_Enb_False(c) = Off
+            Grid.Img_Val_False(c) = OffImg : Grid.Img_Val_True(c) = OnImg : Grid.Img_Enb_False(c) = OffImg
         Next
         Grid(0, 1).ReadOnly = True
         Dim Seen As Object = Nothing

@@ -72,10 +72,10 @@ Public Class LibraryTests
         Dim Old_Kobai() As Double = CType(Blgdata.Kihon.KobaiPos.Clone(), Double())
         Dim Old_YPos() As Double = CType(Y_Pos.Clone(), Double())
         Dim M1 As Integer = Blgdata.Kihon.KuiCount(0), N1 As Integer = Blgdata.Kihon.KuiCount(1)
-        Dim Old_Kui(M1, N1) As Double, Old_Hyoko(M1, N1) As Double, Old_Np(M1, N1) As Integer
+        Dim Old_Keisya(M1, N1) As Double, Old_Hyoko(M1, N1) As Double, Old_Np(M1, N1) As Integer
         For m As Integer = 1 To M1
             For n As Integer = 1 To N1
-                Old_Kui(m, n) = Include_Pile.Pile(m).KRow(n).Kui.Keisya
+                Old_Keisya(m, n) = Include_Pile.Pile(m).KRow(n).Kui.Keisya
                 Old_Hyoko(m, n) = Include_Pile.Pile(m).KRow(n).Doso.Hyoko(1)
                 Old_Np(m, n) = Include_Pile.Pile(m).KRow(n).Doso.Np
             Next
@@ -114,7 +114,7 @@ Public Class LibraryTests
             Y_Pos = Old_YPos
             For m As Integer = 1 To M1
                 For n As Integer = 1 To N1
-                    Include_Pile.Pile(m).KRow(n).Kui.Keisya = Old_Kui(m, n)
+                    Include_Pile.Pile(m).KRow(n).Kui.Keisya = Old_Keisya(m, n)
                     Include_Pile.Pile(m).KRow(n).Doso.Hyoko(1) = Old_Hyoko(m, n)
                     Include_Pile.Pile(m).KRow(n).Doso.Np = Old_Np(m, n)
                 Next
