@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' A new project whose piles are typed on tab 0: the beams, slabs and per-pile tables follow the
 ''' typed layout (frmM_JbkHri.Set_Knt_Pos), the tabs open and keep what is typed, and the project
-''' saves and reopens. Tab 6 is left out of the tours: JoinTests opens it.
+''' saves and reopens. Tab 6 is left out of the tours: ForceAndSchematicTabTests opens it.
 ''' </summary>
 Public Class NewProjectTests
 

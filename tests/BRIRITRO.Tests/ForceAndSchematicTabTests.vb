@@ -2,7 +2,7 @@
 ''' 他外力のタブ（frmM_OthGyk と 4 ページの frmM_OthGykB）、移動荷重の登録（frmTKList）、模式図のタブ、
 ''' タブ切替後の杭位置表（frmBKDsp）。4 × 3 本の杭の新規データで、各テストは変えたものを元に戻す。
 ''' </summary>
-Public Class JoinTests
+Public Class ForceAndSchematicTabTests
     Implements IDisposable
 
     Private Main As frmMain
@@ -43,7 +43,7 @@ Public Class JoinTests
     <Fact>
     Public Sub AddedMovingLoad_IsListedAndSaved_CancelAddsNone()
         Dim Gyk As frmM_OthGyk = BRIRITRO.My.MyProject.Forms.frmM_OthGyk
-        Dim Fn As String = Path.Combine(Path.GetTempPath(), "JoinTests_RC3_Data.txt")
+        Dim Fn As String = Path.Combine(Path.GetTempPath(), "ForceAndSchematicTabTests_RC3_Data.txt")
         Main.ToolBt(6).Checked = True
 
         TK_Dialog("T-25", "250", "Bt_OK0")
