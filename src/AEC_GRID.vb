@@ -14,7 +14,7 @@ Public Class AEC_GRID_Base
 End Class
 
 ''' <summary>
-''' プログラムのグリッド。GARDENIA_GRID はこれと同じもの（別名）。
+''' プログラムのグリッド。GARDENIA_GRID はこれを継ぐだけのもの。
 ''' 設計時プロパティは AEC_* と GARDENIA_* の両方の名前で同じ設定を持つ。
 ''' </summary>
 Public Class AEC_GRID

@@ -11,7 +11,7 @@ Public Class NewProjectTests
         Frm.GetType().GetMethod(Name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Frm, {If(Sender, Frm), e})
     End Sub
 
-    ' 4 × 3 piles with the slab and beam design on, as a new user types them.
+    ' n0 × n1 piles with the slab and beam design on, as a new user types them.
     Private Shared Function Start_Typed(ByVal n0 As Integer, ByVal n1 As Integer) As frmMain
         Dim Main As frmMain = TestEnv.Start()
         Main.Chk_gm0000.Checked = True : Main.Chk_gm0001.Checked = True

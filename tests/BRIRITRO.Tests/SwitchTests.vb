@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The parts RCJ_SW.DAT switches on (部分載荷の設定, 床版の有無 ...), catalogue sizes of the 格点式ST
-''' struts, and two slips: the open project's 土質条件 copy and the beam-check highlight.
+''' struts, the open project's 土質条件 copy and the beam-check highlight.
 ''' Each test starts from a new blank project (TestEnv.Start); the strut test puts back the strut
 ''' globals it set.
 ''' </summary>

@@ -1,4 +1,4 @@
-' VIEWAEC2007.EXE(帳票ビューア)の代わり。印刷(frmMain.MenuCommands.vb MenuItem_Print_Click)が帳票を作った後に
+' VIEWAEC2007.exe(帳票ビューア)の代わり。印刷(frmMain.MenuCommands.vb MenuItem_Print_Click)が帳票を作った後に
 ' "/NotEdit /PDTOPEN" で起動し、終わるまで待つ。/PDTOPEN で求められた帳票ファイル(カレントディレクトリ
 ' RCJ_PATH の *.pdt)の一覧を出す窓を開き、窓を閉じると終わる。
 Imports System.IO
