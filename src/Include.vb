@@ -1148,6 +1148,7 @@ Module Include
             ReDim Preserve Fkkn(1, 1, 1)
             hn3 = 0.0
             hnF = 0.0
+            llx = 0.0
             jfk = 0
             ' Hhk=1.0 and Eta=0.8 are applied only while psw is 0, so other values survive a
             ' repeat call. Preserve keeps existing Pich, YKkb, Sykn and Fkkn values at shape

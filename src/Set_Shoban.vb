@@ -185,7 +185,6 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(0) - 1
                 Blgdata.JBK.tHH(i).FBn(j).Init_FB()
-                Blgdata.JBK.tHH(i).FBn(j).llx = 0
             Next
         Next
         '--------------------------
@@ -337,7 +336,6 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(0) - 1
                 Blgdata.JBK.tHH(i).FBn(j).Init_FB()
-                Blgdata.JBK.tHH(i).FBn(j).llx = 0
             Next
         Next
         '--------------------------
@@ -484,7 +482,6 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(1) - 1
                 Blgdata.JBK.tHT(i).FBn(j).Init_FB()
-                Blgdata.JBK.tHT(i).FBn(j).llx = 0
             Next
         Next
         '尾部   
@@ -630,7 +627,6 @@ Module Set_Shoban
             ' 長さ 0 の端の支間（杭が縁にある）や余った枠も、FBgk と同じく初期化しておく
             For j = 0 To Blgdata.JBK.np_FBt(1) - 1
                 Blgdata.JBK.tHT(i).FBn(j).Init_FB()
-                Blgdata.JBK.tHT(i).FBn(j).llx = 0
             Next
         Next
         '尾部   
