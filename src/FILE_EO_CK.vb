@@ -1565,12 +1565,12 @@ Module FILE_EO_CK
             '//      ㉙　梁の検討方法　限界状態　未選択・・・ エラー
             '//******************************************************************************
             If Blgdata.Kihon.S_Sekkei <> 0 Then
-                Sw = 0
                 ' Gnk rows 1 to 4 are the beam lines, one above the sw_Hr_Cal index, because row 0
                 ' holds the slab. Only selected beam lines are counted, each into its own Fg slot
-                ' i.
+                ' i, and each line's selections into its own Sw.
                 For i = 1 To 4
                     If Blgdata.Kihon.sw_Hr_Cal(i - 1) <> 0 Then
+                        Sw = 0
                         For j = 0 To 2
                             If Blgdata.Gnk.Cal_Eg(i, j) <> 0 Then
                                 Sw += 1
