@@ -1059,7 +1059,7 @@ Public Class frmKuiSun
             Dim d1 As Double = Val(Grid.Rows(e.RowIndex).Cells(2).Value)    '杭径
             Dim d2 As Double = Val(Grid.Rows(e.RowIndex).Cells(4).Value)    '杭厚さ
             flg = 0
-            For ix = 0 To Blgdata.Kt_Num - 1
+            For ix = 0 To Blgdata.Kt_Num
                 If d1 = Blgdata.Kt_Kui(ix).Kuikei Then
                     flg = 1 : Exit For
                 End If
