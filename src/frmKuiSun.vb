@@ -211,7 +211,7 @@ Public Class frmKuiSun
         SER(ps).Egd.Register_ClearBackColor()
 
         Call Set_Form()     'フォーム初期値セット
-        Call Set_Cmb_gm400()
+        If Set_Cmb_gm400() = 1 Then Pnl_gm10.Enabled = False        '杭数=1 ならコピー先が無い
         Dsp_Number = 0      '杭円背景表示機能初期設定（データ保管変数）　2019/03/11
         Dsp_Hky_Nm = 0      '杭補強円背景表示機能初期設定（データ保管変数）　2019/03/11
         Select Case Pil_Tab
