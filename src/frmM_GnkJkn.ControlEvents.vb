@@ -16,9 +16,7 @@ Partial Public Class frmM_GnkJkn
                 Txt.Text = Format(Val(Txt.Text), "##0.0")
             Case 7, 14 To 19, 34 To 37, 46                          '小数点2位まで
                 Txt.Text = Format(Val(Txt.Text), "0.00")
-            ' First matching Case wins, so 31 stays one decimal, 32 and 33 format as integers, and
-            ' 34 and 35 take two decimals. Reordering cases changes these fields.
-            Case 8 To 13, 20 To 23, 42, 43, 31 To 35, 47 '整数
+            Case 8 To 13, 20 To 23, 42, 43, 47 '整数
                 Txt.Text = Format(Val(Txt.Text), "##0")
             Case 24 To 29, 32, 33, 38, 39                           '小数点3位まで
                 Txt.Text = Format(Val(Txt.Text), "#0.000")
