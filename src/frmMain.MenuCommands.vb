@@ -683,7 +683,7 @@ EXES:
         ' When SP_MODE is -1, the data check and the save prompt are skipped.
         If SP_MODE <> -1 Then
             ChkRCJData()
-            SaveCheck()
+            If CInt(SaveCheck()) = 2 Then Exit Sub              'キャンセル選択した場合は終了
         End If
 
         AutoVerUpProc = System.Diagnostics.Process.Start("AutoVerUp.exe")
