@@ -665,11 +665,10 @@ Public Class frmTKList
         If Include.SER(ps).Egd.Err_Ocr_Flg = 1 And Include.SER(ps).Er_Col = Include.TKN Then
             ' Er_Flg encodes where the error lies. At 100 or more it points to the
             ' auto-calculation grids, and Er_Flg − 100 picks the grid (101 selects 梁作用計算2). Below
-            ' 100, Er_Flg − 10 is the row in the direct-input grid (13 marks row 3). The value is
-            ' decremented in place, so the stored flag changes each time this runs.
+            ' 100, Er_Flg − 10 is the row in the direct-input grid (13 marks row 3). The stored flag
+            ' is left as it is, so this can run again.
             If Include.SER(ps).Er_Flg >= 100 Then
-                Include.SER(ps).Er_Flg -= 100
-                Select Case Include.SER(ps).Er_Flg
+                Select Case Include.SER(ps).Er_Flg - 100
                     Case 0
                         Include.SER(ps).Egd.Get_Highlight_Grid_Error("梁作用計算1", "作用位置", 0, 0, 0)
                         Include.SER(ps).Egd.HighlightGridErrorBackColor("梁作用計算1")
@@ -678,8 +677,7 @@ Public Class frmTKList
                         Include.SER(ps).Egd.HighlightGridErrorBackColor("梁作用計算2")
                 End Select
             Else
-                Include.SER(ps).Er_Flg -= 10
-                Include.SER(ps).Egd.Get_Highlight_Grid_Error("梁作用", "作用位置", 0, Include.SER(ps).Er_Flg, 0)
+                Include.SER(ps).Egd.Get_Highlight_Grid_Error("梁作用", "作用位置", 0, Include.SER(ps).Er_Flg - 10, 0)
                 Include.SER(ps).Egd.HighlightGridErrorBackColor("梁作用")
             End If
 
