@@ -5,10 +5,9 @@ Partial Module File_IO
     '****************************
     Public Function OpenFileAs_pjr(ByVal OpenFileName As String) As Object
         ' Loads a saved design file into Blgdata, Pile and related module state. Returns 1 when
-        ' either pile count is exactly 1. Otherwise it returns 0, including when an exception ends
-        ' the read early, because the Catch below discards it. Fields read before a failure keep
-        ' their new values. Copy_KuiData, Copy_Blgdata and the dirty-flag reset at the end are
-        ' then skipped.
+        ' either pile count is exactly 1, or, after a message, when an exception ends the read
+        ' early; otherwise 0. Fields read before a failure keep their new values. Copy_KuiData,
+        ' Copy_Blgdata and the dirty-flag reset at the end are then skipped.
         Dim dmy As Integer
         Dim LP, I As Integer
         Dim L, LP2, LP3, LP4 As Integer
@@ -1398,9 +1397,10 @@ Partial Module File_IO
             End Using
 
         Catch ex As Exception
+            AS_MSG("ファイルの読み込みに失敗しました" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "データエラー", Nothing)
+            Return 1
         End Try
-        ' Reached both after a full load and after an exception caught above, so 0 alone does not
-        ' show that every field was read.
+        ' Reached only after the whole file has been read, since an exception above returns 1.
         Return 0
     End Function
 End Module
