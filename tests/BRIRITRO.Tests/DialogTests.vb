@@ -68,6 +68,26 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub PileDialog_CopyTargetsAreOffWithOnePileRow()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Old As Object() = {Pil_Tab, Pil_Ret}
+        Try
+            ' One pile row across the face line leaves no other row to copy to; two rows leave one.
+            For Each n1 As Integer In {1, 2}
+                TestEnv.Set_Piles(Main, 2, n1)
+                Pil_Tab = 0 : Pil_Ret = 1
+                Dim Dlg As frmKuiSun = BRIRITRO.My.MyProject.Forms.frmKuiSun
+                Dlg.Show()
+                Assert.Equal(n1 > 1, Dlg.Btn_gm0410.Enabled)
+                Assert.Equal(n1 > 1, Dlg.Btn_gm0401.Enabled)
+                Dlg.Btn_Cancel.PerformClick()
+            Next
+        Finally
+            Pil_Tab = Old(0) : Pil_Ret = Old(1)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RefusedPileSpacingShowsTheKeptValue()
         Dim Main As frmMain = TestEnv.Start()
         TestEnv.Set_Piles(Main, 3, 2)

@@ -120,6 +120,25 @@ Public Class SwitchTests
     End Sub
 
     <Fact>
+    Public Sub PileJointGrid_LastCatalogueDiameter_OffersItsThicknesses()
+        Start_On_Tab(1)
+        Pil_Tab = 0 : Pil_Ret = 1
+        Dim Dlg As frmKuiSun = BRIRITRO.My.MyProject.Forms.frmKuiSun
+        Dlg.Show()
+        Try
+            Dlg.Chk_gm02.Checked = True
+            Dlg.Chk_gm0400.Checked = True
+            ' The last diameter of the catalogue, chosen in the joint grid's catalogue column.
+            Dim Kt As KtlogKuiSunData = Blgdata.Kt_Kui(Blgdata.Kt_Num)
+            Type_Row(Dlg.GridofTgt, 0, 0, "-5", 2, Format(Kt.Kuikei, "###0.0"))
+            Assert.False(Dlg.GridofTgt(4, 0).ReadOnly)
+            Assert.Equal(Format(Kt.Atsu(0), "#0.0"), Dlg.GridofTgt(4, 0).Value)
+        Finally
+            Dlg.Btn_Cancel.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CatalogueStrut_TakesOnlyCatalogueSizes_AndReopensWhole()
         TestEnv.Start()
         Dim Frm As frmM_KuiPST = BRIRITRO.My.MyProject.Forms.frmM_KuiPST
