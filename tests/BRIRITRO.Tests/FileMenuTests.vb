@@ -26,10 +26,10 @@ Public Class FileMenuTests
         Return Items.Where(Function(m) m.Available).Select(Function(m) m.Text).ToArray()
     End Function
 
-    ' frmMain の File メニューの項目を押す(メッセージには答えが決まっている)
-    Private Shared Sub Click(ByVal Main As frmMain, ByVal Handler As String, ByVal Item As ToolStripMenuItem)
+    ' frmMain の File メニューの項目を押す(メッセージには答え Reply が決まっている)
+    Private Shared Sub Click(ByVal Main As frmMain, ByVal Handler As String, ByVal Item As ToolStripMenuItem, Optional ByVal Reply As String = "No")
         Dim Answer As String = Environment.GetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER")
-        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "No")
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Reply)
         Try
             GetType(frmMain).GetMethod(Handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Item, EventArgs.Empty})
         Finally
@@ -148,6 +148,58 @@ Public Class FileMenuTests
             FER.Ecd.Register_ClearBackColor()
             File.Delete(Path.Combine(Path.GetTempPath(), "FileMenuTests_opener"))
             File.Delete(Path.Combine(Path.GetTempPath(), "FileMenuTests_opener.txt"))
+        End Try
+    End Sub
+
+    ' ヘルプ → 更新 with an edit not saved: Cancel at the save prompt stops there. The updater is not
+    ' started (a stand-in for AutoVerUp.exe notes it if it is), and the edit stays unsaved.
+    <Fact>
+    Public Sub CancellingTheSavePromptOfUpdateStartsNoUpdater()
+        Dim Main As frmMain = TestEnv.Start()
+        Dim Name As String = Main.Txt_gm00(0).Text
+        Dim Title As String = Main.Text
+        Dim Dir As String = Directory.GetCurrentDirectory()     ' 更新 moves to the program folder
+        Dim Exe As String = Path.Combine(RCJ_PATH, "AutoVerUp.exe")
+        File.Move(Exe, Exe & ".keep")
+        File.WriteAllText(Exe, "#!/bin/sh" & vbLf & "touch ""$0.ran""" & vbLf)
+        Process.Start("chmod", "+x " & Exe).WaitForExit()
+        Try
+            If Not Main.ToolBt(0).Checked Then Main.ToolBt(0).Checked = True
+            Main.Txt_gm00(0).Text = Name & "変更"
+            Click(Main, "MenuItem_Update_Click", Main.MenuItem_Update, "Cancel")
+            Assert.False(File.Exists(Exe & ".ran"))
+            Assert.Equal(-1, FState.Dirty)
+            Assert.Equal(Title, Main.Text)
+        Finally
+            Directory.SetCurrentDirectory(Dir)
+            Main.Txt_gm00(0).Text = Name
+            File.Delete(Exe & ".ran") : File.Delete(Exe)
+            File.Move(Exe & ".keep", Exe)
+        End Try
+    End Sub
+
+    ' 開く of an oldest-format .pjr that cannot be read: a message and 1, as the .pj2 reader does, not 0 as
+    ' on success. The file is blank (read as 0) but for the version, 2 x 2 piles, two members of each
+    ' kind, and the count of bar layers at line 99, of which the reader holds 3 at most.
+    <Fact>
+    Public Sub APjrFileThatCannotBeReadGivesOne()
+        TestEnv.Start()
+        Dim F As String = Path.Combine(Path.GetTempPath(), "FileMenuTests_old.pjr")
+        Dim Lines() As String = Enumerable.Repeat("", 99).ToArray()
+        Lines(0) = "31200" : Lines(54) = "2" : Lines(55) = "2"
+        Lines(65) = Space(33) & "2" : Lines(67) = Space(33) & "2"
+        Dim Answer As String = Environment.GetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER")
+        Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", "OK")
+        Try
+            ' 3 layers: the same file loads.
+            Lines(98) = "3" : File.WriteAllLines(F, Lines)
+            Assert.Equal(0, CInt(OpenFileAs_pjr(F)))
+            Lines(98) = "4" : File.WriteAllLines(F, Lines)
+            Assert.Equal(1, CInt(OpenFileAs_pjr(F)))
+        Finally
+            Environment.SetEnvironmentVariable("BRIRITRO_MSGBOX_ANSWER", Answer)
+            File.Delete(F)
+            TestEnv.Start()
         End Try
     End Sub
 
