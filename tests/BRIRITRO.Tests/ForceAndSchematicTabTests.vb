@@ -72,6 +72,41 @@ Public Class ForceAndSchematicTabTests
     End Sub
 
     <Fact>
+    Public Sub CheckedMovingLoad_MarksTheSamePositionCellEachTimeTheDialogOpens()
+        Dim Gyk As frmM_OthGyk = BRIRITRO.My.MyProject.Forms.frmM_OthGyk
+        Main.ToolBt(6).Checked = True
+        TK_Dialog("T-25", "250", "Bt_OK0")
+        ' 梁は直接入力で、全幅方向の作用位置が 1 つだけ: データチェックは表の 1 行目の作用位置を記録する
+        Blgdata.TK(1).sw_CalHr = 0
+        Blgdata.TK(1).TKh(0).Ns = 1 : Blgdata.TK(1).TKh(0).DDx(0) = 2 : Blgdata.TK(1).TKh(0).Dpp(0) = 100
+
+        Dim Colors As New List(Of Drawing.Color)
+        Dim Tmr As New Timer With {.Interval = 50}
+        AddHandler Tmr.Tick, Sub(s, e)
+                                 Dim Dlg As frmTKList = Application.OpenForms.OfType(Of frmTKList)().FirstOrDefault()
+                                 If Dlg Is Nothing OrElse Not Dlg.Visible Then Exit Sub
+                                 Tmr.Stop()
+                                 Colors.Add(Dlg.GridofTKLstHr(0, 0).Style.BackColor)
+                                 Dlg.Bt_Cancel0.PerformClick()
+                             End Sub
+        Try
+            Assert.Equal(1, Chk_Data_TK(Blgdata.TK(1), 0, 1))
+            ' 一覧の名称をダブルクリックして 2 度開く: 2 度目も同じセルに印が付く
+            Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
+            For n As Integer = 1 To 2
+                Tmr.Start()
+                GetType(frmM_OthGyk).GetMethod("GridofTKList_CellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Gyk, {Gyk.GridofTKList, New DataGridViewCellEventArgs(0, 0)})
+            Next
+            Assert.Equal({Dictionary_Event_Custom.Err_BackColor, Dictionary_Event_Custom.Err_BackColor}, Colors)
+        Finally
+            Tmr.Dispose()
+            SER(2).Get_Dictionary_Event_CGrid_Flg(0) : SER(2).Er_Col = 0 : SER(2).Er_Flg = 0
+            FER.Egd.Register_ClearBackColor()
+            Er_fg_Clear()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Tab7_ShowsTheSchematic()
         Main.ToolBt(7).Checked = True
 
