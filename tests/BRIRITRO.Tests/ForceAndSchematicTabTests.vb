@@ -81,25 +81,19 @@ Public Class ForceAndSchematicTabTests
         Blgdata.TK(1).TKh(0).Ns = 1 : Blgdata.TK(1).TKh(0).DDx(0) = 2 : Blgdata.TK(1).TKh(0).Dpp(0) = 100
 
         Dim Colors As New List(Of Drawing.Color)
-        Dim Tmr As New Timer With {.Interval = 50}
-        AddHandler Tmr.Tick, Sub(s, e)
-                                 Dim Dlg As frmTKList = Application.OpenForms.OfType(Of frmTKList)().FirstOrDefault()
-                                 If Dlg Is Nothing OrElse Not Dlg.Visible Then Exit Sub
-                                 Tmr.Stop()
-                                 Colors.Add(Dlg.GridofTKLstHr(0, 0).Style.BackColor)
-                                 Dlg.Bt_Cancel0.PerformClick()
-                             End Sub
         Try
             Assert.Equal(1, Chk_Data_TK(Blgdata.TK(1), 0, 1))
             ' 一覧の名称をダブルクリックして 2 度開く: 2 度目も同じセルに印が付く
             Gyk.GridofTKList.CurrentCell = Gyk.GridofTKList(0, 0)
             For n As Integer = 1 To 2
-                Tmr.Start()
-                GetType(frmM_OthGyk).GetMethod("GridofTKList_CellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Gyk, {Gyk.GridofTKList, New DataGridViewCellEventArgs(0, 0)})
+                With_TK_Dialog(Sub() GetType(frmM_OthGyk).GetMethod("GridofTKList_CellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Gyk, {Gyk.GridofTKList, New DataGridViewCellEventArgs(0, 0)}),
+                               Sub(Dlg)
+                                   Colors.Add(Dlg.GridofTKLstHr(0, 0).Style.BackColor)
+                                   Dlg.Bt_Cancel0.PerformClick()
+                               End Sub)
             Next
             Assert.Equal({Dictionary_Event_Custom.Err_BackColor, Dictionary_Event_Custom.Err_BackColor}, Colors)
         Finally
-            Tmr.Dispose()
             SER(2).Get_Dictionary_Event_CGrid_Flg(0) : SER(2).Er_Col = 0 : SER(2).Er_Flg = 0
             FER.Egd.Register_ClearBackColor()
             Er_fg_Clear()
@@ -132,21 +126,30 @@ Public Class ForceAndSchematicTabTests
         Assert.Equal(KuHNum(Sel_TabP_Index), BK.Sel_HH)
     End Sub
 
-    ' 移動荷重追加登録で frmTKList を開き、開いた所で名称と定格荷重を入れて Btn のボタンで閉じる
-    Private Sub TK_Dialog(ByVal Name As String, ByVal STTK As String, ByVal Btn As String)
+    ' Open が開いた frmTKList が見えたところで Act を呼ぶ（Act がダイアログを閉じる）
+    Private Function With_TK_Dialog(ByVal Open As Action, ByVal Act As Action(Of frmTKList)) As frmTKList
         Dim Dlg As frmTKList = Nothing
         Dim Tmr As New Timer With {.Interval = 50}
         AddHandler Tmr.Tick, Sub(s, e)
                                  Dlg = Application.OpenForms.OfType(Of frmTKList)().FirstOrDefault()
                                  If Dlg Is Nothing OrElse Not Dlg.Visible Then Exit Sub
                                  Tmr.Stop()
-                                 Dlg.Txt_gm000.Text = Name
-                                 Dlg.Txt_gm003.Text = STTK
-                                 CType(Dlg.Controls.Find(Btn, True)(0), Button).PerformClick()
+                                 Act(Dlg)
                              End Sub
         Tmr.Start()
-        BRIRITRO.My.MyProject.Forms.frmM_OthGyk.Btn_gm0610.PerformClick()
+        Open()
         Tmr.Dispose()
+        Return Dlg
+    End Function
+
+    ' 移動荷重追加登録で frmTKList を開き、開いた所で名称と定格荷重を入れて Btn のボタンで閉じる
+    Private Sub TK_Dialog(ByVal Name As String, ByVal STTK As String, ByVal Btn As String)
+        Dim Dlg As frmTKList = With_TK_Dialog(Sub() BRIRITRO.My.MyProject.Forms.frmM_OthGyk.Btn_gm0610.PerformClick(),
+                                              Sub(D)
+                                                  D.Txt_gm000.Text = Name
+                                                  D.Txt_gm003.Text = STTK
+                                                  CType(D.Controls.Find(Btn, True)(0), Button).PerformClick()
+                                              End Sub)
         Assert.True(Dlg.IsDisposed)
     End Sub
 
